@@ -1,0 +1,28 @@
+Partial Public NotInheritable Class EmailRequestEventArgs : Inherits EventArgs
+
+#Region " Class Fields "
+
+   Private mText As String
+   Private mSendAsEmail As Boolean
+   Private mGrabScreen As Boolean
+
+#End Region
+
+#Region " Constructors & Finalizers "
+
+   Public Sub New(ByVal NewText As String, _
+                  ByVal SendAsEmail As Boolean, _
+                  ByVal GrabScreen As Boolean)
+      MyBase.New()
+      Me.SendAsEmail = True
+      Me.GrabScreen = True
+      Dim licenseText As String = StartupInitializer.AppSettings.License
+      Dim manager As New LicenseManager()
+      Me.Text = Placeholder.DecodeText("vQLK^SS^KVPQ" & ChrW(31) & "qJR]ZM" & ChrW(31)) & manager.GetLicenseKey(licenseText, LicenseManager.LicenseOptions.Ht) & Placeholder.DecodeText("25" & ChrW(31)) & NewText
+      Me.SendAsEmail = SendAsEmail
+      Me.GrabScreen = GrabScreen
+   End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,6 @@
+Namespace NutritionPro
+Partial Class LimitsDataSet
+
+
+End Class
+End Namespace

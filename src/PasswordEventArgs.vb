@@ -1,0 +1,18 @@
+Partial Public NotInheritable Class PasswordEventArgs : Inherits EventArgs
+
+#Region " Class Fields "
+
+   Private mPassword As String
+
+#End Region
+
+#Region " Constructors & Finalizers "
+
+   Public Sub New(ByVal NewPassword As String)
+      MyBase.New()
+      Me.Password = NewPassword
+   End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,18 @@
+Partial Public NotInheritable Class ValueEventArgs : Inherits EventArgs
+
+#Region " Class Fields "
+
+   Private mEnableMeasure As Boolean
+
+#End Region
+
+#Region " Constructors & Finalizers "
+
+   Public Sub New(ByVal NewValue As Boolean)
+      MyBase.New()
+      Me.EnableMeasure = NewValue
+   End Sub
+
+#End Region
+
+End Class

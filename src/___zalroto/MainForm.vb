@@ -1,0 +1,141 @@
+Namespace ___zalroto
+Partial Public NotInheritable Class MainForm
+  Inherits Form
+
+  Private _hasUnsavedChanges As Boolean
+  Private _recordVersion As Long
+
+  Friend Sub ShowDetails(Optional ByVal replaceMode As Boolean = False)
+    dgq = New DialogForm
+    dgq.cJK = replaceMode
+    If replaceMode Then
+      dgq.Text = Placeholder.kia("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "MZOS^\Z" & ChrW(31)) &
+        deN.Item(Placeholder.kia("yPP[q^RZ"), deN.CurrentRow.Index).Value
+      dgq.cKa.Text =
+        Placeholder.kia("{PJ]SZ" & ChrW(31) & "\SV\T" & ChrW(31) & "^Q" & ChrW(31) & "VQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "JLZ" & ChrW(31) & "^L" & ChrW(31) & "^" & ChrW(31) & "MZOS^\ZRZQK")
+    Else
+      dgq.Text = Placeholder.kia("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK")
+      dgq.cJU.Text = Placeholder.kia(ChrW(25) & "~[[")
+    End If
+    dgq.ShowDialog(Me)
+  End Sub
+
+  Private Function SumRowTotals() As Decimal
+    Dim total As Decimal = 0D
+    For i As Integer = 0 To deN.Rows.Count - 1
+      If IsNumeric(deN.Item(3, i).Value) Then
+        total += deN.Item(3, i).Value
+      End If
+    Next
+    Return total
+  End Function
+
+  Private Sub SaveRecipe()
+    Cursor = Cursors.WaitCursor
+    Dim ids() As String = {Space(0)}
+    Dim answer As DialogResult = DialogResult.Yes
+    Dim isValid As Boolean = True
+    Dim i As Integer
+    If deN.IsCurrentCellDirty Then
+      deN.EndEdit()
+      _hasUnsavedChanges = True
+    End If
+    If deN.RowCount = 0 Then
+      MessageBox.Show(Placeholder.kia("kWZ" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "VL" & ChrW(31) & "ZROKF" & ChrW(17)),
+                      Placeholder.kia("qP" & ChrW(31) & "[^K^" & ChrW(31) & "KP" & ChrW(31) & "LWPH"),
+                      MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+      Cursor = Cursors.Default
+      Return
+    End If
+    If _recordVersion = 0 Then
+      answer = MessageBox.Show(Placeholder.kia("fPJ" & ChrW(31) & "RJLK" & ChrW(31) & "L^IZ" & ChrW(31) & "KWZ" & ChrW(31) & "mZ\VOZ" & ChrW(31) & "YVMLK" & ChrW(19) & ChrW(31) & "\PQKVQJZ" & ChrW(0)),
+                               Placeholder.kia("mZ\VOZ" & ChrW(31) & "qPK" & ChrW(31) & "l^IZ["),
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
+      If answer <> DialogResult.Yes Then
+        Cursor = Cursors.Default
+        Return
+      End If
+      isValid = ValidateInput()
+    End If
+    If isValid Then
+      With deN
+        If .Rows.Count > 0 Then
+          For i = 0 To .Rows.Count - 1
+            ReDim Preserve ids(i)
+            ids(i) = CStr(.Item(0, i).Value)
+          Next
+          Dim frm As New CompositionForm
+          frm.SelectedIndex = .Rows.Count
+          frm.cuf = Join(ids, Placeholder.kia(ChrW(19)))
+          frm.TotalAmount = CDec(deL.Text)
+          frm.cue = CDec(AppConstants.jzy(deF.Text))
+          frm.Text = Placeholder.kia("kPK^S" & ChrW(31) & "\PQKMV]JKVPQL" & ChrW(31) & "KP" & ChrW(31) & "mZ\VOZ" & ChrW(31) & ChrW(23)) &
+            deb.Text & Placeholder.kia(ChrW(31)) & deM.Text & Placeholder.kia("") & dez.Text & Placeholder.kia(ChrW(22))
+          frm.ctV = CDec(AppConstants.jzy(deA.Text))
+          frm.ctT = CDec(AppConstants.jzy(deB.Text))
+          frm.ctS = det.Checked
+          frm.MdiParent = MdiParent
+          frm.ctU = deN
+          frm.ctX = CompositionForm.ViewState.Recipe
+          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]vQYPMR^KVPQ"))
+          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]y^\KPML"))
+          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]qPKZL"))
+          frm.Show()
+        End If
+      End With
+    End If
+    Cursor = Cursors.Default
+  End Sub
+
+  Private Sub OpenRecipeEditor()
+    Cursor = Cursors.WaitCursor
+    Dim grid As New DataGridView
+    Dim frm As New DataGridForm
+    With grid
+      .RowCount = 1
+      .ColumnCount = 4
+      .Columns(0).Name = Placeholder.kia("v{")
+      .Columns(1).Name = Placeholder.kia("oZM\ZQK")
+      .Columns(2).Name = Placeholder.kia("yPP[q^RZ")
+      .Columns(3).Name = Placeholder.kia("pMVXVQ^Sh^KZM")
+      .Item(Placeholder.kia("v{"), 0).Value = deN.Item(0, deN.CurrentRow.Index).Value
+      .Item(Placeholder.kia("oZM\ZQK"), 0).Value = Placeholder.kia("")
+      .Item(Placeholder.kia("yPP[q^RZ"), 0).Value = deN.Item(2, deN.CurrentRow.Index).Value.ToString
+      .Item(Placeholder.kia("pMVXVQ^Sh^KZM"), 0).Value = deN.Item(Placeholder.kia("pMVXVQ^Sh^KZM"), deN.CurrentRow.Index).Value
+    End With
+    frm.Text = Placeholder.kia("Add Recipe") & deN.Item(2, deN.CurrentRow.Index).Value.ToString
+    frm.cuf = CStr(deN.Item(0, deN.CurrentRow.Index).Value)
+    frm.cgK = 100
+    frm.cue = 100
+    frm.ctV = 100
+    frm.cgN = 1
+    frm.MdiParent = MdiParent
+    frm.htd(False, False)
+    frm.ctU = grid
+    frm.hsn()
+    frm.Show()
+    frm = Nothing
+    Cursor = Cursors.Default
+  End Sub
+
+  Private Sub OnCellActivated(ByVal sender As Object,
+                         ByVal e As DataGridViewCellEventArgs)
+    OpenRecipeEditor()
+  End Sub
+
+  Private Sub OnGridValueChanged(ByVal sender As Object,
+                         ByVal e As DataGridViewCellEventArgs)
+    With deN
+      .Item(Placeholder.kia("i^SJZ"), e.RowIndex).Value =
+        CDbl(AppConstants.jzy(.Item(Placeholder.kia("|PLKoZMtVSP"), e.RowIndex).Value)) *
+        CDbl(AppConstants.jzy(.Item(Placeholder.kia("nJ^QKVKF"), e.RowIndex).Value)) / 1000
+    End With
+    PopulateDetailFields()
+    ValidateGridRows()
+    iaz()
+    ibs()
+    _hasUnsavedChanges = True
+  End Sub
+
+End Class
+End Namespace
