@@ -16,7 +16,7 @@ Partial Public NotInheritable Class EmailRequestEventArgs : Inherits EventArgs
       MyBase.New()
       Me.SendAsEmail = True
       Me.GrabScreen = True
-      Dim licenseText As String = StartupInitializer.AppSettings.License
+      Dim licenseText As String = My.Settings.License
       Dim manager As New LicenseManager()
       Me.Text = Placeholder.DecodeText("vQLK^SS^KVPQ" & ChrW(31) & "qJR]ZM" & ChrW(31)) & manager.GetLicenseKey(licenseText, LicenseManager.LicenseOptions.Ht) & Placeholder.DecodeText("25" & ChrW(31)) & NewText
       Me.SendAsEmail = SendAsEmail

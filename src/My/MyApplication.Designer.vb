@@ -15,7 +15,6 @@ Namespace My
             Me.EnableVisualStyles = true
             Me.SaveMySettingsOnExit = true
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
-            Me.UseCompatibleTextRendering = false
         End Sub
 
         Private Sub ApplicationEventHandler(ByVal sender As Object, ByVal e As EventArgs)
@@ -27,7 +26,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.MainForm
+            Me.MainForm = My.Forms.MainContainer
         End Sub
     End Class
 End Namespace

@@ -61,14 +61,14 @@ Partial Public Class LimitsDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.columnID = MyBase.Columns(MessageResolver.Resolve("v{"))
-            Me.columnProtein = MyBase.Columns(MessageResolver.Resolve("oMPKZVQ"))
-            Me.columnIron = MyBase.Columns(MessageResolver.Resolve("vMPQ"))
-            Me.columnZinc = MyBase.Columns(MessageResolver.Resolve("eVQ\"))
-            Me.columnVitaminA = MyBase.Columns(MessageResolver.Resolve("iVK^RVQ~"))
-            Me.columnFolate = MyBase.Columns(MessageResolver.Resolve("yPS^KZ"))
-            Me.columnVitaminC = MyBase.Columns(MessageResolver.Resolve("iVK^RVQ|"))
-            Me.columnSalt = MyBase.Columns(MessageResolver.Resolve("l^SK"))
+            Me.columnID = MyBase.Columns(Placeholder.DecodeText("v{"))
+            Me.columnProtein = MyBase.Columns(Placeholder.DecodeText("oMPKZVQ"))
+            Me.columnIron = MyBase.Columns(Placeholder.DecodeText("vMPQ"))
+            Me.columnZinc = MyBase.Columns(Placeholder.DecodeText("eVQ\"))
+            Me.columnVitaminA = MyBase.Columns(Placeholder.DecodeText("iVK^RVQ~"))
+            Me.columnFolate = MyBase.Columns(Placeholder.DecodeText("yPS^KZ"))
+            Me.columnVitaminC = MyBase.Columns(Placeholder.DecodeText("iVK^RVQ|"))
+            Me.columnSalt = MyBase.Columns(Placeholder.DecodeText("l^SK"))
             Me.columnSource = MyBase.Columns("Source")
             Me.columnCalories = MyBase.Columns("Calories")
         End Sub

@@ -25,37 +25,37 @@ Partial Public NotInheritable Class CompositionForm
             .Rows.Clear()
             .Rows.Add(7)
             .Item(0, 0).Value = ""
-            .Item(0, 1).Value = Placeholder.Decode("z[V]SZ" & ChrW(31) & "oMPOPMKVPQ")
-            .Item(0, 2).Value = Placeholder.Decode("lOZ\VYV\" & ChrW(31) & "xM^IVKF")
-            .Item(0, 3).Value = Placeholder.Decode("kPK^S" & ChrW(31) & "lPSV[L")
+            .Item(0, 1).Value = Placeholder.DecodeText("z[V]SZ" & ChrW(31) & "oMPOPMKVPQ")
+            .Item(0, 2).Value = Placeholder.DecodeText("lOZ\VYV\" & ChrW(31) & "xM^IVKF")
+            .Item(0, 3).Value = Placeholder.DecodeText("kPK^S" & ChrW(31) & "lPSV[L")
             .Item(0, 4).Value = ""
             .Item(0, 5).Value = ""
-            .Item(0, 6).Value = Placeholder.Decode("jLZM" & ChrW(31) & "zQKZMZ[")
+            .Item(0, 6).Value = Placeholder.DecodeText("jLZM" & ChrW(31) & "zQKZMZ[")
             .Rows(6).Visible = False
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 0).Value = Placeholder.Decode("yPP[|P[Z")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 1).Value = Placeholder.Decode("z{opm")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 2).Value = Placeholder.Decode("loz|xm~i")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 3).Value = Placeholder.Decode("lps{")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 4).Value = Placeholder.Decode("q|y")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 5).Value = Placeholder.Decode("x|y")
-            .Item(Placeholder.Decode("y^\KPMLyVZS[q^RZ"), 6).Value = Placeholder.Decode("jLZMzQKZMZ[")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 0).Value = Placeholder.DecodeText("yPP[|P[Z")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 1).Value = Placeholder.DecodeText("z{opm")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 2).Value = Placeholder.DecodeText("loz|xm~i")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 3).Value = Placeholder.DecodeText("lps{")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 4).Value = Placeholder.DecodeText("q|y")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 5).Value = Placeholder.DecodeText("x|y")
+            .Item(Placeholder.DecodeText("y^\KPMLyVZS[q^RZ"), 6).Value = Placeholder.DecodeText("jLZMzQKZMZ[")
             .Rows(6).Visible = False
         End With
 
-        Dim cmd As String = Placeholder.Decode("lzsz|k" & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "z{opm" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "loz|xm~i" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "lps{" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "q|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "x|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(31) & "ympr" & ChrW(23) & "y^\KPML" & ChrW(22) & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(22) & ChrW(31) & "vq" & ChrW(31) & ChrW(23)) & _idList & "POSGridSetting]"
+        Dim cmd As String = Placeholder.DecodeText("lzsz|k" & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "z{opm" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "loz|xm~i" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "lps{" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "q|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "x|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(31) & "ympr" & ChrW(23) & "y^\KPML" & ChrW(22) & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(22) & ChrW(31) & "vq" & ChrW(31) & ChrW(23)) & _idList & "POSGridSetting]"
 
-        rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.Decode("|pyv{l|PQQZ\KVPQlKMVQX"))))
+        rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If rd.HasRows Then
             Do While rd.Read()
                 With DetailGrid
                     .Item(1, 0).Value = rd.Item("Caption").ToString
-                    .Item(1, 1).Value = rd.Item(Placeholder.Decode("z{opm")).ToString
-                    .Item(1, 2).Value = rd.Item(Placeholder.Decode("loz|xm~i")).ToString
-                    .Item(1, 3).Value = rd.Item(Placeholder.Decode("lps{")).ToString
-                    .Item(1, 4).Value = rd.Item(Placeholder.Decode("q|y")).ToString
-                    .Item(1, 5).Value = rd.Item(Placeholder.Decode("x|y")).ToString
-                    .Item(1, 6).Value = rd.Item(Placeholder.Decode("jLZMzQKZMZ[")).ToString
+                    .Item(1, 1).Value = rd.Item(Placeholder.DecodeText("z{opm")).ToString
+                    .Item(1, 2).Value = rd.Item(Placeholder.DecodeText("loz|xm~i")).ToString
+                    .Item(1, 3).Value = rd.Item(Placeholder.DecodeText("lps{")).ToString
+                    .Item(1, 4).Value = rd.Item(Placeholder.DecodeText("q|y")).ToString
+                    .Item(1, 5).Value = rd.Item(Placeholder.DecodeText("x|y")).ToString
+                    .Item(1, 6).Value = rd.Item(Placeholder.DecodeText("jLZMzQKZMZ[")).ToString
                 End With
             Loop
         End If
@@ -79,12 +79,12 @@ Partial Public NotInheritable Class CompositionForm
 
         Dim cmd As String = "SELECT * FROM [" & _idList & "POSGridSetting]"
 
-        rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.Decode("|pyv{l|PQQZ\KVPQlKMVQX"))))
+        rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If rd.HasRows Then
             Do While rd.Read()
                 With ListGrid
-                    .Rows.Add(New String() {rd.Item(Placeholder.Decode("xMPJOq^RZ")).ToString, rd.Item("Last").ToString, rd.Item(Placeholder.Decode("yPP[q^RZ")).ToString, rd.Item(Placeholder.Decode("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.Decode("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("Price").ToString, rd.Item(Placeholder.Decode("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.Decode("qJKMVZQKyPPKqPKZ")).ToString})
+                    .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item("Last").ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("Price").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
                 End With
             Loop
         End If
@@ -103,11 +103,11 @@ Partial Public NotInheritable Class CompositionForm
 #Region "ToolStrip"
 
     Private Sub ApplyToolStripLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ToolStripManager.Merge(FormToolStrip, My.Forms.ToolStripHost.HostToolStrip)
+        ToolStripManager.Merge(FormToolStrip, My.Forms.MainContainer.MainToolStrip)
     End Sub
 
     Private Sub ApplyToolStripVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ToolStripManager.RevertMerge(My.Forms.ToolStripHost.HostToolStrip)
+        ToolStripManager.RevertMerge(My.Forms.MainContainer.MainToolStrip)
     End Sub
 #End Region
 
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class CompositionForm
         Dim result As DialogResult = DialogResult.Yes
 
         If x Then
-            result = MessageBox.Show(Placeholder.Decode("{P" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "L^IZ" & ChrW(31) & "FPJM" & ChrW(31) & "\W^QXZL" & ChrW(31) & "KP" & ChrW(31) & "KWZ" & ChrW(31) & "\PROPLVKVPQ" & ChrW(31) & "[^K^" & ChrW(0)), Placeholder.Decode("l^IZ" & ChrW(31) & "|W^QXZL"), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            result = MessageBox.Show(Placeholder.DecodeText("{P" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "L^IZ" & ChrW(31) & "FPJM" & ChrW(31) & "\W^QXZL" & ChrW(31) & "KP" & ChrW(31) & "KWZ" & ChrW(31) & "\PROPLVKVPQ" & ChrW(31) & "[^K^" & ChrW(0)), Placeholder.DecodeText("l^IZ" & ChrW(31) & "|W^QXZL"), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
         End If
 
         If result = DialogResult.Yes Then

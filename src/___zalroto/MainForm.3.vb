@@ -8,11 +8,11 @@ Partial Public NotInheritable Class MainForm
     Private Sub HandleFormClosing(ByVal e As Object, ByVal o As System.ComponentModel.CancelEventArgs)
         'validates the entered percentage (numeric, not negative and not above 100)
         If Not BoolConverter.mox(LocaleHelper.mgp(deB, LocaleHelper.mfg), BoolConverter.mou) Then
-            DialogHelper.mlv(Placeholder.kia("|PPTVQX" & ChrW(31) & "SPLL" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.kia("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
+            DialogHelper.mlv(Placeholder.DecodeText("|PPTVQX" & ChrW(31) & "SPLL" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
             ControlStateHelper.lzg(deB, ControlStateHelper.lzd)
         ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deB, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deB, LocaleHelper.mfg), Sentinel63.Token63), Sentinel88.nue(100L, Sentinel88.Token88), Sentinel89.Token89) > 0 Then
-            DialogHelper.mlv(Placeholder.kia(""), Placeholder.kia("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
+            DialogHelper.mlv(Placeholder.DecodeText(""), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
             ControlStateHelper.lzg(deB, ControlStateHelper.lzd)
         Else
@@ -39,18 +39,18 @@ Partial Public NotInheritable Class MainForm
     End Function
 
     Private Sub InitStatusBar(ByVal e As Object, ByVal o As System.EventArgs)
-        MessageHelper.mci(Sentinel121.nxe(ItemCollectionAccess.mqp(MyProvider.cPm.cPK.cxp, ItemCollectionAccess.mqn), Placeholder.kia("KLLSwZSO"), Sentinel121.Token121), Placeholder.kia("zQKZM" & ChrW(31) & "YVQVLWZ[" & ChrW(31) & "HZVXWK" & ChrW(31) & "YPM" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ"), MessageHelper.mae)
+        MessageHelper.mci(Sentinel121.nxe(ItemCollectionAccess.mqp(My.Forms.MainContainer.StatusStripMain, ItemCollectionAccess.mqn), Placeholder.DecodeText("KLLSwZSO"), Sentinel121.Token121), Placeholder.DecodeText("zQKZM" & ChrW(31) & "YVQVLWZ[" & ChrW(31) & "HZVXWK" & ChrW(31) & "YPM" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ"), MessageHelper.mae)
         ControlStateHelper.lzg(deA, ControlStateHelper.lzb)
     End Sub
 
     Private Sub ValidateAndClose(ByVal e As Object, ByVal o As System.ComponentModel.CancelEventArgs)
         'validates the entered value (numeric, not negative and not above the total)
         If Not BoolConverter.mox(LocaleHelper.mgp(deA, LocaleHelper.mfg), BoolConverter.mou) Then
-            DialogHelper.mlv(Placeholder.kia("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.kia("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, DialogHelper.mlu)
+            DialogHelper.mlv(Placeholder.DecodeText("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
             ControlStateHelper.lzg(deA, ControlStateHelper.lzd)
         ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deA, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deA, LocaleHelper.mfg), Sentinel63.Token63), Sentinel63.nrp(LocaleHelper.mgp(deL, LocaleHelper.mfg), Sentinel63.Token63), Sentinel89.Token89) > 0 Then
-            DialogHelper.mlv(Placeholder.kia("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "XMZ^KZM" & ChrW(31) & "KW^Q" & ChrW(31) & ChrW(15) & ChrW(31) & "^Q[" & ChrW(31) & "SZLL" & ChrW(16) & "ZNJ^S" & ChrW(31) & "KP" & ChrW(31) & "kPK^S" & ChrW(31) & "hZVXWK" & ChrW(17)), Placeholder.kia("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
+            DialogHelper.mlv(Placeholder.DecodeText("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "XMZ^KZM" & ChrW(31) & "KW^Q" & ChrW(31) & ChrW(15) & ChrW(31) & "^Q[" & ChrW(31) & "SZLL" & ChrW(16) & "ZNJ^S" & ChrW(31) & "KP" & ChrW(31) & "kPK^S" & ChrW(31) & "hZVXWK" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
             ControlStateHelper.lzg(deA, ControlStateHelper.lzd)
         Else
@@ -63,8 +63,8 @@ Partial Public NotInheritable Class MainForm
     Private Sub UpdateLabelVisibility(ByVal e As String)
         'shows the labels only when there is text to display
         If RowCounter.mku(e, RowCounter.mjx) > 0 Then
-            MessageHelper.mci(dgr, TextReplacer.muq(e, Placeholder.kia("C" & ChrW(20) & "C"), Placeholder.kia(ChrW(19)), 1, -1, CompareMethod.Binary, TextReplacer.mup), MessageHelper.lzz)
-            If CultureComparer.mui(Sentinel144.nza(LocaleHelper.mgp(dgr, LocaleHelper.mfj), 0, 1, Sentinel144.Token144), Placeholder.kia(ChrW(19)), False, CultureComparer.muh) = 0 Then
+            MessageHelper.mci(dgr, TextReplacer.muq(e, Placeholder.DecodeText("C" & ChrW(20) & "C"), Placeholder.DecodeText(ChrW(19)), 1, -1, CompareMethod.Binary, TextReplacer.mup), MessageHelper.lzz)
+            If CultureComparer.mui(Sentinel144.nza(LocaleHelper.mgp(dgr, LocaleHelper.mfj), 0, 1, Sentinel144.Token144), Placeholder.DecodeText(ChrW(19)), False, CultureComparer.muh) = 0 Then
                 MessageHelper.mci(dgr, Sentinel144.nza(LocaleHelper.mgp(dgr, LocaleHelper.mfj), 1, RowCounter.mku(LocaleHelper.mgp(dgr, LocaleHelper.mfj), RowCounter.mjx) - 1, Sentinel144.Token144), MessageHelper.lzz)
             End If
             dgr.Visible = True
@@ -82,12 +82,12 @@ Partial Public NotInheritable Class MainForm
         Dim rowText As String = String.Empty
         Dim grid As DataGridView = deN
         For rowIndex As Integer = 0 To RowCounter.mku(GridRowAccessor.mjo(grid, GridRowAccessor.mjn), RowCounter.mkf) - 1
-            _stateFlag = CheckRecordExists(CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.kia("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph))
-            ApplyCellIcons(rowIndex, CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.kia("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph), BoolConverter.mox(NullValueHelper.mkz(_stateFlag, NullValueHelper.mky), BoolConverter.mov))
+            _stateFlag = CheckRecordExists(CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph))
+            ApplyCellIcons(rowIndex, CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph), BoolConverter.mox(NullValueHelper.mkz(_stateFlag, NullValueHelper.mky), BoolConverter.mov))
             If BoolConverter.mox(_stateFlag, BoolConverter.mov) Then
                 showLabel = BoolConverter.mox(_stateFlag, BoolConverter.mov)
             End If
-            rowText = Connections.jzi(CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.kia("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph), rowText)
+            rowText = Connections.jzi(CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph), rowText)
         Next
         deh.Visible = showLabel
         UpdateLabelVisibility(rowText)
@@ -97,10 +97,10 @@ Partial Public NotInheritable Class MainForm
         'reads the record and checks its values
         Dim reader As OleDbDataReader = Nothing
         Dim result As Boolean = False
-        reader = Connections.jwf(CallInfoFactory.mlt(Placeholder.kia("lzsz|k" & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "v{" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "vqqzm" & ChrW(31) & "upvq" & ChrW(31) & "yPP[`xMPJOL" & ChrW(31) & "pq" & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(31) & ChrW(2) & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "xMPJO|P[Z" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(2)), os.nit(e, os.nis), Placeholder.kia(""), CallInfoFactory.mls), StartupInitializer.AppSettings.COFIDSConnectionString)
+        reader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lzsz|k" & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "v{" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "vqqzm" & ChrW(31) & "upvq" & ChrW(31) & "yPP[`xMPJOL" & ChrW(31) & "pq" & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(31) & ChrW(2) & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "xMPJO|P[Z" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(2)), os.nit(e, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
         CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miw)
         If CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miv) Then
-            If BoolConverter.mox(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.kia("v{"), FieldAccessor.mev), 58, False, Sentinel94.Token94Third), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.kia("v{"), FieldAccessor.mev), 67, False, Sentinel94.Token94Fourth), ObjectConverter.mpq), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.kia("v{"), FieldAccessor.mev), 51, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.kia("v{"), FieldAccessor.mev), 153, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.kia("v{"), FieldAccessor.mev), 155, False, Sentinel94.Token94), ObjectConverter.mps), BoolConverter.mov) Then
+            If BoolConverter.mox(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 58, False, Sentinel94.Token94Third), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 67, False, Sentinel94.Token94Fourth), ObjectConverter.mpq), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 51, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 153, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 155, False, Sentinel94.Token94), ObjectConverter.mps), BoolConverter.mov) Then
                 result = True
             End If
         End If
@@ -111,9 +111,9 @@ Partial Public NotInheritable Class MainForm
         'checks the record table for the given id
         Dim reader As OleDbDataReader = Nothing
         Dim result As Boolean = True
-        reader = Connections.jwf(TextComposer.mma(Placeholder.kia(""), os.nit(e, os.nis), TextComposer.mlz), StartupInitializer.AppSettings.COFIDSConnectionString)
+        reader = Connections.jwf(TextComposer.mma(Placeholder.DecodeText(""), os.nit(e, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
         CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miw)
-        If ButtonChecker.moq(FieldAccessor.mfa(reader, Placeholder.kia(""), FieldAccessor.mev), True, False, ButtonChecker.mom) Then
+        If ButtonChecker.moq(FieldAccessor.mfa(reader, Placeholder.DecodeText(""), FieldAccessor.mev), True, False, ButtonChecker.mom) Then
             result = False
         End If
         ControlStateHelper.lzg(reader, ControlStateHelper.lxr)
@@ -126,9 +126,9 @@ Partial Public NotInheritable Class MainForm
         Dim warningImage As Image = My.Resources.blank
         Dim infoImage As Image = My.Resources.blank
         Dim statusImage As Image = My.Resources.blank
-        Dim infoReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.kia("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.kia(""), CallInfoFactory.mls), StartupInitializer.AppSettings.COFIDSConnectionString)
-        Dim warningReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.kia("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.kia(""), CallInfoFactory.mls), StartupInitializer.AppSettings.COFIDSConnectionString)
-        Dim toxicReader As OleDbDataReader = Connections.jwf(TextComposer.mma(Placeholder.kia(""), os.nit(o, os.nis), TextComposer.mlz), StartupInitializer.AppSettings.COFIDSConnectionString)
+        Dim infoReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
+        Dim warningReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
+        Dim toxicReader As OleDbDataReader = Connections.jwf(TextComposer.mma(Placeholder.DecodeText(""), os.nit(o, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
         Dim grid As DataGridView = deN
 
         If CaseSensitivityDefaults.mjm(infoReader, CaseSensitivityDefaults.miv) Then
@@ -148,14 +148,14 @@ Partial Public NotInheritable Class MainForm
             deg.Visible = True
         End If
 
-        CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.kia("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(infoImage, warningImage), CellImageSetter.mla)
-        CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.kia("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.kia("v\PQL"), e, CellLocator.mkv), CellAccessor.moc), statusImage), CellImageSetter.mla)
+        CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(infoImage, warningImage), CellImageSetter.mla)
+        CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), CellAccessor.moc), statusImage), CellImageSetter.mla)
     End Sub
 
     Private Sub HandleLoad(ByVal e As Object, ByVal o As System.EventArgs)
         Dim grid As DataGridView = deN
         If BoolConverter.mox(GridRowLookup.mpk(grid, GridRowLookup.mpj), BoolConverter.mot) Then
-            DialogHelper.mlv(Placeholder.kia("oSZ^LZ" & ChrW(31) & "LZSZ\K" & ChrW(31) & "^" & ChrW(31) & "I^SV[" & ChrW(31) & "vQXMZ[VZQK" & ChrW(17)), Placeholder.kia("qP" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "lZSZ\KZ["), MessageBoxButtons.OK, MessageBoxIcon.Error, DialogHelper.mlu)
+            DialogHelper.mlv(Placeholder.DecodeText("oSZ^LZ" & ChrW(31) & "LZSZ\K" & ChrW(31) & "^" & ChrW(31) & "I^SV[" & ChrW(31) & "vQXMZ[VZQK" & ChrW(17)), Placeholder.DecodeText("qP" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "lZSZ\KZ["), MessageBoxButtons.OK, MessageBoxIcon.Error, DialogHelper.mlu)
         Else
             PrepareGridRows()
             PopulateDetailFields()

@@ -9,13 +9,13 @@ Partial Public NotInheritable Class MainForm
     dgq = New DialogForm
     dgq.cJK = replaceMode
     If replaceMode Then
-      dgq.Text = Placeholder.kia("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "MZOS^\Z" & ChrW(31)) &
-        deN.Item(Placeholder.kia("yPP[q^RZ"), deN.CurrentRow.Index).Value
+      dgq.Text = Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "MZOS^\Z" & ChrW(31)) &
+        deN.Item(Placeholder.DecodeText("yPP[q^RZ"), deN.CurrentRow.Index).Value
       dgq.cKa.Text =
-        Placeholder.kia("{PJ]SZ" & ChrW(31) & "\SV\T" & ChrW(31) & "^Q" & ChrW(31) & "VQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "JLZ" & ChrW(31) & "^L" & ChrW(31) & "^" & ChrW(31) & "MZOS^\ZRZQK")
+        Placeholder.DecodeText("{PJ]SZ" & ChrW(31) & "\SV\T" & ChrW(31) & "^Q" & ChrW(31) & "VQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "JLZ" & ChrW(31) & "^L" & ChrW(31) & "^" & ChrW(31) & "MZOS^\ZRZQK")
     Else
-      dgq.Text = Placeholder.kia("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK")
-      dgq.cJU.Text = Placeholder.kia(ChrW(25) & "~[[")
+      dgq.Text = Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK")
+      dgq.cJU.Text = Placeholder.DecodeText(ChrW(25) & "~[[")
     End If
     dgq.ShowDialog(Me)
   End Sub
@@ -41,15 +41,15 @@ Partial Public NotInheritable Class MainForm
       _hasUnsavedChanges = True
     End If
     If deN.RowCount = 0 Then
-      MessageBox.Show(Placeholder.kia("kWZ" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "VL" & ChrW(31) & "ZROKF" & ChrW(17)),
-                      Placeholder.kia("qP" & ChrW(31) & "[^K^" & ChrW(31) & "KP" & ChrW(31) & "LWPH"),
+      MessageBox.Show(Placeholder.DecodeText("kWZ" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "VL" & ChrW(31) & "ZROKF" & ChrW(17)),
+                      Placeholder.DecodeText("qP" & ChrW(31) & "[^K^" & ChrW(31) & "KP" & ChrW(31) & "LWPH"),
                       MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
       Cursor = Cursors.Default
       Return
     End If
     If _recordVersion = 0 Then
-      answer = MessageBox.Show(Placeholder.kia("fPJ" & ChrW(31) & "RJLK" & ChrW(31) & "L^IZ" & ChrW(31) & "KWZ" & ChrW(31) & "mZ\VOZ" & ChrW(31) & "YVMLK" & ChrW(19) & ChrW(31) & "\PQKVQJZ" & ChrW(0)),
-                               Placeholder.kia("mZ\VOZ" & ChrW(31) & "qPK" & ChrW(31) & "l^IZ["),
+      answer = MessageBox.Show(Placeholder.DecodeText("fPJ" & ChrW(31) & "RJLK" & ChrW(31) & "L^IZ" & ChrW(31) & "KWZ" & ChrW(31) & "mZ\VOZ" & ChrW(31) & "YVMLK" & ChrW(19) & ChrW(31) & "\PQKVQJZ" & ChrW(0)),
+                               Placeholder.DecodeText("mZ\VOZ" & ChrW(31) & "qPK" & ChrW(31) & "l^IZ["),
                                MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
       If answer <> DialogResult.Yes Then
         Cursor = Cursors.Default
@@ -66,20 +66,20 @@ Partial Public NotInheritable Class MainForm
           Next
           Dim frm As New CompositionForm
           frm.SelectedIndex = .Rows.Count
-          frm.cuf = Join(ids, Placeholder.kia(ChrW(19)))
+          frm.cuf = Join(ids, Placeholder.DecodeText(ChrW(19)))
           frm.TotalAmount = CDec(deL.Text)
           frm.cue = CDec(AppConstants.jzy(deF.Text))
-          frm.Text = Placeholder.kia("kPK^S" & ChrW(31) & "\PQKMV]JKVPQL" & ChrW(31) & "KP" & ChrW(31) & "mZ\VOZ" & ChrW(31) & ChrW(23)) &
-            deb.Text & Placeholder.kia(ChrW(31)) & deM.Text & Placeholder.kia("") & dez.Text & Placeholder.kia(ChrW(22))
+          frm.Text = Placeholder.DecodeText("kPK^S" & ChrW(31) & "\PQKMV]JKVPQL" & ChrW(31) & "KP" & ChrW(31) & "mZ\VOZ" & ChrW(31) & ChrW(23)) &
+            deb.Text & Placeholder.DecodeText(ChrW(31)) & deM.Text & Placeholder.DecodeText("") & dez.Text & Placeholder.DecodeText(ChrW(22))
           frm.ctV = CDec(AppConstants.jzy(deA.Text))
           frm.ctT = CDec(AppConstants.jzy(deB.Text))
           frm.ctS = det.Checked
           frm.MdiParent = MdiParent
           frm.ctU = deN
           frm.ctX = CompositionForm.ViewState.Recipe
-          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]vQYPMR^KVPQ"))
-          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]y^\KPML"))
-          frm.cqk.TabPages.RemoveByKey(Placeholder.kia("K^]qPKZL"))
+          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
+          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
+          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]qPKZL"))
           frm.Show()
         End If
       End With
@@ -94,16 +94,16 @@ Partial Public NotInheritable Class MainForm
     With grid
       .RowCount = 1
       .ColumnCount = 4
-      .Columns(0).Name = Placeholder.kia("v{")
-      .Columns(1).Name = Placeholder.kia("oZM\ZQK")
-      .Columns(2).Name = Placeholder.kia("yPP[q^RZ")
-      .Columns(3).Name = Placeholder.kia("pMVXVQ^Sh^KZM")
-      .Item(Placeholder.kia("v{"), 0).Value = deN.Item(0, deN.CurrentRow.Index).Value
-      .Item(Placeholder.kia("oZM\ZQK"), 0).Value = Placeholder.kia("")
-      .Item(Placeholder.kia("yPP[q^RZ"), 0).Value = deN.Item(2, deN.CurrentRow.Index).Value.ToString
-      .Item(Placeholder.kia("pMVXVQ^Sh^KZM"), 0).Value = deN.Item(Placeholder.kia("pMVXVQ^Sh^KZM"), deN.CurrentRow.Index).Value
+      .Columns(0).Name = Placeholder.DecodeText("v{")
+      .Columns(1).Name = Placeholder.DecodeText("oZM\ZQK")
+      .Columns(2).Name = Placeholder.DecodeText("yPP[q^RZ")
+      .Columns(3).Name = Placeholder.DecodeText("pMVXVQ^Sh^KZM")
+      .Item(Placeholder.DecodeText("v{"), 0).Value = deN.Item(0, deN.CurrentRow.Index).Value
+      .Item(Placeholder.DecodeText("oZM\ZQK"), 0).Value = Placeholder.DecodeText("")
+      .Item(Placeholder.DecodeText("yPP[q^RZ"), 0).Value = deN.Item(2, deN.CurrentRow.Index).Value.ToString
+      .Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), 0).Value = deN.Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), deN.CurrentRow.Index).Value
     End With
-    frm.Text = Placeholder.kia("Add Recipe") & deN.Item(2, deN.CurrentRow.Index).Value.ToString
+    frm.Text = Placeholder.DecodeText("Add Recipe") & deN.Item(2, deN.CurrentRow.Index).Value.ToString
     frm.cuf = CStr(deN.Item(0, deN.CurrentRow.Index).Value)
     frm.cgK = 100
     frm.cue = 100
@@ -126,9 +126,9 @@ Partial Public NotInheritable Class MainForm
   Private Sub OnGridValueChanged(ByVal sender As Object,
                          ByVal e As DataGridViewCellEventArgs)
     With deN
-      .Item(Placeholder.kia("i^SJZ"), e.RowIndex).Value =
-        CDbl(AppConstants.jzy(.Item(Placeholder.kia("|PLKoZMtVSP"), e.RowIndex).Value)) *
-        CDbl(AppConstants.jzy(.Item(Placeholder.kia("nJ^QKVKF"), e.RowIndex).Value)) / 1000
+      .Item(Placeholder.DecodeText("i^SJZ"), e.RowIndex).Value =
+        CDbl(AppConstants.jzy(.Item(Placeholder.DecodeText("|PLKoZMtVSP"), e.RowIndex).Value)) *
+        CDbl(AppConstants.jzy(.Item(Placeholder.DecodeText("nJ^QKVKF"), e.RowIndex).Value)) / 1000
     End With
     PopulateDetailFields()
     ValidateGridRows()

@@ -1,0 +1,22 @@
+''' <summary>
+''' The MDI shell: every window of the program opens inside it.
+''' </summary>
+Public Class MainContainer
+
+    ''' <summary>
+    ''' Checks the licence; when it is refused the program runs unlicensed.
+    ''' </summary>
+    Private Sub MainContainer_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim manager As New LicenseManager()
+        If Not manager.GetLicenseInfo().IsRegistered Then
+            My.Settings.License = Placeholder.DecodeText("{zrp")
+            Text = Text & " (unlicensed)"
+        End If
+        tsslHelp.Text = "Ready"
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Close()
+    End Sub
+
+End Class
