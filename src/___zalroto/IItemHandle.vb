@@ -1,0 +1,5 @@
+Namespace ___zalroto
+''' <summary>A document opened through IAutomationHost.Documents.Add.</summary>
+Public Interface IItemHandle
+End Interface
+End Namespace
