@@ -43,5 +43,52 @@ Namespace My.Resources
                 Return BlankImage()
             End Get
         End Property
+        Friend ReadOnly Property Types_FOD130003() As String
+            Get
+                Return "The value for column 'FOD130' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD140003() As String
+            Get
+                Return "The value for column 'FOD140' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD150003() As String
+            Get
+                Return "The value for column 'FOD150' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD160003() As String
+            Get
+                Return "The value for column 'FOD160' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD170003() As String
+            Get
+                Return "The value for column 'FOD170' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD180003() As String
+            Get
+                Return "The value for column 'FOD180' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD190003() As String
+            Get
+                Return "The value for column 'FOD190' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
+
+        Friend ReadOnly Property Types_FOD200003() As String
+            Get
+                Return "The value for column 'FOD200' in table 'SFA_per_100gFood' is DBNull."
+            End Get
+        End Property
     End Module
 End Namespace

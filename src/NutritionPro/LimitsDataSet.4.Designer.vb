@@ -77,7 +77,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.ProteinColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -92,7 +92,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.IronColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -107,7 +107,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.ZincColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -122,7 +122,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.VitaminAColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -137,7 +137,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.FolateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -152,7 +152,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.VitaminCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -167,7 +167,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.SaltColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -182,7 +182,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.SourceColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -197,7 +197,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_11_to_14.CaloriesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set

@@ -82,7 +82,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.ProteinColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -97,7 +97,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.IronColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -112,7 +112,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.ZincColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -127,7 +127,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.VitaminAColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -142,7 +142,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.FolateColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -157,7 +157,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.VitaminCColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -172,7 +172,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.SaltColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -187,7 +187,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.SourceColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -202,7 +202,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.CaloriesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
@@ -217,7 +217,7 @@ Partial Public Class LimitsDataSet
                 Try 
                     Return CType(Me(Me.tableRDA_15_to_18.FCaloriesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("Cannot get value because it is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("Cannot get value because it is DBNull.", e)
                 End Try
             End Get
             Set
