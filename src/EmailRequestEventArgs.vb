@@ -25,4 +25,35 @@ Partial Public NotInheritable Class EmailRequestEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property Text() As String
+      Get
+         Return mText
+      End Get
+      Set(ByVal value As String)
+         mText = value
+      End Set
+   End Property
+
+   Public Property SendAsEmail() As Boolean
+      Get
+         Return mSendAsEmail
+      End Get
+      Set(ByVal value As Boolean)
+         mSendAsEmail = value
+      End Set
+   End Property
+
+   Public Property GrabScreen() As Boolean
+      Get
+         Return mGrabScreen
+      End Get
+      Set(ByVal value As Boolean)
+         mGrabScreen = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

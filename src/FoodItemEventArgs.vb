@@ -31,4 +31,62 @@ Partial Public NotInheritable Class FoodItemEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property ID() As Long
+      Get
+         Return mId
+      End Get
+      Set(ByVal value As Long)
+         mId = value
+      End Set
+   End Property
+
+   Public Property FoodCode() As String
+      Get
+         Return mFoodCode
+      End Get
+      Set(ByVal value As String)
+         mFoodCode = value
+      End Set
+   End Property
+
+   Public Property FoodGroup() As String
+      Get
+         Return mFoodGroup
+      End Get
+      Set(ByVal value As String)
+         mFoodGroup = value
+      End Set
+   End Property
+
+   Public Property FoodName() As String
+      Get
+         Return mFoodName
+      End Get
+      Set(ByVal value As String)
+         mFoodName = value
+      End Set
+   End Property
+
+   Public Property ProteinSelectionAllowed() As Boolean
+      Get
+         Return mProteinSelectionAllowed
+      End Get
+      Set(ByVal value As Boolean)
+         mProteinSelectionAllowed = value
+      End Set
+   End Property
+
+   Public Property MeatContent() As Decimal
+      Get
+         Return mMeatContent
+      End Get
+      Set(ByVal value As Decimal)
+         mMeatContent = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

@@ -15,4 +15,17 @@ Partial Public NotInheritable Class IdEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property ID() As Long
+      Get
+         Return mId
+      End Get
+      Set(ByVal value As Long)
+         mId = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

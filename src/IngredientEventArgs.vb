@@ -18,4 +18,26 @@ Partial Public NotInheritable Class IngredientEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property ID() As Long
+      Get
+         Return mId
+      End Get
+      Set(ByVal value As Long)
+         mId = value
+      End Set
+   End Property
+
+   Public Property IngredientName() As String
+      Get
+         Return mIngredientName
+      End Get
+      Set(ByVal value As String)
+         mIngredientName = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

@@ -46,4 +46,107 @@ Partial Public NotInheritable Class LabelLayoutEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property UserLabelWidth() As Decimal
+      Get
+         Return mUserLabelWidth
+      End Get
+      Set(ByVal value As Decimal)
+         mUserLabelWidth = value
+      End Set
+   End Property
+
+   Public Property UserLabelHeight() As Decimal
+      Get
+         Return mUserLabelHeight
+      End Get
+      Set(ByVal value As Decimal)
+         mUserLabelHeight = value
+      End Set
+   End Property
+
+   Public Property UserHGap() As Decimal
+      Get
+         Return mUserHGap
+      End Get
+      Set(ByVal value As Decimal)
+         mUserHGap = value
+      End Set
+   End Property
+
+   Public Property UserVGap() As Decimal
+      Get
+         Return mUserVGap
+      End Get
+      Set(ByVal value As Decimal)
+         mUserVGap = value
+      End Set
+   End Property
+
+   Public Property UserLabelCount() As Integer
+      Get
+         Return mUserLabelCount
+      End Get
+      Set(ByVal value As Integer)
+         mUserLabelCount = value
+      End Set
+   End Property
+
+   Public Property UserColumnCount() As Integer
+      Get
+         Return mUserColumnCount
+      End Get
+      Set(ByVal value As Integer)
+         mUserColumnCount = value
+      End Set
+   End Property
+
+   Public Property PageWidth() As Decimal
+      Get
+         Return mPageWidth
+      End Get
+      Set(ByVal value As Decimal)
+         mPageWidth = value
+      End Set
+   End Property
+
+   Public Property PageHeight() As Decimal
+      Get
+         Return mPageHeight
+      End Get
+      Set(ByVal value As Decimal)
+         mPageHeight = value
+      End Set
+   End Property
+
+   Public Property LeftMargin() As Decimal
+      Get
+         Return mLeftMargin
+      End Get
+      Set(ByVal value As Decimal)
+         mLeftMargin = value
+      End Set
+   End Property
+
+   Public Property TopMargin() As Decimal
+      Get
+         Return mTopMargin
+      End Get
+      Set(ByVal value As Decimal)
+         mTopMargin = value
+      End Set
+   End Property
+
+   Public Property BottomMargin() As Decimal
+      Get
+         Return mBottomMargin
+      End Get
+      Set(ByVal value As Decimal)
+         mBottomMargin = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

@@ -15,4 +15,17 @@ Partial Public NotInheritable Class PasswordEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property Password() As String
+      Get
+         Return mPassword
+      End Get
+      Set(ByVal value As String)
+         mPassword = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

@@ -15,4 +15,17 @@ Partial Public NotInheritable Class ValueEventArgs : Inherits EventArgs
 
 #End Region
 
+#Region " Properties "
+
+   Public Property EnableMeasure() As Boolean
+      Get
+         Return mEnableMeasure
+      End Get
+      Set(ByVal value As Boolean)
+         mEnableMeasure = value
+      End Set
+   End Property
+
+#End Region
+
 End Class

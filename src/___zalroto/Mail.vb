@@ -192,6 +192,39 @@ Namespace ___zalroto
 
                 Private _handle As IntPtr
                 Private _count As Integer
+
+                ''' <summary>
+                ''' Lays the recipients out in unmanaged memory as the array of MapiRecipient that
+                ''' Simple MAPI reads, one entry per recipient in the collection's order.
+                ''' </summary>
+                Public Sub New(ByVal recipients As RecipientCollection)
+                    _count = recipients.Count
+                    _handle = IntPtr.Zero
+                    If _count = 0 Then Return
+                    Dim size As Integer = Marshal.SizeOf(GetType(EmailMessage.MapiNative.MapiRecipient))
+                    _handle = Marshal.AllocHGlobal(_count * size)
+                    For index As Integer = 0 To _count - 1
+                        Dim native As New EmailMessage.MapiNative.MapiRecipient()
+                        native.Address = recipients(index)._address
+                        native.Name = recipients(index)._displayName
+                        native.RecipientClass = CInt(recipients(index)._recipientType)
+                        Marshal.StructureToPtr(native, New IntPtr(_handle.ToInt64() + index * size), False)
+                    Next
+                End Sub
+
+                ''' <summary>
+                ''' Frees the strings of every entry and then the array itself.
+                ''' </summary>
+                Public Sub Dispose() Implements IDisposable.Dispose
+                    If _handle = IntPtr.Zero Then Return
+                    Dim size As Integer = Marshal.SizeOf(GetType(EmailMessage.MapiNative.MapiRecipient))
+                    For index As Integer = 0 To _count - 1
+                        Marshal.DestroyStructure(New IntPtr(_handle.ToInt64() + index * size), GetType(EmailMessage.MapiNative.MapiRecipient))
+                    Next
+                    Marshal.FreeHGlobal(_handle)
+                    _handle = IntPtr.Zero
+                    _count = 0
+                End Sub
             End Structure
 
         End Class
