@@ -43,160 +43,160 @@ Partial Public Class COFIDSDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetFactorsRows() As FactorsRow()
-            If (Me.Table.ChildRelations("FoodFactors") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableFactors_tableFood") Is Nothing) Then
                 Return New FactorsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodFactors")),FactorsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableFactors_tableFood")),FactorsRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetInorganicsRows() As InorganicsRow()
-            If (Me.Table.ChildRelations("FoodInorganics") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableInorganics_tableFood") Is Nothing) Then
                 Return New InorganicsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodInorganics")),InorganicsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableInorganics_tableFood")),InorganicsRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetLabellingRows() As LabellingRow()
-            If (Me.Table.ChildRelations("FoodLabelling") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableLabelling_tableFood") Is Nothing) Then
                 Return New LabellingRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodLabelling")),LabellingRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableLabelling_tableFood")),LabellingRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetMufaPer100FaRows() As MUFA_per_100FARow()
-            If (Me.Table.ChildRelations("FoodMUFA_per_100FA") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableMUFA_per_100FA_tableFood") Is Nothing) Then
                 Return New MUFA_per_100FARow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodMUFA_per_100FA")),MUFA_per_100FARow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableMUFA_per_100FA_tableFood")),MUFA_per_100FARow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetMufaPer100gFoodRows() As MUFA_per_100gFoodRow()
-            If (Me.Table.ChildRelations("FoodMUFA_per_100gFood") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableMUFA_per_100gFood_tableFood") Is Nothing) Then
                 Return New MUFA_per_100gFoodRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodMUFA_per_100gFood")),MUFA_per_100gFoodRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableMUFA_per_100gFood_tableFood")),MUFA_per_100gFoodRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetNutrientFootnotesRows() As Nutrient_FootnotesRow()
-            If (Me.Table.ChildRelations("FoodNutrient_Footnotes") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableNutrient_Footnotes_tableFood") Is Nothing) Then
                 Return New Nutrient_FootnotesRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodNutrient_Footnotes")),Nutrient_FootnotesRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableNutrient_Footnotes_tableFood")),Nutrient_FootnotesRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetOfaPer100gFoodRows() As OFA_per_100gFoodRow()
-            If (Me.Table.ChildRelations("FoodOFA_per_100gFood") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableOFA_per_100gFood_tableFood") Is Nothing) Then
                 Return New OFA_per_100gFoodRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodOFA_per_100gFood")),OFA_per_100gFoodRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableOFA_per_100gFood_tableFood")),OFA_per_100gFoodRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetOrganicAcidsRows() As Organic_AcidsRow()
-            If (Me.Table.ChildRelations("FoodOrganicAcids") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableOrganic_Acids_tableFood") Is Nothing) Then
                 Return New Organic_AcidsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodOrganicAcids")),Organic_AcidsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableOrganic_Acids_tableFood")),Organic_AcidsRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetPhytosterolsRows() As PhytosterolsRow()
-            If (Me.Table.ChildRelations("FoodPhytosterols") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tablePhytosterols_tableFood") Is Nothing) Then
                 Return New PhytosterolsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodPhytosterols")),PhytosterolsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tablePhytosterols_tableFood")),PhytosterolsRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetProximatesRows() As ProximatesRow()
-            If (Me.Table.ChildRelations("FoodProximates") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableProximates_tableFood") Is Nothing) Then
                 Return New ProximatesRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodProximates")),ProximatesRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableProximates_tableFood")),ProximatesRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetPufaPer100gFaRows() As PUFA_per_100gFARow()
-            If (Me.Table.ChildRelations("FoodPUFA_per_100gFA") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tablePUFA_per_100gFA_tableFood") Is Nothing) Then
                 Return New PUFA_per_100gFARow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodPUFA_per_100gFA")),PUFA_per_100gFARow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tablePUFA_per_100gFA_tableFood")),PUFA_per_100gFARow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetPufaPer100gFoodRows() As PUFA_per_100gFoodRow()
-            If (Me.Table.ChildRelations("FoodPUFA_per_100gFood") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tablePUFA_per_100gFood_tableFood") Is Nothing) Then
                 Return New PUFA_per_100gFoodRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodPUFA_per_100gFood")),PUFA_per_100gFoodRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tablePUFA_per_100gFood_tableFood")),PUFA_per_100gFoodRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetSfaPer100gFaRows() As SFA_per_100gFARow()
-            If (Me.Table.ChildRelations("FoodSFA_per_100FA") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableSFA_per_100gFA_tableFood") Is Nothing) Then
                 Return New SFA_per_100gFARow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodSFA_per_100FA")),SFA_per_100gFARow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableSFA_per_100gFA_tableFood")),SFA_per_100gFARow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetSfaPer100gFoodRows() As SFA_per_100gFoodRow()
-            If (Me.Table.ChildRelations("FoodSFA_per_100gFood") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableSFA_per_100gFood_tableFood") Is Nothing) Then
                 Return New SFA_per_100gFoodRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodSFA_per_100gFood")),SFA_per_100gFoodRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableSFA_per_100gFood_tableFood")),SFA_per_100gFoodRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetVitaminFractionsRows() As Vitamin_FractionsRow()
-            If (Me.Table.ChildRelations("FoodVitaminFractions") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableVitamin_Fractions_tableFood") Is Nothing) Then
                 Return New Vitamin_FractionsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodVitaminFractions")),Vitamin_FractionsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableVitamin_Fractions_tableFood")),Vitamin_FractionsRow())
             End If
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GetVitaminsRows() As VitaminsRow()
-            If (Me.Table.ChildRelations("FoodVitamins") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tableVitamins_tableFood") Is Nothing) Then
                 Return New VitaminsRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FoodVitamins")),VitaminsRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tableVitamins_tableFood")),VitaminsRow())
             End If
         End Function
     End Class

@@ -129,10 +129,10 @@ Partial Public Class COFIDSDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property FoodRow() As FoodRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_FoodMUFA_per_100FA")),FoodRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_tableMUFA_per_100FA_tableFood")),FoodRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_FoodMUFA_per_100FA"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_tableMUFA_per_100FA_tableFood"))
             End Set
         End Property
         
