@@ -37,7 +37,7 @@ Public Class DataSetTests
         Dim cofidsBack As NutritionPro.COFIDSDataSet = RoundTrip(cofids)
         Dim foodBack As NutritionPro.COFIDSDataSet.FoodRow = cofidsBack.Food.FindByID(CInt(food(cofids.Food.IDColumn)))
         Assert.That(foodBack(cofidsBack.Food.FoodNameColumn), [Is].EqualTo("Apples, raw"))
-        Dim childrenBack As DataRow() = foodBack.GetChildRows(cofidsBack.Relations("FK_tableProximates_tableFood"))
+        Dim childrenBack As DataRow() = foodBack.GetProximatesRows()
         Assert.That(childrenBack.Length, [Is].EqualTo(1))
         Assert.That(DirectCast(childrenBack(0), NutritionPro.COFIDSDataSet.ProximatesRow).Water, [Is].EqualTo("84.5"))
         Dim limitsBack As NutritionPro.LimitsDataSet = RoundTrip(limits)
