@@ -15,7 +15,9 @@ Partial Public NotInheritable Class ChildForm
         For index As Integer = 0 To 4
             Dim row As Integer = ResultsGrid.Rows.Add(NutrientNames(index), FormatAmount(index, Per100g(values)(index)), FormatNumber(IntakePer100g(values)(index), 0) & "%", FormatAmount(index, PerPortion(values)(index)), FormatNumber(IntakePerPortion(values)(index), 0) & "%")
             ResultsGrid.Rows(row).Cells(1).Style.BackColor = ColorTranslator.FromOle(CInt(ColoursPer100g(values)(index)))
+            ResultsGrid.Rows(row).Cells(1).Style.SelectionBackColor = ResultsGrid.Rows(row).Cells(1).Style.BackColor
             ResultsGrid.Rows(row).Cells(3).Style.BackColor = ColorTranslator.FromOle(CInt(ColoursPerPortion(values)(index)))
+            ResultsGrid.Rows(row).Cells(3).Style.SelectionBackColor = ResultsGrid.Rows(row).Cells(3).Style.BackColor
         Next
     End Sub
 
