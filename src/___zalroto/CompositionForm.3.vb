@@ -29,7 +29,7 @@ Partial Public NotInheritable Class CompositionForm
 
         sql = Placeholder.DecodeText("lzsz|k" & ChrW(31) & "yPP[" & ChrW(17) & "v{" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "{ZL\MVOKVPQ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[q^RZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "|PQLK^QK" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "oMZIVPJL" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "|PRRZQKL" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "{ZL\MVOKVPQyPPKQPKZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "vQXMZ[VZQK{Z\S^M^KVPQq^RZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "pMVXVQ" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(31) & "vQ" & ChrW(31) & ChrW(23)) & cuf & Placeholder.DecodeText("")
 
-        reader = Connections.jwf(sql, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
+        reader = Connections.ExecuteReader(sql, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If reader.HasRows Then
             While reader.Read()
