@@ -1,1 +1,1 @@
--- Template
+-- Template: no call of the program reads or writes it yet, so it holds no table.
