@@ -75,7 +75,7 @@ Public Class ConnectionsTests
     <Test>
     Public Sub FoodsAreReadByAListOfIds()
         Dim ids As String = String.Join(", ", {"9", "3", "12"})
-        Assert.That(Rows("SELECT * FROM Food INNER JOIN Proximates ON Proximates." & Q("yPP[v[") & " = Food." & Q("v{") & " WHERE Food." & Q("v{") & " IN (" & ids & ") ORDER BY Food." & Q("v{"),
+        Assert.That(Rows("SELECT * FROM Food INNER JOIN Proximates ON Proximates.FoodId = Food." & Q("v{") & " WHERE Food." & Q("v{") & " IN (" & ids & ") ORDER BY Food." & Q("v{"),
                          My.Settings.COFIDSConnectionString, Placeholder.DecodeText("yPP[|P[Z"), "KCALSValue", "FATValue"),
                     [Is].EqualTo({"BA-001|64|3.6", "GA-001|563|46", "OB-001|744|82.2"}))
     End Sub

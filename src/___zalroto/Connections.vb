@@ -98,8 +98,8 @@ Friend Module Connections
     Dim separator As String = Placeholder.DecodeText(ChrW(19))
     coFIDSConnection.Open()
     Try
-      Dim command As New System.Data.OleDb.OleDbCommand("SELECT Allergens.AllergenName FROM Food_Allergen_Link INNER JOIN Allergens ON Allergens." & Column("v{") &
-                                                        " = Food_Allergen_Link.AllergenId WHERE Food_Allergen_Link." & Column("yPP[v[") & " = ? ORDER BY Allergens.AllergenName", coFIDSConnection)
+      Dim command As New System.Data.OleDb.OleDbCommand("SELECT Allergens.AllergenName FROM Food_Allergen_Link INNER JOIN Allergens ON Allergens.ID = Food_Allergen_Link.AllergenId " &
+                                                        "WHERE Food_Allergen_Link.FoodId = ? ORDER BY Allergens.AllergenName", coFIDSConnection)
       command.Parameters.AddWithValue("?", id)
       Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
       While reader.Read()
