@@ -5,7 +5,7 @@
 ' to SQLite through Mono.Data.Sqlite. The connection string's Data Source names the database
 ' file (|DataDirectory| is AppDomain's "DataDirectory" data where set, else the program's folder;
 ' backslashes work on Linux). A database file missing when opened is made from the SQL text of
-' the same base name beside the program (Recipe.db from Recipe.sql).
+' the same base name beside the program (Recipe.db from Recipe.sql), with a write-ahead journal.
 Namespace System.Data.OleDb
 
     Public NotInheritable Class OleDbConnection
@@ -20,7 +20,9 @@ Namespace System.Data.OleDb
         Public Sub Open()
             Dim file As String = DataFile(_connectionString)
             If Not Global.System.IO.File.Exists(file) Then Create(file)
-            Inner.ConnectionString = "Data Source=" & file
+            ' Journal Mode=Default keeps the file's own (write-ahead) journal, so that a reader
+            ' left open, as OleDb allowed, does not lock out writes on another connection.
+            Inner.ConnectionString = "Data Source=" & file & ";Journal Mode=Default"
             Inner.Open()
         End Sub
 
@@ -49,7 +51,7 @@ Namespace System.Data.OleDb
             Global.System.IO.Directory.CreateDirectory(Global.System.IO.Path.GetDirectoryName(file))
             Using connection As New Global.Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
                 connection.Open()
-                Using command As New Global.Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                Using command As New Global.Mono.Data.Sqlite.SqliteCommand("PRAGMA journal_mode=WAL;" & vbLf & sql, connection)
                     command.ExecuteNonQuery()
                 End Using
             End Using

@@ -81,6 +81,15 @@ Public Class ConnectionsTests
     End Sub
 
     <Test>
+    Public Sub AReaderLeftOpenDoesNotLockOutAWrite()
+        Dim reader = Connections.ExecuteReader("SELECT * FROM Food", My.Settings.COFIDSConnectionString)
+        reader.Read()
+        Connections.jwz("REF-9", 2)
+        reader.Close()
+        Assert.That(Rows("SELECT * FROM Food WHERE " & Q("v{") & " = 2", My.Settings.COFIDSConnectionString, Placeholder.DecodeText("jLZMmZYZMZQ\Z")), [Is].EqualTo({"REF-9"}))
+    End Sub
+
+    <Test>
     Public Sub MissingDatabaseIsMadeFromItsSql()
         Assert.That(IO.File.Exists(TestDatabase.File("Limits")), [Is].False)
         Assert.That(Rows("SELECT * FROM Traffic_Light_Limits", My.Settings.LimitsConnectionString, "FatRed100g", "SaltRedPortion"), [Is].EqualTo({"17.5|1.8"}))
