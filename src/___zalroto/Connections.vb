@@ -38,7 +38,7 @@ Friend Module Connections
   End Function
 
   ''' <summary>
-  ''' Saves a new recipe and returns the ID it was given.
+  ''' Saves a new recipe and returns the ID it was given (the ID passed in, 0 for a new recipe, is not used).
   ''' </summary>
   Public Function InsertRecord(ByVal recordId As Long, ByVal title As String, ByVal revision As String, ByVal recordDate As String,
                                ByVal total As String, ByVal taxAmount As String, ByVal adjustedTotal As String, ByVal yieldText As String,
