@@ -1,0 +1,1 @@
+-- Template: no call of the program reads or writes it yet, so it holds no table.
