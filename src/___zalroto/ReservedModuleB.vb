@@ -6,11 +6,8 @@ Namespace ___zalroto
 ''' </summary>
 Friend Module ReservedModuleB
 
-  ' Reference intakes of an adult for fat, saturates, sugars and salt (g); energy's is the Limits
-  ' database's CaloriesFemale (kcal).
-  Private ReadOnly ReferenceIntakes() As Decimal = {70D, 20D, 90D, 6D}
-
-  ' The Limits database's column prefixes for fat, saturates, sugars and salt.
+  ' The Limits database's names for fat, saturates, sugars and salt (the traffic-light limits'
+  ' column prefixes and the reference intakes' columns).
   Private ReadOnly LimitNames() As String = {"Fat", "Saturates", "Sugars", "Salt"}
 
   ''' <summary>
@@ -18,8 +15,11 @@ Friend Module ReservedModuleB
   ''' Value1-5 per 100 g, Value6-10 per portion, Value11-15 the colours per 100 g, Value16-20 the
   ''' colours per portion (as RGB values; white for energy, and for all when overrideLights is set),
   ''' Value21-25 the percentages of the reference intakes per 100 g, Value26-30 per portion.
-  ''' amounts holds the recipe's totals; finishedWeight is the recipe's weight once made and
-  ''' portionSize the weight of a portion (g).
+  ''' amounts holds the recipe's totals (MainForm.ApplyNutritionValues: PL fat, Sat saturates,
+  ''' TC sugars, Odd salt, Energy kcal); finishedWeight is the recipe's weight once made (the
+  ''' adjusted total) and portionSize the weight of a portion (g). The reference intakes are the
+  ''' Limits database's (RDA_Vitamins_Minerals). The caller's folder, file name and title are passed
+  ''' on by the only call with the file name lost (an empty string); nothing here uses them.
   ''' </summary>
   Public Sub kaz(ByVal amounts As Connections.NutrientAmounts, ByRef values As NutrientValues, ByVal folder As String,
                  ByVal fileName As String, ByVal title As String, ByVal portionSize As String, ByVal finishedWeight As String,
@@ -33,6 +33,13 @@ Friend Module ReservedModuleB
     Dim coloursPortion(4) As Integer
     Dim intakes(4) As Decimal
 
+    Dim intakeReader As System.Data.OleDb.OleDbDataReader = Connections.ExecuteReader("SELECT Fat, Saturates, Sugars, Salt, Calories FROM RDA_Vitamins_Minerals", My.Settings.LimitsConnectionString)
+    intakeReader.Read()
+    For index As Integer = 0 To 4
+      intakes(index) = CDec(intakeReader(index))
+    Next
+    intakeReader.Close()
+
     Dim reader As System.Data.OleDb.OleDbDataReader = Connections.ExecuteReader("SELECT * FROM Traffic_Light_Limits", My.Settings.LimitsConnectionString)
     reader.Read()
     For index As Integer = 0 To 4
@@ -40,15 +47,10 @@ Friend Module ReservedModuleB
       perPortion(index) = per100g(index) * portion / 100D
       colours100g(index) = RGB(255, 255, 255)
       coloursPortion(index) = RGB(255, 255, 255)
-      If index < 4 Then
-        intakes(index) = ReferenceIntakes(index)
-        If Not overrideLights Then
-          colours100g(index) = LightColour(per100g(index), CDec(reader(LimitNames(index) & "Green100g")), CDec(reader(LimitNames(index) & "Red100g")))
-          coloursPortion(index) = colours100g(index)
-          If perPortion(index) > CDec(reader(LimitNames(index) & "RedPortion")) Then coloursPortion(index) = AppConstants._keyPartThree
-        End If
-      Else
-        intakes(index) = CDec(reader("CaloriesFemale"))
+      If index < 4 AndAlso Not overrideLights Then
+        colours100g(index) = LightColour(per100g(index), CDec(reader(LimitNames(index) & "Green100g")), CDec(reader(LimitNames(index) & "Red100g")))
+        coloursPortion(index) = colours100g(index)
+        If perPortion(index) > CDec(reader(LimitNames(index) & "RedPortion")) Then coloursPortion(index) = AppConstants._keyPartThree
       End If
     Next
     reader.Close()
