@@ -15,6 +15,12 @@ Public Class MainContainer
         tsslHelp.Text = "Ready"
     End Sub
 
+    Private Sub FoodListToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FoodListToolStripMenuItem.Click
+        Dim editor As New GridEditorForm()
+        editor.MdiParent = Me
+        editor.Show()
+    End Sub
+
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         Close()
     End Sub

@@ -85,5 +85,16 @@ Partial Public NotInheritable Class GridEditorForm
         End With
     End Sub
 
+    Private Sub GridEditorForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        Dim reader As OleDbDataReader = Connections.ExecuteReader("SELECT * FROM " & Placeholder.DecodeText("yPP["), My.Settings.COFIDSConnectionString)
+        Do While reader.Read()
+            Dim row As Integer = dka.Rows.Add()
+            For Each column As DataGridViewColumn In dka.Columns
+                dka.Item(column.Index, row).Value = reader(column.Name)
+            Next
+        Loop
+        reader.Close()
+    End Sub
+
 End Class
 End Namespace
