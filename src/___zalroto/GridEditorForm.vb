@@ -86,7 +86,7 @@ Partial Public NotInheritable Class GridEditorForm
     End Sub
 
     Private Sub GridEditorForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        Dim reader As OleDbDataReader = Connections.ExecuteReader("SELECT * FROM " & Placeholder.DecodeText("yPP["), My.Settings.COFIDSConnectionString)
+        Dim reader As OleDbDataReader = Connections.ExecuteReader("SELECT * FROM Food", My.Settings.COFIDSConnectionString)
         Do While reader.Read()
             Dim row As Integer = dka.Rows.Add()
             For Each column As DataGridViewColumn In dka.Columns
