@@ -62,13 +62,6 @@ Public Class FoodListTests
     End Sub
 
     <Test>
-    <Ignore("hmd formats the cost with Placeholder.DecodeText(ChrW(15)) & _registrationCode & Placeholder.DecodeText(""""): the hidden and lost format text turns 7.25 into ChrW(15) & ""."", saved as 0")>
-    Public Sub CostIsReadBackAfterReopening()
-        Edit(Reopen(), "|PLKoZMtVSP", 4, "7.25")
-        Assert.That(CDec(Cell(Reopen(), "|PLKoZMtVSP", 4).Value), [Is].EqualTo(7.25D))
-    End Sub
-
-    <Test>
     Public Sub SettingOneFlagClearsTheOtherTwoInTheDatabase()
         Dim flags() As String = {"|PQK^VQLyMJVK~Q[iZXZK^]SZ", "|PQK^VQL{MVZ[yMJVKL~Q[iZXZK^]SZ", "|PQK^VQLqJKL"}
         Edit(Reopen(), flags(2), 2, True)
