@@ -35,9 +35,10 @@ Friend Module ReservedModuleB
 
     Dim intakeReader As System.Data.OleDb.OleDbDataReader = Connections.ExecuteReader("SELECT Fat, Saturates, Sugars, Salt, Calories FROM RDA_Vitamins_Minerals", My.Settings.LimitsConnectionString)
     intakeReader.Read()
-    For index As Integer = 0 To 4
-      intakes(index) = CDec(intakeReader(index))
+    For index As Integer = 0 To 3
+      intakes(index) = CDec(intakeReader(LimitNames(index)))
     Next
+    intakes(4) = CDec(intakeReader("Calories"))
     intakeReader.Close()
 
     Dim reader As System.Data.OleDb.OleDbDataReader = Connections.ExecuteReader("SELECT * FROM Traffic_Light_Limits", My.Settings.LimitsConnectionString)
