@@ -7,7 +7,10 @@ Namespace ___zalroto
 Partial Public NotInheritable Class ChildForm
     Inherits Form
 
-    ''' <summary>Shows the named report (the limits report or a custom report) with the results.</summary>
+    ''' <summary>
+    ''' Shows the named report (the limits report or a custom report) with the results. The second
+    ''' argument is lost at the only call (an empty string); nothing here uses it.
+    ''' </summary>
     Friend Sub iey(ByVal reportName As String, ByVal reportParameter As String)
         Dim values As NutrientValues = AppConstants._productInfo
         ReportNameLabel.Text = reportName

@@ -18,8 +18,9 @@ Friend Module ReservedModuleB
   ''' amounts holds the recipe's totals (MainForm.ApplyNutritionValues: PL fat, Sat saturates,
   ''' TC sugars, Odd salt, Energy kcal); finishedWeight is the recipe's weight once made (the
   ''' adjusted total) and portionSize the weight of a portion (g). The reference intakes are the
-  ''' Limits database's (RDA_Vitamins_Minerals). The caller's folder, file name and title are passed
-  ''' on by the only call with the file name lost (an empty string); nothing here uses them.
+  ''' Limits database's (RDA_Vitamins_Minerals). The only call also passes the temporary folder, a
+  ''' file name that is lost (an empty string) and the recipe window's title; what was done with
+  ''' them is not known (no report renderer here reads a file) and nothing here uses them.
   ''' </summary>
   Public Sub kaz(ByVal amounts As Connections.NutrientAmounts, ByRef values As NutrientValues, ByVal folder As String,
                  ByVal fileName As String, ByVal title As String, ByVal portionSize As String, ByVal finishedWeight As String,
