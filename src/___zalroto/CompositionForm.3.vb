@@ -6,7 +6,7 @@ Partial Public NotInheritable Class CompositionForm
         Dim sql As String
         Dim reader As OleDb.OleDbDataReader
 
-        With cpY
+        With dgvInformation
             .SuspendLayout()
             .Rows.Clear()
             .Rows.Add(11)
@@ -29,11 +29,11 @@ Partial Public NotInheritable Class CompositionForm
 
         sql = Placeholder.DecodeText("lzsz|k" & ChrW(31) & "yPP[" & ChrW(17) & "v{" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "{ZL\MVOKVPQ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[q^RZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "|PQLK^QK" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "oMZIVPJL" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "|PRRZQKL" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "{ZL\MVOKVPQyPPKQPKZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "vQXMZ[VZQK{Z\S^M^KVPQq^RZ" & ChrW(19) & ChrW(31) & "yPP[" & ChrW(17) & "pMVXVQ" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(31) & "vQ" & ChrW(31) & ChrW(23)) & cuf & Placeholder.DecodeText("")
 
-        reader = Connections.jwf(sql, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
+        reader = Connections.ExecuteReader(sql, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If reader.HasRows Then
             While reader.Read()
-                With Me.cpY
+                With Me.dgvInformation
                     .Item(1, 0).Value = reader(Placeholder.DecodeText("")).ToString()
                     .Item(1, 1).Value = reader(Placeholder.DecodeText("yPP[q^RZ")).ToString()
                     .Item(1, 2).Value = reader(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString()
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class CompositionForm
         End If
 
         reader.Close()
-        cpY.ResumeLayout()
+        dgvInformation.ResumeLayout()
 
         _isLoading = False
         _isLoaded = True

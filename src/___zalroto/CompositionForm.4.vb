@@ -20,7 +20,7 @@ Partial Public NotInheritable Class CompositionForm
     Friend Sub LoadDataGridViews()
         Dim rd As OleDbDataReader
 
-        With DetailGrid
+        With dgvFactors
             .SuspendLayout()
             .Rows.Clear()
             .Rows.Add(7)
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class CompositionForm
 
         If rd.HasRows Then
             Do While rd.Read()
-                With DetailGrid
+                With dgvFactors
                     .Item(1, 0).Value = rd.Item("Caption").ToString
                     .Item(1, 1).Value = rd.Item(Placeholder.DecodeText("z{opm")).ToString
                     .Item(1, 2).Value = rd.Item(Placeholder.DecodeText("loz|xm~i")).ToString
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class CompositionForm
 
         rd.Close()
 
-        DetailGrid.ResumeLayout()
+        dgvFactors.ResumeLayout()
 
         _dataLoaded = False
         _initialized = True
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class CompositionForm
     Friend Sub LoadConfigList()
         Dim rd As OleDbDataReader
 
-        With ListGrid
+        With dgvNotes
             .SuspendLayout()
             .Rows.Clear()
         End With
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class CompositionForm
 
         If rd.HasRows Then
             Do While rd.Read()
-                With ListGrid
+                With dgvNotes
                     .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item("Last").ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("Price").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
                 End With
             Loop
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class CompositionForm
 
         rd.Close()
 
-        ListGrid.ResumeLayout()
+        dgvNotes.ResumeLayout()
         _gridReady = False
         _isCommitted = True
 
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class CompositionForm
 #Region "ToolStrip"
 
     Private Sub ApplyToolStripLayout(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ToolStripManager.Merge(FormToolStrip, My.Forms.MainContainer.MainToolStrip)
+        ToolStripManager.Merge(tsComposition, My.Forms.MainContainer.MainToolStrip)
     End Sub
 
     Private Sub ApplyToolStripVisibility(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class CompositionForm
 
         If result = DialogResult.Yes Then
             If _selectedKey = String.Empty Then
-                _selectedKey = AppConstants.FormatKey(CStr(SelectionGrid.Item(1, 0).Value))
+                _selectedKey = AppConstants.FormatKey(CStr(dgvInformation.Item(1, 0).Value))
             End If
             If _dataLoaded Then UpdateGridColumns()
             If _isLoading Then PopulateGrid()

@@ -20,7 +20,7 @@ Partial Class CompositionForm
     Private Sub OnCellStateV(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isThirdGridReady = True
         ' A DBNull cell value makes CStr throw before ZoomID is reached.
-        ZoomID(CStr(Grid1.Item(e.ColumnIndex, e.RowIndex).Value), Grid1)
+        ZoomID(CStr(dgvProximates.Item(e.ColumnIndex, e.RowIndex).Value), dgvProximates)
     End Sub
 
     ''' <summary>
@@ -38,7 +38,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateW(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isEditing = True
-        ZoomID(CStr(Grid2.Item(e.ColumnIndex, e.RowIndex).Value), Grid2)
+        ZoomID(CStr(dgvInorganics.Item(e.ColumnIndex, e.RowIndex).Value), dgvInorganics)
     End Sub
 
     Private Sub HandleCellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -49,7 +49,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateI(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isBusy = True
-        ZoomID(CStr(Grid3.Item(e.ColumnIndex, e.RowIndex).Value), Grid3)
+        ZoomID(CStr(dgvVitamins.Item(e.ColumnIndex, e.RowIndex).Value), dgvVitamins)
     End Sub
 
     Private Sub HandleCellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -60,7 +60,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateJ(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isSelecting = True
-        ZoomID(CStr(Grid4.Item(e.ColumnIndex, e.RowIndex).Value), Grid4)
+        ZoomID(CStr(dgvVitaminFractions.Item(e.ColumnIndex, e.RowIndex).Value), dgvVitaminFractions)
     End Sub
 
     Private Sub HandleRowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -71,7 +71,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateC(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isPrimaryGridLocked = True
-        ZoomID(CStr(Grid5.Item(e.ColumnIndex, e.RowIndex).Value), Grid5)
+        ZoomID(CStr(dgvSFAper100gFood.Item(e.ColumnIndex, e.RowIndex).Value), dgvSFAper100gFood)
     End Sub
 
     Private Sub HandleRowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -82,7 +82,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateU(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isChanged = True
-        ZoomID(CStr(Grid6.Item(e.ColumnIndex, e.RowIndex).Value), Grid6)
+        ZoomID(CStr(dgvMUFAper100gFood.Item(e.ColumnIndex, e.RowIndex).Value), dgvMUFAper100gFood)
     End Sub
 
     Private Sub HandleCellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -93,7 +93,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateX(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isFifthGridReady = True
-        ZoomID(CStr(Grid7.Item(e.ColumnIndex, e.RowIndex).Value), Grid7)
+        ZoomID(CStr(dgvPUFAper100gFood.Item(e.ColumnIndex, e.RowIndex).Value), dgvPUFAper100gFood)
     End Sub
 
     Private Sub HandleCellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -104,7 +104,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateQ(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isHeaderFlagged = True
-        ZoomID(CStr(Grid8.Item(e.ColumnIndex, e.RowIndex).Value), Grid8)
+        ZoomID(CStr(dgvOFAper100gFood.Item(e.ColumnIndex, e.RowIndex).Value), dgvOFAper100gFood)
     End Sub
 
     Private Sub HandleRowValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -115,7 +115,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateT(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isFooterFlagged = True
-        ZoomID(CStr(Grid9.Item(e.ColumnIndex, e.RowIndex).Value), Grid9)
+        ZoomID(CStr(dgvPhytosterols.Item(e.ColumnIndex, e.RowIndex).Value), dgvPhytosterols)
     End Sub
 
     Private Sub HandleCellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -126,7 +126,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateR(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _isExporting = True
-        ZoomID(CStr(Grid10.Item(e.ColumnIndex, e.RowIndex).Value), Grid10)
+        ZoomID(CStr(dgvOrganicAcids.Item(e.ColumnIndex, e.RowIndex).Value), dgvOrganicAcids)
     End Sub
 
     Private Sub HandleCellFormat(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs)
@@ -137,7 +137,7 @@ Partial Class CompositionForm
 
     Private Sub OnCellStateE(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
         _hasUnsavedChanges = True
-        ZoomID(CStr(Grid11.Item(e.ColumnIndex, e.RowIndex).Value), Grid11)
+        ZoomID(CStr(dgvLabelling.Item(e.ColumnIndex, e.RowIndex).Value), dgvLabelling)
     End Sub
 
     ''' <summary>
@@ -145,7 +145,7 @@ Partial Class CompositionForm
     ''' this fixed order. Row 8 is read as a Boolean and every other row as text.
     ''' </summary>
     Friend Sub PopulateGrid()
-        Dim grid As System.Windows.Forms.DataGridView = InputGrid
+        Dim grid As System.Windows.Forms.DataGridView = dgvInformation
         Dim value0 As String = AppConstants.ToSafeString(grid.Item(1, 0).Value)
         Dim value1 As String = AppConstants.ToSafeString(grid.Item(1, 1).Value)
         Dim value2 As String = AppConstants.ToSafeString(grid.Item(1, 2).Value)

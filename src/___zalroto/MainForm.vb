@@ -77,9 +77,9 @@ Partial Public NotInheritable Class MainForm
           frm.MdiParent = MdiParent
           frm.ctU = deN
           frm.ctX = CompositionForm.ViewState.Recipe
-          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
-          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
-          frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]qPKZL"))
+          frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
+          frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
+          frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]qPKZL"))
           frm.Show()
         End If
       End With
