@@ -42,14 +42,14 @@ Partial Public NotInheritable Class CompositionForm
             .Rows(6).Visible = False
         End With
 
-        Dim cmd As String = Placeholder.DecodeText("lzsz|k" & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "z{opm" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "loz|xm~i" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "lps{" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "q|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "x|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(31) & "ympr" & ChrW(23) & "y^\KPML" & ChrW(22) & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(22) & ChrW(31) & "vq" & ChrW(31) & ChrW(23)) & _idList & "POSGridSetting]"
+        Dim cmd As String = Placeholder.DecodeText("lzsz|k" & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "yPP[|P[Z" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "z{opm" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "loz|xm~i" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "lps{" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "q|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "x|y" & ChrW(19) & ChrW(31) & "y^\KPML" & ChrW(17) & "jLZMzQKZMZ[" & ChrW(31) & "ympr" & ChrW(23) & "y^\KPML" & ChrW(22) & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "y^\KPML" & ChrW(17) & "yPP[v[" & ChrW(22) & ChrW(31) & "vq" & ChrW(31) & ChrW(23)) & _idList & ")"
 
         rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If rd.HasRows Then
             Do While rd.Read()
                 With dgvFactors
-                    .Item(1, 0).Value = rd.Item("Caption").ToString
+                    .Item(1, 0).Value = rd.Item(Placeholder.DecodeText("yPP[|P[Z")).ToString
                     .Item(1, 1).Value = rd.Item(Placeholder.DecodeText("z{opm")).ToString
                     .Item(1, 2).Value = rd.Item(Placeholder.DecodeText("loz|xm~i")).ToString
                     .Item(1, 3).Value = rd.Item(Placeholder.DecodeText("lps{")).ToString
@@ -77,14 +77,14 @@ Partial Public NotInheritable Class CompositionForm
             .Rows.Clear()
         End With
 
-        Dim cmd As String = "SELECT * FROM [" & _idList & "POSGridSetting]"
+        Dim cmd As String = "SELECT * FROM [Nutrient_Footnotes] WHERE [" & Placeholder.DecodeText("yPP[v[") & "] IN (" & _idList & ")"
 
         rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If rd.HasRows Then
             Do While rd.Read()
                 With dgvNotes
-                    .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item("Last").ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("Price").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
+                    .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item(Placeholder.DecodeText("yPP[|P[Z")).ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("FootnoteGroup").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
                 End With
             Loop
         End If

@@ -57,9 +57,14 @@ Partial Public NotInheritable Class CompositionForm
             If _tabState = ViewState.Recipe Then grid.ReadOnly = True
         Next
         If _tabState = ViewState.Food Then
-            BuildResultsGrid()
-            LoadDataGridViews()
-            LoadConfigList()
+            ' Each tab that fails to load says why and leaves the others open.
+            For Each load As Action In New Action() {AddressOf BuildResultsGrid, AddressOf LoadDataGridViews, AddressOf LoadConfigList}
+                Try
+                    load()
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                End Try
+            Next
         End If
     End Sub
 
@@ -152,7 +157,11 @@ Partial Public NotInheritable Class CompositionForm
         _dataLoaded = False
     End Sub
 
+    ''' <summary>The notes grid: each footnote's group, constant and text.</summary>
     Private Sub SaveRowValues()
+        For Each row As DataGridViewRow In dgvNotes.Rows
+            Connections.SaveNutrientFootnote(CStr(row.Cells(1).Value), CStr(row.Cells(4).Value), CStr(row.Cells(5).Value), CStr(row.Cells(6).Value), CStr(row.Cells(7).Value))
+        Next
         _gridReady = False
     End Sub
 

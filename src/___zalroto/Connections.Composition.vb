@@ -1,11 +1,11 @@
 Namespace ___zalroto
 ''' <summary>
-''' The composition window's reads and writes of one food's values in a COFIDS table; the table
-''' and field names come from the program, the values and the food id go as parameters.
+''' The composition window's reads and writes of one food's rows in the COFIDS tables; the table
+''' and field names come from the program, the values and keys go as parameters.
 ''' </summary>
 Partial Friend Module Connections
 
-  ''' <summary>The food's value of each field in the table's row for it (DBNull where it has none).</summary>
+  ''' <summary>The food's value of each field's ...Value twin in its row of the table (DBNull where it has none).</summary>
   Friend Function ReadCompositionValues(ByVal tableName As String, ByVal foodId As Long, ByVal fields As IList(Of String)) As Object()
     Dim values(fields.Count - 1) As Object
     For i As Integer = 0 To fields.Count - 1
@@ -14,8 +14,8 @@ Partial Friend Module Connections
     Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
     connection.Open()
     Try
-      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [FoodId] = ?", connection)
-      command.Parameters.AddWithValue("FoodId", foodId)
+      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [" & Placeholder.DecodeText("yPP[v[") & "] = ?", connection)
+      command.Parameters.AddWithValue("?", foodId)
       Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
       If reader.Read() Then
         For i As Integer = 0 To fields.Count - 1
@@ -31,12 +31,23 @@ Partial Friend Module Connections
 
   ''' <summary>Sets one field of the food's row in the table.</summary>
   Friend Sub SaveFoodField(ByVal tableName As String, ByVal fieldName As String, ByVal value As Object, ByVal foodId As Long)
+    Execute("UPDATE [" & tableName & "] SET [" & fieldName & "] = ? WHERE [" & Placeholder.DecodeText("yPP[v[") & "] = ?", value, foodId)
+  End Sub
+
+  ''' <summary>Sets a nutrient footnote's group, constant and text, found by its food code and reference.</summary>
+  Friend Sub SaveNutrientFootnote(ByVal foodCode As String, ByVal reference As String, ByVal group As String, ByVal constant As String, ByVal footnote As String)
+    Execute("UPDATE [Nutrient_Footnotes] SET [FootnoteGroup] = ?, [" & Placeholder.DecodeText("yPPKqPKZ|PQLK^QK") & "] = ?, [" & Placeholder.DecodeText("qJKMVZQKyPPKqPKZ") &
+            "] = ? WHERE [" & Placeholder.DecodeText("yPP[|P[Z") & "] = ? AND [" & Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z") & "] = ?", group, constant, footnote, foodCode, reference)
+  End Sub
+
+  Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
     Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
     connection.Open()
     Try
-      Dim command As New System.Data.OleDb.OleDbCommand("UPDATE [" & tableName & "] SET [" & fieldName & "] = ? WHERE [FoodId] = ?", connection)
-      command.Parameters.AddWithValue(fieldName, value)
-      command.Parameters.AddWithValue("FoodId", foodId)
+      Dim command As New System.Data.OleDb.OleDbCommand(sql, connection)
+      For Each value As Object In values
+        command.Parameters.AddWithValue("?", value)
+      Next
       command.ExecuteNonQuery()
     Finally
       connection.Close()
