@@ -142,8 +142,8 @@ Partial Public NotInheritable Class CompositionForm
     Private Sub SaveNutrientGrid(ByVal grid As DataGridView)
         For Each row As DataGridViewRow In grid.Rows
             If CStr(row.Cells(1).Value) <> CStr(row.Cells(6).Value) Then
-                Connections.SaveFoodField(CStr(row.Cells(5).Value), CStr(row.Cells(4).Value), CStr(row.Cells(1).Value), CLng(_idList))
-                Connections.SaveFoodField(CStr(row.Cells(5).Value), CStr(row.Cells(4).Value) & "Value", CDec(Val(CStr(row.Cells(1).Value))), CLng(_idList))
+                Connections.SaveFoodField(CStr(row.Cells(5).Value), "FoodId", CStr(row.Cells(4).Value), CStr(row.Cells(1).Value), CLng(_idList))
+                Connections.SaveFoodField(CStr(row.Cells(5).Value), "FoodId", CStr(row.Cells(4).Value) & "Value", CDec(Val(CStr(row.Cells(1).Value))), CLng(_idList))
                 row.Cells(6).Value = row.Cells(1).Value
             End If
         Next
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class CompositionForm
     ''' <summary>The factors grid: each row's value to the field its hidden field-name column names.</summary>
     Private Sub UpdateGridColumns()
         For i As Integer = 1 To dgvFactors.RowCount - 1
-            Connections.SaveFoodField("Factors", CStr(dgvFactors.Item(2, i).Value), dgvFactors.Item(1, i).Value, CLng(_idList))
+            Connections.SaveFoodField("Factors", Placeholder.DecodeText("yPP[v["), CStr(dgvFactors.Item(2, i).Value), dgvFactors.Item(1, i).Value, CLng(_idList))
         Next
         _dataLoaded = False
     End Sub

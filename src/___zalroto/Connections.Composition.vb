@@ -14,7 +14,7 @@ Partial Friend Module Connections
     Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
     connection.Open()
     Try
-      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [" & Placeholder.DecodeText("yPP[v[") & "] = ?", connection)
+      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [FoodId] = ?", connection)
       command.Parameters.AddWithValue("?", foodId)
       Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
       If reader.Read() Then
@@ -29,18 +29,18 @@ Partial Friend Module Connections
     Return values
   End Function
 
-  ''' <summary>Sets one field of the food's row in the table.</summary>
-  Friend Sub SaveFoodField(ByVal tableName As String, ByVal fieldName As String, ByVal value As Object, ByVal foodId As Long)
-    Execute("UPDATE [" & tableName & "] SET [" & fieldName & "] = ? WHERE [" & Placeholder.DecodeText("yPP[v[") & "] = ?", value, foodId)
+  ''' <summary>Sets one field of the food's row in the table, found by its food id column.</summary>
+  Friend Sub SaveFoodField(ByVal tableName As String, ByVal keyColumn As String, ByVal fieldName As String, ByVal value As Object, ByVal foodId As Long)
+    ExecuteComposition("UPDATE [" & tableName & "] SET [" & fieldName & "] = ? WHERE [" & keyColumn & "] = ?", value, foodId)
   End Sub
 
   ''' <summary>Sets a nutrient footnote's group, constant and text, found by its food code and reference.</summary>
   Friend Sub SaveNutrientFootnote(ByVal foodCode As String, ByVal reference As String, ByVal group As String, ByVal constant As String, ByVal footnote As String)
-    Execute("UPDATE [Nutrient_Footnotes] SET [FootnoteGroup] = ?, [" & Placeholder.DecodeText("yPPKqPKZ|PQLK^QK") & "] = ?, [" & Placeholder.DecodeText("qJKMVZQKyPPKqPKZ") &
+    ExecuteComposition("UPDATE [Nutrient_Footnotes] SET [FootnoteGroup] = ?, [" & Placeholder.DecodeText("yPPKqPKZ|PQLK^QK") & "] = ?, [" & Placeholder.DecodeText("qJKMVZQKyPPKqPKZ") &
             "] = ? WHERE [" & Placeholder.DecodeText("yPP[|P[Z") & "] = ? AND [" & Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z") & "] = ?", group, constant, footnote, foodCode, reference)
   End Sub
 
-  Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+  Private Sub ExecuteComposition(ByVal sql As String, ByVal ParamArray values() As Object)
     Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
     connection.Open()
     Try
