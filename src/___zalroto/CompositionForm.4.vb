@@ -77,14 +77,14 @@ Partial Public NotInheritable Class CompositionForm
             .Rows.Clear()
         End With
 
-        Dim cmd As String = "SELECT * FROM [Nutrient_Footnotes] WHERE [" & Placeholder.DecodeText("yPP[v[") & "] IN (" & _idList & ")"
+        Dim cmd As String = "SELECT * FROM [Nutrient_Footnotes] WHERE [FoodId] IN (" & _idList & ")"
 
         rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 
         If rd.HasRows Then
             Do While rd.Read()
                 With dgvNotes
-                    .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item(Placeholder.DecodeText("yPP[|P[Z")).ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("FootnoteGroup").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
+                    .Rows.Add(New String() {rd.Item(Placeholder.DecodeText("xMPJOq^RZ")).ToString, rd.Item("FoodCode").ToString, rd.Item(Placeholder.DecodeText("yPP[q^RZ")).ToString, rd.Item(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString, rd.Item(Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z")).ToString, rd.Item("FootnoteGroup").ToString, rd.Item(Placeholder.DecodeText("yPPKqPKZ|PQLK^QK")).ToString, rd.Item(Placeholder.DecodeText("qJKMVZQKyPPKqPKZ")).ToString})
                 End With
             Loop
         End If

@@ -86,7 +86,7 @@ Partial Public NotInheritable Class CompositionForm
         Dim ids() As String = Split(_idList, ",")
         For i As Integer = 0 To ids.Length - 1
             Dim quantity As Decimal = If(ctU Is Nothing, TotalAmount, CDec(ctU.Item(3, i).Value))
-            Dim values() As Object = Connections.ReadCompositionValues(table.TableName, CLng(ids(i)), fields)
+            Dim values() As Object = Connections.ReadCompositionValues(table.TableName, FoodIdColumn(table.TableName), CLng(ids(i)), fields)
             For f As Integer = 0 To fields.Count - 1
                 If Not IsDBNull(values(f)) Then totals(f) += CDec(values(f)) * quantity / 100
             Next
@@ -98,6 +98,11 @@ Partial Public NotInheritable Class CompositionForm
         Next
         ShowCharts(grid)
     End Sub
+
+    ''' <summary>The name of the table's food id column, as the typed dataset names it.</summary>
+    Private Function FoodIdColumn(ByVal tableName As String) As String
+        Return CType(CallByName((New NutritionPro.COFIDSDataSet()).Tables(tableName), "FoodIdColumn", CallType.Get), DataColumn).ColumnName
+    End Function
 
     ''' <summary>The first chart beside a grid shows its per 100 g column, a second one its per portion column.</summary>
     Private Sub ShowCharts(ByVal grid As DataGridView)
@@ -142,8 +147,8 @@ Partial Public NotInheritable Class CompositionForm
     Private Sub SaveNutrientGrid(ByVal grid As DataGridView)
         For Each row As DataGridViewRow In grid.Rows
             If CStr(row.Cells(1).Value) <> CStr(row.Cells(6).Value) Then
-                Connections.SaveFoodField(CStr(row.Cells(5).Value), "FoodId", CStr(row.Cells(4).Value), CStr(row.Cells(1).Value), CLng(_idList))
-                Connections.SaveFoodField(CStr(row.Cells(5).Value), "FoodId", CStr(row.Cells(4).Value) & "Value", CDec(Val(CStr(row.Cells(1).Value))), CLng(_idList))
+                Connections.SaveFoodField(CStr(row.Cells(5).Value), FoodIdColumn(CStr(row.Cells(5).Value)), CStr(row.Cells(4).Value), CStr(row.Cells(1).Value), CLng(_idList))
+                Connections.SaveFoodField(CStr(row.Cells(5).Value), FoodIdColumn(CStr(row.Cells(5).Value)), CStr(row.Cells(4).Value) & "Value", CDec(Val(CStr(row.Cells(1).Value))), CLng(_idList))
                 row.Cells(6).Value = row.Cells(1).Value
             End If
         Next

@@ -5,8 +5,8 @@ Namespace ___zalroto
 ''' </summary>
 Partial Friend Module Connections
 
-  ''' <summary>The food's value of each field's ...Value twin in its row of the table (DBNull where it has none).</summary>
-  Friend Function ReadCompositionValues(ByVal tableName As String, ByVal foodId As Long, ByVal fields As IList(Of String)) As Object()
+  ''' <summary>The food's value of each field's ...Value twin in its row of the table, found by its food id column (DBNull where it has none).</summary>
+  Friend Function ReadCompositionValues(ByVal tableName As String, ByVal keyColumn As String, ByVal foodId As Long, ByVal fields As IList(Of String)) As Object()
     Dim values(fields.Count - 1) As Object
     For i As Integer = 0 To fields.Count - 1
       values(i) = DBNull.Value
@@ -14,7 +14,7 @@ Partial Friend Module Connections
     Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
     connection.Open()
     Try
-      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [FoodId] = ?", connection)
+      Dim command As New System.Data.OleDb.OleDbCommand("SELECT * FROM [" & tableName & "] WHERE [" & keyColumn & "] = ?", connection)
       command.Parameters.AddWithValue("?", foodId)
       Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
       If reader.Read() Then
@@ -37,7 +37,7 @@ Partial Friend Module Connections
   ''' <summary>Sets a nutrient footnote's group, constant and text, found by its food code and reference.</summary>
   Friend Sub SaveNutrientFootnote(ByVal foodCode As String, ByVal reference As String, ByVal group As String, ByVal constant As String, ByVal footnote As String)
     ExecuteComposition("UPDATE [Nutrient_Footnotes] SET [FootnoteGroup] = ?, [" & Placeholder.DecodeText("yPPKqPKZ|PQLK^QK") & "] = ?, [" & Placeholder.DecodeText("qJKMVZQKyPPKqPKZ") &
-            "] = ? WHERE [" & Placeholder.DecodeText("yPP[|P[Z") & "] = ? AND [" & Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z") & "] = ?", group, constant, footnote, foodCode, reference)
+            "] = ? WHERE [FoodCode] = ? AND [" & Placeholder.DecodeText("yPPKQPKZmZYZMZQ\Z") & "] = ?", group, constant, footnote, foodCode, reference)
   End Sub
 
   Private Sub ExecuteComposition(ByVal sql As String, ByVal ParamArray values() As Object)
