@@ -1,0 +1,109 @@
+''' <summary>
+''' The composition window: a food opened from the food list (its values edited, saved and read
+''' back; its information, factors and notes tabs) and a recipe's composition.
+''' </summary>
+<TestFixture>
+Public Class CompositionTests
+
+    Private _shell As MainContainer
+
+    <SetUp>
+    Public Sub StartProgram()
+        TestDatabase.Reset()
+        Dim app As New My.MyApplication()
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        _shell = DirectCast(GetType(My.MyApplication).GetProperty("MainForm", flags).GetValue(app), MainContainer)
+        _shell.Show()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseProgram()
+        _shell.Close()
+    End Sub
+
+    ''' <summary>Food List menu, then a double click on the food's row header; answers the tabs' load messages.</summary>
+    Private Function OpenFood(ByVal id As Long, ByVal loadMessages As Integer) As CompositionForm
+        For Each child As Form In _shell.MdiChildren
+            child.Close()
+        Next
+        _shell.FoodListToolStripMenuItem.PerformClick()
+        Application.DoEvents()
+        Dim list As GridEditorForm = _shell.MdiChildren.OfType(Of GridEditorForm)().Single()
+        Dim row As DataGridViewRow = list.dka.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CLng(r.Cells(Placeholder.DecodeText("v{")).Value) = id)
+        Using answers As New DialogAnswerer(Enumerable.Repeat(DialogResult.OK, loadMessages).ToArray())
+            GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list.dka,
+                {New DataGridViewCellMouseEventArgs(-1, row.Index, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            Application.DoEvents()
+            Assert.That(answers.Shown, Has.Count.EqualTo(loadMessages))
+        End Using
+        Return _shell.MdiChildren.OfType(Of CompositionForm)().Single()
+    End Function
+
+    Private Shared Function Nutrient(ByVal grid As DataGridView, ByVal field As String) As DataGridViewRow
+        Return grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(4).Value) = field)
+    End Function
+
+    ''' <summary>Types a value into a cell; False when the cell refuses the edit.</summary>
+    Private Shared Function Edit(ByVal cell As DataGridViewCell, ByVal value As String) As Boolean
+        cell.DataGridView.CurrentCell = cell
+        If Not cell.DataGridView.BeginEdit(True) Then Return False
+        cell.DataGridView.EditingControl.Text = value
+        Return cell.DataGridView.EndEdit()
+    End Function
+
+    <Test>
+    Public Sub UserEnteredFoodValueIsEditedSavedAndReadBack()
+        Dim frm As CompositionForm = OpenFood(13, 2)
+        Dim protein As DataGridViewRow = Nutrient(frm.dgvProximates, "PROT")
+        Assert.That(CDec(protein.Cells(1).Value), [Is].EqualTo(1.5D))
+        Assert.That(Edit(protein.Cells(0), "Protein"), [Is].False)
+        Assert.That(Edit(protein.Cells(3), "9"), [Is].False)
+        Assert.That(Edit(protein.Cells(1), "2.5"), [Is].True)
+        Assert.That(CDec(protein.Cells(2).Value), [Is].EqualTo(2.5D))
+        Assert.That(CDec(protein.Cells(3).Value), [Is].EqualTo(2.5D))
+        Using answers As New DialogAnswerer(DialogResult.Yes)
+            frm.Close()
+            Assert.That(answers.Shown, Has.Count.EqualTo(1))
+        End Using
+
+        frm = OpenFood(13, 2)
+        Assert.That(CDec(Nutrient(frm.dgvProximates, "PROT").Cells(1).Value), [Is].EqualTo(2.5D))
+        Assert.That(frm.chartProximates.Series(0).Points.Single(Function(p) p.AxisLabel = "PROT").YValues(0), [Is].EqualTo(2.5))
+        Dim reader = Connections.ExecuteReader("SELECT PROT FROM Proximates WHERE FoodId = 13", My.Settings.COFIDSConnectionString)
+        reader.Read()
+        Assert.That(reader("PROT"), [Is].EqualTo("2.5"))
+        reader.Close()
+    End Sub
+
+    <Test>
+    Public Sub EditNotSavedWhenTheCloseQuestionIsAnsweredNo()
+        Dim frm As CompositionForm = OpenFood(13, 2)
+        Edit(Nutrient(frm.dgvInorganics, "NA").Cells(1), "999")
+        Using New DialogAnswerer(DialogResult.No)
+            frm.Close()
+        End Using
+        frm = OpenFood(13, 2)
+        Assert.That(CDec(Nutrient(frm.dgvInorganics, "NA").Cells(1).Value), [Is].Not.EqualTo(999D))
+    End Sub
+
+    ''' <summary>
+    ''' The information and factors tabs get their rows and labels, then stop at their hidden SQL
+    ''' text (Connections.ExecuteReader); the notes tab's query runs and stops at the first hidden
+    ''' column name it reads.
+    ''' </summary>
+    <Test>
+    Public Sub FoodTabsStopWhereTheirSqlOrColumnNamesAreHidden()
+        Dim frm As CompositionForm = OpenFood(2, 3)
+        Assert.That(frm.dgvInformation.RowCount, [Is].EqualTo(11))
+        Assert.That(frm.dgvFactors.RowCount, [Is].EqualTo(7))
+        Assert.That(frm.dgvFactors.Item(2, 1).Value, [Is].EqualTo(Placeholder.DecodeText("z{opm")))
+        Dim hiddenSql As Exception = Assert.Catch(Sub() frm.BuildResultsGrid())
+        Assert.That(hiddenSql.Message, Does.Contain("syntax error"))
+        Assert.That(hiddenSql.StackTrace, Does.Contain("Connections.ExecuteReader"))
+        Assert.That(Assert.Catch(Sub() frm.LoadDataGridViews()).Message, Does.Contain("syntax error"))
+        Assert.That(Assert.Catch(Of IndexOutOfRangeException)(Sub() frm.LoadConfigList()).StackTrace, Does.Contain("LoadConfigList"))
+        frm.Close()
+    End Sub
+
+End Class
