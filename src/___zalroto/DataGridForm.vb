@@ -48,11 +48,11 @@ Partial Public NotInheritable Class DataGridForm
         CellImageSetter.mlj(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 34, CellLocator.mkv), AppConstants.kae(ObjectConverter.mpu(ObjectConverter.mpu(AppConstants.jzy(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(dlG, Placeholder.DecodeText("\PSoPMKVPQ"), 27, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx)), CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("mZYi^SJZ"), 34, CellLocator.mkv), CellAccessor.moc), ObjectConverter.mpo), 100, ObjectConverter.mpp), 2), CellImageSetter.mla)
 
         If Not BoolConverter.mox(values, BoolConverter.mot) Then
-            values.PTS = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 1, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
-            values.PTU = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 2, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
-            values.PTW = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 3, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
-            values.PTY = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 5, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
-            values.PTK = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 7, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
+            values.Value09 = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 1, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
+            values.Value11 = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 2, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
+            values.Value13 = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 3, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
+            values.Value15 = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 5, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
+            values.Value01 = AppConstants.kae(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(targetGrid, Placeholder.DecodeText("oZM\ZQK^XZ"), 7, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx), 0)
         End If
 
         CellImageSetter.mlj(CellLocator.mkw(targetGrid, Placeholder.DecodeText("nKF"), 0, CellLocator.mkv), AppConstants.kae(AppConstants.jzy(NullValueHelper.mkz(CellAccessor.mol(CellLocator.mkw(dlG, Placeholder.DecodeText(""), 0, CellLocator.mkv), CellAccessor.moc), NullValueHelper.mkx)), 2), CellImageSetter.mla)
