@@ -100,6 +100,8 @@ Partial Public NotInheritable Class DataGridForm
         Dim count As Integer = _nutrientRows.GetLength(0)
         Dim fields(count - 1) As String
         Dim values(count - 1) As Object
+        Dim connection As New OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
+        Dim command As OleDb.OleDbCommand
         Dim reader As OleDb.OleDbDataReader
 
         For i As Integer = 0 To count - 1
@@ -107,10 +109,12 @@ Partial Public NotInheritable Class DataGridForm
         Next
         If My.Settings.UseAOACFibre Then fields(11) = "p.AOACFIBValue"
 
-        reader = Connections.ExecuteReader("SELECT " & String.Join(", ", fields) &
+        command = New OleDb.OleDbCommand("SELECT " & String.Join(", ", fields) &
             " FROM (Proximates AS p LEFT JOIN Inorganics AS i ON i.FoodId = p.FoodId)" &
-            " LEFT JOIN Vitamins AS v ON v.FoodId = p.FoodId WHERE p.FoodId = ?",
-            My.Settings.COFIDSConnectionString, cuf)
+            " LEFT JOIN Vitamins AS v ON v.FoodId = p.FoodId WHERE p.FoodId = ?", connection)
+        command.Parameters.AddWithValue("?", cuf)
+        connection.Open()
+        reader = command.ExecuteReader(CommandBehavior.CloseConnection)
         If reader.Read() Then
             For i As Integer = 0 To count - 1
                 If Not IsDBNull(reader(i)) Then values(i) = CDec(reader(i)) * CDec(_nutrientRows(i, 3))
