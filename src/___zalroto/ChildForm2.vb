@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ChildForm2
         reader.Read()
         dxD.Rows.Clear()
         For i As Integer = 0 To count - 1
-            dxD.Rows.Add(_intakeRows(i, 0), _intakeRows(i, 1), Nothing, reader(i), Nothing)
+            dxD.Rows.Add(_intakeRows(i, 0), _intakeRows(i, 1), Nothing, reader(columns(i)), Nothing)
         Next
         reader.Close()
     End Sub

@@ -109,7 +109,7 @@ Partial Public NotInheritable Class DataGridForm
         Next
         If My.Settings.UseAOACFibre Then fields(11) = "p.AOACFIBValue"
 
-        command = New OleDb.OleDbCommand("SELECT " & String.Join(", ", fields) &
+        command = New OleDb.OleDbCommand("SELECT " & String.Join(", ", fields.Distinct()) &
             " FROM (Proximates AS p LEFT JOIN Inorganics AS i ON i.FoodId = p.FoodId)" &
             " LEFT JOIN Vitamins AS v ON v.FoodId = p.FoodId WHERE p.FoodId = ?", connection)
         command.Parameters.AddWithValue("?", cuf)
@@ -117,7 +117,8 @@ Partial Public NotInheritable Class DataGridForm
         reader = command.ExecuteReader(CommandBehavior.CloseConnection)
         If reader.Read() Then
             For i As Integer = 0 To count - 1
-                If Not IsDBNull(reader(i)) Then values(i) = CDec(reader(i)) * CDec(_nutrientRows(i, 3))
+                Dim value As Object = reader(fields(i).Substring(2))
+                If Not IsDBNull(value) Then values(i) = CDec(value) * CDec(_nutrientRows(i, 3))
             Next
         End If
         reader.Close()
