@@ -106,4 +106,28 @@ Public Class CompositionTests
         frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' The recipe view as SaveRecipe opens it (the recipe window itself is not in the build yet):
+    ''' flour 300 g and whole milk 100 g, 360 g after the loss, 90 g portions.
+    ''' </summary>
+    <Test>
+    Public Sub RecipeCompositionSumsTheIngredientsAndScalesByWeightAndPortion()
+        Dim items As New DataGridView With {.ColumnCount = 4}
+        items.Rows.Add("1", Nothing, "Flour", "300")
+        items.Rows.Add("3", Nothing, "Milk", "100")
+        Dim frm As New CompositionForm With {.cuf = "1,3", .TotalAmount = 400, .cue = 90, .ctV = 360, .ctU = items, .ctX = CompositionForm.ViewState.Recipe, .MdiParent = _shell}
+        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
+        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
+        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]qPKZL"))
+        frm.Show()
+        Dim protein As DataGridViewRow = Nutrient(frm.dgvProximates, "PROT")
+        Assert.That(CDec(protein.Cells(2).Value), [Is].EqualTo(9.4D * 3 + 3.3D))
+        Assert.That(CDec(protein.Cells(1).Value), [Is].EqualTo(8.75D))
+        Assert.That(CDec(protein.Cells(3).Value), [Is].EqualTo(7.875D))
+        Assert.That(frm.chartProximates.Series(0).Points.Single(Function(p) p.AxisLabel = "PROT").YValues(0), [Is].EqualTo(8.75))
+        Assert.That(frm.chartInorganics2.Series(0).Points.Single(Function(p) p.AxisLabel = "NA").YValues(0), [Is].EqualTo((3 * 3 + 43) * 90 / 360.0))
+        Assert.That(Edit(protein.Cells(1), "1"), [Is].False)
+        frm.Close()
+    End Sub
+
 End Class

@@ -104,15 +104,14 @@ Partial Public NotInheritable Class CompositionForm
         Return CType(CallByName((New NutritionPro.COFIDSDataSet()).Tables(tableName), "FoodIdColumn", CallType.Get), DataColumn).ColumnName
     End Function
 
-    ''' <summary>The first chart beside a grid shows its per 100 g column, a second one its per portion column.</summary>
+    ''' <summary>The charts beside a grid show its per 100 g column; a second chart (its name ending in 2) its per portion column.</summary>
     Private Sub ShowCharts(ByVal grid As DataGridView)
-        Dim column As Integer = 1
         For Each chart As DataVisualization.Charting.Chart In ChartsOf(CType(grid.Parent.Parent, SplitContainer).Panel2)
+            Dim column As Integer = If(chart.Name.EndsWith("2"), 3, 1)
             chart.Series(0).Points.Clear()
             For Each row As DataGridViewRow In grid.Rows
                 chart.Series(0).Points.AddXY(CStr(row.Cells(0).Value), Val(CStr(row.Cells(column).Value)))
             Next
-            column = 3
         Next
     End Sub
 
