@@ -13,6 +13,20 @@ Public Class MainContainer
             Text = Text & " (unlicensed)"
         End If
         tsslHelp.Text = "Ready"
+        NewRecipe()
+    End Sub
+
+    ''' <summary>
+    ''' Opens a new, empty recipe window.
+    ''' </summary>
+    Private Sub NewRecipe()
+        Dim recipe As New ___zalroto.MainForm()
+        recipe.MdiParent = Me
+        recipe.Show()
+    End Sub
+
+    Private Sub NewRecipe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewRecipeToolStripMenuItem.Click, NewRecipeToolStripButton.Click
+        NewRecipe()
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click

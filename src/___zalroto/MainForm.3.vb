@@ -7,16 +7,16 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub HandleFormClosing(ByVal e As Object, ByVal o As System.ComponentModel.CancelEventArgs)
         'validates the entered percentage (numeric, not negative and not above 100)
-        If Not BoolConverter.mox(LocaleHelper.mgp(deB, LocaleHelper.mfg), BoolConverter.mou) Then
+        If Not BoolConverter.mox(LocaleHelper.mgp(txtTaxAmount, LocaleHelper.mfg), BoolConverter.mou) Then
             DialogHelper.mlv(Placeholder.DecodeText("|PPTVQX" & ChrW(31) & "SPLL" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
-            ControlStateHelper.lzg(deB, ControlStateHelper.lzd)
-        ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deB, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deB, LocaleHelper.mfg), Sentinel63.Token63), Sentinel88.nue(100L, Sentinel88.Token88), Sentinel89.Token89) > 0 Then
+            ControlStateHelper.lzg(txtTaxAmount, ControlStateHelper.lzd)
+        ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(txtTaxAmount, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(txtTaxAmount, LocaleHelper.mfg), Sentinel63.Token63), Sentinel88.nue(100L, Sentinel88.Token88), Sentinel89.Token89) > 0 Then
             DialogHelper.mlv(Placeholder.DecodeText(""), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "i^SJZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
-            ControlStateHelper.lzg(deB, ControlStateHelper.lzd)
+            ControlStateHelper.lzg(txtTaxAmount, ControlStateHelper.lzd)
         Else
-            MessageHelper.mci(deA, Sentinel140.nys(ComputeAdjustedTotal(), Sentinel140.Token140), MessageHelper.mac)
+            MessageHelper.mci(txtAdjustedTotal, Sentinel140.nys(ComputeAdjustedTotal(), Sentinel140.Token140), MessageHelper.mac)
             ibr()
         End If
         _hasUnsavedChanges = True
@@ -24,14 +24,14 @@ Partial Public NotInheritable Class MainForm
 
     Private Function ComputeAdjustedTotal() As Decimal
         'returns the amount reduced by the entered percentage
-        Return Sentinel8.nna(NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(deL, LocaleHelper.mfg)), NumberParser.ndu) - NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(deL, LocaleHelper.mfg)), NumberParser.ndu) * NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(deB, LocaleHelper.mfg)), NumberParser.ndu) / 100.0, Sentinel8.Token8)
+        Return Sentinel8.nna(NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(txtTotal, LocaleHelper.mfg)), NumberParser.ndu) - NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(txtTotal, LocaleHelper.mfg)), NumberParser.ndu) * NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(txtTaxAmount, LocaleHelper.mfg)), NumberParser.ndu) / 100.0, Sentinel8.Token8)
     End Function
 
     Private Function ComputeTaxAmount() As Decimal
         'returns the percentage that corresponds to the entered value
         Dim result As Decimal
-        If NumberParser.ndw(LocaleHelper.mgp(deL, LocaleHelper.mfg), NumberParser.ndu) > 0.0 Then
-            result = Sentinel63.nrp(AppConstants.kae(100.0 - DecimalConverter.nea(Sentinel63.nrp(LocaleHelper.mgp(deA, LocaleHelper.mfg), Sentinel63.Token63), DecimalConverter.ndz) / NumberParser.ndw(LocaleHelper.mgp(deL, LocaleHelper.mfg), NumberParser.ndu) * 100.0, 2), Sentinel63.Token63)
+        If NumberParser.ndw(LocaleHelper.mgp(txtTotal, LocaleHelper.mfg), NumberParser.ndu) > 0.0 Then
+            result = Sentinel63.nrp(AppConstants.kae(100.0 - DecimalConverter.nea(Sentinel63.nrp(LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), Sentinel63.Token63), DecimalConverter.ndz) / NumberParser.ndw(LocaleHelper.mgp(txtTotal, LocaleHelper.mfg), NumberParser.ndu) * 100.0, 2), Sentinel63.Token63)
         Else
             result = 0D
         End If
@@ -40,21 +40,21 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub InitStatusBar(ByVal e As Object, ByVal o As System.EventArgs)
         MessageHelper.mci(Sentinel121.nxe(ItemCollectionAccess.mqp(My.Forms.MainContainer.StatusStripMain, ItemCollectionAccess.mqn), Placeholder.DecodeText("KLLSwZSO"), Sentinel121.Token121), Placeholder.DecodeText("zQKZM" & ChrW(31) & "YVQVLWZ[" & ChrW(31) & "HZVXWK" & ChrW(31) & "YPM" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ"), MessageHelper.mae)
-        ControlStateHelper.lzg(deA, ControlStateHelper.lzb)
+        ControlStateHelper.lzg(txtAdjustedTotal, ControlStateHelper.lzb)
     End Sub
 
     Private Sub ValidateAndClose(ByVal e As Object, ByVal o As System.ComponentModel.CancelEventArgs)
         'validates the entered value (numeric, not negative and not above the total)
-        If Not BoolConverter.mox(LocaleHelper.mgp(deA, LocaleHelper.mfg), BoolConverter.mou) Then
+        If Not BoolConverter.mox(LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), BoolConverter.mou) Then
             DialogHelper.mlv(Placeholder.DecodeText("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "QJRZMV\" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
-            ControlStateHelper.lzg(deA, ControlStateHelper.lzd)
-        ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deA, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(deA, LocaleHelper.mfg), Sentinel63.Token63), Sentinel63.nrp(LocaleHelper.mgp(deL, LocaleHelper.mfg), Sentinel63.Token63), Sentinel89.Token89) > 0 Then
+            ControlStateHelper.lzg(txtAdjustedTotal, ControlStateHelper.lzd)
+        ElseIf Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), Sentinel63.Token63), 0D, Sentinel89.Token89) < 0 Or Sentinel89.nug(Sentinel63.nrp(LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), Sentinel63.Token63), Sentinel63.nrp(LocaleHelper.mgp(txtTotal, LocaleHelper.mfg), Sentinel63.Token63), Sentinel89.Token89) > 0 Then
             DialogHelper.mlv(Placeholder.DecodeText("yVQVLWZ[" & ChrW(31) & "hZVXWK" & ChrW(31) & "RJLK" & ChrW(31) & "]Z" & ChrW(31) & "XMZ^KZM" & ChrW(31) & "KW^Q" & ChrW(31) & ChrW(15) & ChrW(31) & "^Q[" & ChrW(31) & "SZLL" & ChrW(16) & "ZNJ^S" & ChrW(31) & "KP" & ChrW(31) & "kPK^S" & ChrW(31) & "hZVXWK" & ChrW(17)), Placeholder.DecodeText("vQI^SV[" & ChrW(31) & "yVQVLWZ[" & ChrW(31) & "hZVXWK"), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
             CloseHandler.men(o, True, CloseHandler.mcr)
-            ControlStateHelper.lzg(deA, ControlStateHelper.lzd)
+            ControlStateHelper.lzg(txtAdjustedTotal, ControlStateHelper.lzd)
         Else
-            MessageHelper.mci(deB, Sentinel140.nys(ComputeTaxAmount(), Sentinel140.Token140), MessageHelper.mac)
+            MessageHelper.mci(txtTaxAmount, Sentinel140.nys(ComputeTaxAmount(), Sentinel140.Token140), MessageHelper.mac)
             ibr()
         End If
         _hasUnsavedChanges = True
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class MainForm
         _stateFlag = False
         Dim showLabel As Boolean = False
         Dim rowText As String = String.Empty
-        Dim grid As DataGridView = deN
+        Dim grid As DataGridView = dgvItems
         For rowIndex As Integer = 0 To RowCounter.mku(GridRowAccessor.mjo(grid, GridRowAccessor.mjn), RowCounter.mkf) - 1
             _stateFlag = CheckRecordExists(CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph))
             ApplyCellIcons(rowIndex, CellValueConverter.mpi(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v["), rowIndex, CellLocator.mkv), CellAccessor.moc), CellValueConverter.mph), BoolConverter.mox(NullValueHelper.mkz(_stateFlag, NullValueHelper.mky), BoolConverter.mov))
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class MainForm
         Dim infoReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
         Dim warningReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
         Dim toxicReader As OleDbDataReader = Connections.jwf(TextComposer.mma(Placeholder.DecodeText(""), os.nit(o, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
-        Dim grid As DataGridView = deN
+        Dim grid As DataGridView = dgvItems
 
         If CaseSensitivityDefaults.mjm(infoReader, CaseSensitivityDefaults.miv) Then
             infoImage = My.Resources.user_information
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub HandleLoad(ByVal e As Object, ByVal o As System.EventArgs)
-        Dim grid As DataGridView = deN
+        Dim grid As DataGridView = dgvItems
         If BoolConverter.mox(GridRowLookup.mpk(grid, GridRowLookup.mpj), BoolConverter.mot) Then
             DialogHelper.mlv(Placeholder.DecodeText("oSZ^LZ" & ChrW(31) & "LZSZ\K" & ChrW(31) & "^" & ChrW(31) & "I^SV[" & ChrW(31) & "vQXMZ[VZQK" & ChrW(17)), Placeholder.DecodeText("qP" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "lZSZ\KZ["), MessageBoxButtons.OK, MessageBoxIcon.Error, DialogHelper.mlu)
         Else

@@ -6,7 +6,7 @@ Namespace ___zalroto
 
         Private Sub PrepareGridRows()
             Dim result As DialogResult = DialogResult.Cancel
-            Dim grid As DataGridView = deN
+            Dim grid As DataGridView = dgvItems
 
             result = DialogHelper.mlv(CallInfoFactory.mlt(Placeholder.DecodeText("~MZ" & ChrW(31) & "FPJ" & ChrW(31) & "LJMZ" & ChrW(31) & "FPJ" & ChrW(31) & "H^QK" & ChrW(31) & "KP" & ChrW(31) & "MZRPIZ" & ChrW(31)), CellAccessor.mol(GridCellLocator.ndr(grid, 2, RowCounter.mku(GridRowLookup.mpk(grid, GridRowLookup.mpj), RowCounter.mjr), GridCellLocator.ndq), CellAccessor.moc).ToString(), Placeholder.DecodeText(ChrW(31) & "YMPR" & ChrW(31) & "KWZ" & ChrW(31) & "MZ\VOZ" & ChrW(0)), CallInfoFactory.mls), Placeholder.DecodeText(""), MessageBoxButtons.OKCancel, MessageBoxIcon.Question, DialogHelper.mlu)
 
@@ -33,18 +33,18 @@ Namespace ___zalroto
             Dim answer As DialogResult
             Dim overrideLights As Boolean = My.Settings.OverRideTrafficLights
 
-            If NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(deF, LocaleHelper.mfg)), NumberParser.ndu) = 0 Then
+            If NumberParser.ndw(AppConstants.jzy(LocaleHelper.mgp(txtServingSize, LocaleHelper.mfg)), NumberParser.ndu) = 0 Then
                 DialogHelper.mlv(Placeholder.DecodeText("fPJ" & ChrW(31) & "RJLK" & ChrW(31) & "LOZ\VYF" & ChrW(31) & "^" & ChrW(31) & "OPMKVPQ" & ChrW(31) & "LVEZ" & ChrW(31) & "]ZYPMZ" & ChrW(31) & "XZQZM^KVQX" & ChrW(31) & "SVRVKL" & ChrW(16) & "S^]ZSSVQX" & ChrW(31) & "MZOPMK" & ChrW(17)), Placeholder.DecodeText("rVLLVQX" & ChrW(31) & "oPMKVPQ" & ChrW(31) & "lVEZ"), MessageBoxButtons.OK, MessageBoxIcon.Hand, DialogHelper.mlu)
                 Return
             End If
 
-            If hzm() Then
+            If HasQuantityWarnings() Then
                 If DialogHelper.mlv(Placeholder.DecodeText(""), Placeholder.DecodeText("nJ^QKVKF" & ChrW(31) & "h^MQVQX"), MessageBoxButtons.OKCancel, MessageBoxIcon.Information, DialogHelper.mlu) = DialogResult.Cancel Then
                     Return
                 End If
             End If
 
-            If RowCounter.mku(deN, RowCounter.mjq) = 0 Then
+            If RowCounter.mku(dgvItems, RowCounter.mjq) = 0 Then
                 DialogHelper.mlv(Placeholder.DecodeText("kWVL" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "W^L" & ChrW(31) & "QP" & ChrW(31) & "VQXMZ[VZQKL" & ChrW(17)), Placeholder.DecodeText(""), MessageBoxButtons.OK, MessageBoxIcon.Asterisk, DialogHelper.mlu)
                 Return
             End If
@@ -64,10 +64,10 @@ Namespace ___zalroto
                 End If
 
                 LoadRecord()
-                ReservedModuleB.kaz(_dataSource, AppConstants._productInfo, StringConverter.mpm(AppConstants._cachedValue, StringConverter.Instance), Placeholder.DecodeText(""), Text, LocaleHelper.mgp(deF, LocaleHelper.mfg), LocaleHelper.mgp(deA, LocaleHelper.mfg), overrideLights)
+                ReservedModuleB.kaz(_dataSource, AppConstants._productInfo, StringConverter.mpm(AppConstants._cachedValue, StringConverter.Instance), Placeholder.DecodeText(""), Text, LocaleHelper.mgp(txtServingSize, LocaleHelper.mfg), LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), overrideLights)
 
                 Dim childWindow As New ChildForm
-                childWindow.Text = TextComposer.mma(Placeholder.DecodeText("mZOPMK" & ChrW(31) & "sVRVKL" & ChrW(31)), LocaleHelper.mgp(deM, LocaleHelper.mfg), TextComposer.mlz)
+                childWindow.Text = TextComposer.mma(Placeholder.DecodeText("mZOPMK" & ChrW(31) & "sVRVKL" & ChrW(31)), LocaleHelper.mgp(txtTitle, LocaleHelper.mfg), TextComposer.mlz)
                 childWindow.iey(formKey, Placeholder.DecodeText(""))
                 childWindow.MdiParent = MdiParent
                 childWindow.Show()
@@ -75,7 +75,7 @@ Namespace ___zalroto
         End Sub
 
         Private Sub ShowOptionsDialog()
-            If RowCounter.mku(deN, RowCounter.mjq) = 0 Then
+            If RowCounter.mku(dgvItems, RowCounter.mjq) = 0 Then
                 DialogHelper.mlv(Placeholder.DecodeText("kWVL" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "W^L" & ChrW(31) & "QP" & ChrW(31) & "VQXMZ[VZQKL" & ChrW(17)), Placeholder.DecodeText(""), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
                 Return
             End If
@@ -84,7 +84,7 @@ Namespace ___zalroto
             Dim names(0) As String
             names(0) = Placeholder.DecodeText("")
 
-            Dim grid As DataGridView = deN
+            Dim grid As DataGridView = dgvItems
             For index = 0 To RowCounter.mku(GridRowAccessor.mjo(grid, GridRowAccessor.mjn), RowCounter.mkf) - 1
                 ReDim Preserve names(index)
                 names(index) = CellAccessor.mol(GridCellLocator.ndr(grid, 0, index, GridCellLocator.ndq), CellAccessor.moc).ToString()
@@ -96,18 +96,18 @@ Namespace ___zalroto
             End If
 
             dgu = New OptionsDialog()
-            dgu.hjo(_recordVersion, showFull, Sentinel63.nrp(AppConstants.jzy(LocaleHelper.mgp(deA, LocaleHelper.mfg)), Sentinel63.Token63))
+            dgu.hjo(_recordVersion, showFull, Sentinel63.nrp(AppConstants.jzy(LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg)), Sentinel63.Token63))
             dgu.ShowDialog(Me)
         End Sub
 
         Private Sub OnFirstToolItemClick(sender As Object, e As EventArgs)
             MessageHelper.mci(Sentinel121.nxe(ItemCollectionAccess.mqp(My.Forms.MainContainer.StatusStripMain, ItemCollectionAccess.mqn), Placeholder.DecodeText("KLLSwZSO"), Sentinel121.Token121), Placeholder.DecodeText("zQKZM" & ChrW(31) & "^" & ChrW(31) & "KVKSZ" & ChrW(31) & "YPM" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ"), MessageHelper.mae)
-            ControlStateHelper.lzg(deM, ControlStateHelper.lzb)
+            ControlStateHelper.lzg(txtTitle, ControlStateHelper.lzb)
         End Sub
 
         Private Sub OnFirstFieldKeyDown(sender As Object, e As KeyEventArgs)
             If Sentinel116.nwu(e, Sentinel116.Token116) = Keys.Return Then
-                dez.Focus()
+                txtRevision.Focus()
             End If
         End Sub
 
@@ -117,12 +117,12 @@ Namespace ___zalroto
 
         Private Sub OnSecondToolItemClick(sender As Object, e As EventArgs)
             MessageHelper.mci(Sentinel121.nxe(ItemCollectionAccess.mqp(My.Forms.MainContainer.StatusStripMain, ItemCollectionAccess.mqn), Placeholder.DecodeText("KLLSwZSO"), Sentinel121.Token121), Placeholder.DecodeText("zQKZM" & ChrW(31) & "^" & ChrW(31) & "MZIVLVPQ" & ChrW(31) & "QJR]ZM" & ChrW(31) & "YPM" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ"), MessageHelper.mae)
-            ControlStateHelper.lzg(dez, ControlStateHelper.lzb)
+            ControlStateHelper.lzg(txtRevision, ControlStateHelper.lzb)
         End Sub
 
         Private Sub OnSecondFieldKeyDown(sender As Object, e As KeyEventArgs)
             If Sentinel116.nwu(e, Sentinel116.Token116) = Keys.Return Then
-                dey.Focus()
+                dtpDate.Focus()
             End If
         End Sub
 
@@ -200,20 +200,20 @@ Namespace ___zalroto
 
         Private Sub OnResetClicked(sender As Object, e As EventArgs)
             If ValidateInput() Then
-                DialogHelper.mlv(TextComposer.mma(LocaleHelper.mgp(deM, LocaleHelper.mfg), Placeholder.DecodeText(ChrW(31) & "L^IZ[" & ChrW(31) & "KP" & ChrW(31) & "[^K^]^LZ" & ChrW(17)), TextComposer.mlz), Placeholder.DecodeText("l^IZ["), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
+                DialogHelper.mlv(TextComposer.mma(LocaleHelper.mgp(txtTitle, LocaleHelper.mfg), Placeholder.DecodeText(ChrW(31) & "L^IZ[" & ChrW(31) & "KP" & ChrW(31) & "[^K^]^LZ" & ChrW(17)), TextComposer.mlz), Placeholder.DecodeText("l^IZ["), MessageBoxButtons.OK, MessageBoxIcon.Information, DialogHelper.mlu)
             Else
                 ConfirmDialog.mos(Placeholder.DecodeText("~" & ChrW(31) & "OMP]SZR" & ChrW(31) & "W^L" & ChrW(31) & "OMZIZQKZ[" & ChrW(31) & "KWVL" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "YMPR" & ChrW(31) & "L^IVQX" & ChrW(17) & ChrW(31) & "oSZ^LZ" & ChrW(31) & "\WZ\T" & ChrW(31) & "FPJ" & ChrW(31) & "W^IZ" & ChrW(31) & "ZQKZMZ[" & ChrW(31) & "^SS" & ChrW(31) & "MZNJVMZ[" & ChrW(31) & "VQYPMR^KVPQ"), Placeholder.DecodeText("mZ\VOZ" & ChrW(31) & "qPK" & ChrW(31) & "l^IZ["), MessageBoxButtons.YesNo, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button2, ConfirmDialog.mor)
             End If
         End Sub
 
         Private Sub OnValidateClicked2(sender As Object, e As EventArgs)
-            If hzm() Then
+            If HasQuantityWarnings() Then
                 If DialogHelper.mlv(Placeholder.DecodeText("lPRZ" & ChrW(31) & "VQXMZ[VZQKL" & ChrW(31) & "^MZ" & ChrW(31) & "RVLLVQX" & ChrW(31) & "HZVXWKL" & ChrW(17) & ChrW(31) & "|PQKVQJZ" & ChrW(0)), Placeholder.DecodeText("nJ^QKVKF" & ChrW(31) & "h^MQVQX"), MessageBoxButtons.OKCancel, MessageBoxIcon.Asterisk, DialogHelper.mlu) = DialogResult.Cancel Then
                     Return
                 End If
             End If
 
-            hyy()
+            SaveRecipe()
         End Sub
 
     End Class

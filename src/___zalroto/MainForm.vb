@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MainForm
     dgq.cJK = replaceMode
     If replaceMode Then
       dgq.Text = Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "MZOS^\Z" & ChrW(31)) &
-        deN.Item(Placeholder.DecodeText("yPP[q^RZ"), deN.CurrentRow.Index).Value
+        dgvItems.Item(Placeholder.DecodeText("yPP[q^RZ"), dgvItems.CurrentRow.Index).Value
       dgq.cKa.Text =
         Placeholder.DecodeText("{PJ]SZ" & ChrW(31) & "\SV\T" & ChrW(31) & "^Q" & ChrW(31) & "VQXMZ[VZQK" & ChrW(31) & "KP" & ChrW(31) & "JLZ" & ChrW(31) & "^L" & ChrW(31) & "^" & ChrW(31) & "MZOS^\ZRZQK")
     Else
@@ -22,9 +22,9 @@ Partial Public NotInheritable Class MainForm
 
   Private Function SumRowTotals() As Decimal
     Dim total As Decimal = 0D
-    For i As Integer = 0 To deN.Rows.Count - 1
-      If IsNumeric(deN.Item(3, i).Value) Then
-        total += deN.Item(3, i).Value
+    For i As Integer = 0 To dgvItems.Rows.Count - 1
+      If IsNumeric(dgvItems.Item(3, i).Value) Then
+        total += dgvItems.Item(3, i).Value
       End If
     Next
     Return total
@@ -36,11 +36,11 @@ Partial Public NotInheritable Class MainForm
     Dim answer As DialogResult = DialogResult.Yes
     Dim isValid As Boolean = True
     Dim i As Integer
-    If deN.IsCurrentCellDirty Then
-      deN.EndEdit()
+    If dgvItems.IsCurrentCellDirty Then
+      dgvItems.EndEdit()
       _hasUnsavedChanges = True
     End If
-    If deN.RowCount = 0 Then
+    If dgvItems.RowCount = 0 Then
       MessageBox.Show(Placeholder.DecodeText("kWZ" & ChrW(31) & "MZ\VOZ" & ChrW(31) & "VL" & ChrW(31) & "ZROKF" & ChrW(17)),
                       Placeholder.DecodeText("qP" & ChrW(31) & "[^K^" & ChrW(31) & "KP" & ChrW(31) & "LWPH"),
                       MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class MainForm
       isValid = ValidateInput()
     End If
     If isValid Then
-      With deN
+      With dgvItems
         If .Rows.Count > 0 Then
           For i = 0 To .Rows.Count - 1
             ReDim Preserve ids(i)
@@ -67,15 +67,15 @@ Partial Public NotInheritable Class MainForm
           Dim frm As New CompositionForm
           frm.SelectedIndex = .Rows.Count
           frm.cuf = Join(ids, Placeholder.DecodeText(ChrW(19)))
-          frm.TotalAmount = CDec(deL.Text)
-          frm.cue = CDec(AppConstants.jzy(deF.Text))
+          frm.TotalAmount = CDec(txtTotal.Text)
+          frm.cue = CDec(AppConstants.jzy(txtServingSize.Text))
           frm.Text = Placeholder.DecodeText("kPK^S" & ChrW(31) & "\PQKMV]JKVPQL" & ChrW(31) & "KP" & ChrW(31) & "mZ\VOZ" & ChrW(31) & ChrW(23)) &
-            deb.Text & Placeholder.DecodeText(ChrW(31)) & deM.Text & Placeholder.DecodeText("") & dez.Text & Placeholder.DecodeText(ChrW(22))
-          frm.ctV = CDec(AppConstants.jzy(deA.Text))
-          frm.ctT = CDec(AppConstants.jzy(deB.Text))
+            txtReference.Text & Placeholder.DecodeText(ChrW(31)) & txtTitle.Text & Placeholder.DecodeText("") & txtRevision.Text & Placeholder.DecodeText(ChrW(22))
+          frm.ctV = CDec(AppConstants.jzy(txtAdjustedTotal.Text))
+          frm.ctT = CDec(AppConstants.jzy(txtTaxAmount.Text))
           frm.ctS = det.Checked
           frm.MdiParent = MdiParent
-          frm.ctU = deN
+          frm.ctU = dgvItems
           frm.ctX = CompositionForm.ViewState.Recipe
           frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
           frm.cqk.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
@@ -98,13 +98,13 @@ Partial Public NotInheritable Class MainForm
       .Columns(1).Name = Placeholder.DecodeText("oZM\ZQK")
       .Columns(2).Name = Placeholder.DecodeText("yPP[q^RZ")
       .Columns(3).Name = Placeholder.DecodeText("pMVXVQ^Sh^KZM")
-      .Item(Placeholder.DecodeText("v{"), 0).Value = deN.Item(0, deN.CurrentRow.Index).Value
+      .Item(Placeholder.DecodeText("v{"), 0).Value = dgvItems.Item(0, dgvItems.CurrentRow.Index).Value
       .Item(Placeholder.DecodeText("oZM\ZQK"), 0).Value = Placeholder.DecodeText("")
-      .Item(Placeholder.DecodeText("yPP[q^RZ"), 0).Value = deN.Item(2, deN.CurrentRow.Index).Value.ToString
-      .Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), 0).Value = deN.Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), deN.CurrentRow.Index).Value
+      .Item(Placeholder.DecodeText("yPP[q^RZ"), 0).Value = dgvItems.Item(2, dgvItems.CurrentRow.Index).Value.ToString
+      .Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), 0).Value = dgvItems.Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), dgvItems.CurrentRow.Index).Value
     End With
-    frm.Text = Placeholder.DecodeText("Add Recipe") & deN.Item(2, deN.CurrentRow.Index).Value.ToString
-    frm.cuf = CStr(deN.Item(0, deN.CurrentRow.Index).Value)
+    frm.Text = Placeholder.DecodeText("Add Recipe") & dgvItems.Item(2, dgvItems.CurrentRow.Index).Value.ToString
+    frm.cuf = CStr(dgvItems.Item(0, dgvItems.CurrentRow.Index).Value)
     frm.cgK = 100
     frm.cue = 100
     frm.ctV = 100
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class MainForm
 
   Private Sub OnGridValueChanged(ByVal sender As Object,
                          ByVal e As DataGridViewCellEventArgs)
-    With deN
+    With dgvItems
       .Item(Placeholder.DecodeText("i^SJZ"), e.RowIndex).Value =
         CDbl(AppConstants.jzy(.Item(Placeholder.DecodeText("|PLKoZMtVSP"), e.RowIndex).Value)) *
         CDbl(AppConstants.jzy(.Item(Placeholder.DecodeText("nJ^QKVKF"), e.RowIndex).Value)) / 1000

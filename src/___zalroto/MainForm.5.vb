@@ -1,0 +1,239 @@
+Namespace ___zalroto
+Partial Public NotInheritable Class MainForm
+    Inherits Form
+
+    Friend WithEvents dgq As DialogForm
+    Friend WithEvents dgu As OptionsDialog
+
+    Private _inValueChanged As Boolean
+
+#Region " Handlers "
+
+    ''' <summary>
+    ''' Hands the grid's CellValueChanged on to OnGridValueChanged. Mono raises the event again for
+    ''' every value the handler sets, even an unchanged one, where .NET does not: the raises nested
+    ''' in the handler's own work are not handed on, so that it ends as it does under .NET.
+    ''' </summary>
+    Private Sub OnItemValueChanged(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs)
+        If _inValueChanged Then Return
+        _inValueChanged = True
+        Try
+            OnGridValueChanged(sender, e)
+        Finally
+            _inValueChanged = False
+        End Try
+    End Sub
+
+    Private Sub OnReplaceClick(ByVal sender As Object, ByVal e As EventArgs)
+        If dgvItems.CurrentRow Is Nothing Then
+            MessageBox.Show(Placeholder.DecodeText("oSZ^LZ" & ChrW(31) & "LZSZ\K" & ChrW(31) & "^" & ChrW(31) & "I^SV[" & ChrW(31) & "vQXMZ[VZQK" & ChrW(17)), Placeholder.DecodeText("qP" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "lZSZ\KZ["), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        ShowDetails(True)
+    End Sub
+
+    Private Sub OnDeclarationClick(ByVal sender As Object, ByVal e As EventArgs)
+        ShowOptionsDialog()
+    End Sub
+
+    ''' <summary>A custom report button opens the report of the file RefreshFileButtons gave it.</summary>
+    Private Sub OnReportClick(ByVal sender As Object, ByVal e As EventArgs)
+        OpenChildForm(DirectCast(sender, ToolStripButton).ToolTipText)
+    End Sub
+
+    ''' <summary>
+    ''' The food chosen in the picker: a new row of the recipe, or in replace mode the food of the
+    ''' current row (its quantity kept).
+    ''' </summary>
+    Private Sub OnFoodChosen(ByVal sender As Object, ByVal e As FoodItemEventArgs) Handles dgq.FoodChosen
+        Dim rowIndex As Integer
+        If e.ProteinSelectionAllowed AndAlso dgvItems.CurrentRow IsNot Nothing Then
+            rowIndex = dgvItems.CurrentRow.Index
+        Else
+            rowIndex = dgvItems.Rows.Add()
+            dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), rowIndex).Value = 0
+            dgvItems.Item(Placeholder.DecodeText("njv{"), rowIndex).Value = False
+        End If
+        dgvItems.Item(Placeholder.DecodeText("v["), rowIndex).Value = e.ID
+        dgvItems.Item(Placeholder.DecodeText("yPP[q^RZ"), rowIndex).Value = e.FoodName
+        Dim food As Object() = ReadFood(e.ID)
+        dgvItems.Item(Placeholder.DecodeText("pMVXVQ^Sh^KZM"), rowIndex).Value = food(0)
+        dgvItems.Item(Placeholder.DecodeText("|PLKoZMtVSP"), rowIndex).Value = food(1)
+        dgvItems.CurrentCell = dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), rowIndex)
+        _hasUnsavedChanges = True
+    End Sub
+
+#End Region
+
+#Region " Members "
+
+    ''' <summary>True when an ingredient of the recipe has no quantity.</summary>
+    Private Function HasQuantityWarnings() As Boolean
+        For Each row As DataGridViewRow In dgvItems.Rows
+            If Val(CStr(row.Cells(Placeholder.DecodeText("nJ^QKVKF")).Value & "")) = 0 Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
+    ''' <summary>True when another saved recipe has this title, revision and reference.</summary>
+    Private Function RecordExists() As Boolean
+        Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.RecipeConnectionString)
+        connection.Open()
+        Try
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT ID FROM Recipes WHERE Title = ? AND Revision = ? AND Reference = ? AND ID <> ?", connection)
+            command.Parameters.AddWithValue("?", txtTitle.Text)
+            command.Parameters.AddWithValue("?", txtRevision.Text)
+            command.Parameters.AddWithValue("?", txtReference.Text)
+            command.Parameters.AddWithValue("?", _recordVersion)
+            Return command.ExecuteScalar() IsNot Nothing
+        Finally
+            connection.Close()
+        End Try
+    End Function
+
+    ''' <summary>The quantity cells of the ingredients without a quantity are marked.</summary>
+    Private Sub iaz()
+        For Each row As DataGridViewRow In dgvItems.Rows
+            Dim cell As DataGridViewCell = row.Cells(Placeholder.DecodeText("nJ^QKVKF"))
+            If Val(CStr(cell.Value & "")) = 0 Then
+                cell.Style.BackColor = Color.MistyRose
+            Else
+                cell.Style.BackColor = Color.Empty
+            End If
+        Next
+    End Sub
+
+    ''' <summary>The recipe's value: the sum of its rows' values.</summary>
+    Private Sub ibs()
+        Dim total As Decimal = 0D
+        For Each row As DataGridViewRow In dgvItems.Rows
+            total += CDec(Val(CStr(row.Cells(Placeholder.DecodeText("i^SJZ")).Value & "")))
+        Next
+        ValueLabel.Text = Placeholder.DecodeText("i^SJZ") & " " & FormatNumber(total, 2)
+    End Sub
+
+    ''' <summary>After the adjusted total or its percentage was entered, the summary follows it.</summary>
+    Private Sub ibr()
+        UpdateSummaryLabels()
+    End Sub
+
+    ''' <summary>The number of ingredients and of portions (adjusted total over serving size).</summary>
+    Private Sub UpdateSummaryLabels()
+        Dim portions As String = "-"
+        If Val(txtServingSize.Text) > 0 Then
+            portions = FormatNumber(Val(txtAdjustedTotal.Text) / Val(txtServingSize.Text), 1)
+        End If
+        SummaryLabel.Text = dgvItems.Rows.Count & " ingredients, " & portions & " portions"
+    End Sub
+
+    ''' <summary>
+    ''' Sums the recipe's nutrients from its ingredients' COFIDS values per 100 g by their quantities
+    ''' and scales them to 100 g of the recipe as finished (the adjusted total), into _dataSource:
+    ''' Weight the adjusted total (g), Energy kcal, PL fat, TC total sugars, Sat saturates, Mono
+    ''' monounsaturates, Poly polyunsaturates (g) and Odd salt (g, sodium x 2.5). values gets the
+    ''' title, the same eight amounts as text (Value01 to Value08) and the ingredients' allergens.
+    ''' The only call passes False for both flags; what they switched is not known and they switch
+    ''' nothing here.
+    ''' </summary>
+    Private Sub ApplyNutritionValues(ByVal firstFlag As Boolean, ByVal secondFlag As Boolean, ByRef values As Connections.NutritionValues)
+        Dim sums(6) As Decimal
+        Dim allergens As String = String.Empty
+        Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
+        connection.Open()
+        Try
+            For Each row As DataGridViewRow In dgvItems.Rows
+                Dim id As Long = CLng(row.Cells(Placeholder.DecodeText("v[")).Value)
+                Dim grams As Decimal = CDec(Val(CStr(row.Cells(Placeholder.DecodeText("nJ^QKVKF")).Value & "")))
+                Dim per100g As Decimal() = ReadNutrients(connection, id)
+                For i As Integer = 0 To 6
+                    sums(i) += per100g(i) * grams / 100D
+                Next
+            Next
+        Finally
+            connection.Close()
+        End Try
+        For Each row As DataGridViewRow In dgvItems.Rows
+            allergens = Connections.jzi(CLng(row.Cells(Placeholder.DecodeText("v[")).Value), allergens)
+        Next
+
+        Dim weight As Decimal = CDec(Val(txtAdjustedTotal.Text))
+        Dim scale As Decimal = 0D
+        If weight > 0 Then scale = 100D / weight
+        _dataSource = New Connections.NutrientAmounts
+        _dataSource.Weight = weight
+        _dataSource.Energy = sums(0) * scale
+        _dataSource.PL = sums(1) * scale
+        _dataSource.TC = sums(2) * scale
+        _dataSource.Sat = sums(3) * scale
+        _dataSource.Mono = sums(4) * scale
+        _dataSource.Poly = sums(5) * scale
+        _dataSource.Odd = sums(6) * scale
+
+        values.Title = txtTitle.Text
+        values.Value01 = FormatNumber(_dataSource.Weight, 2)
+        values.Value02 = FormatNumber(_dataSource.Energy, 2)
+        values.Value03 = FormatNumber(_dataSource.PL, 2)
+        values.Value04 = FormatNumber(_dataSource.TC, 2)
+        values.Value05 = FormatNumber(_dataSource.Sat, 2)
+        values.Value06 = FormatNumber(_dataSource.Mono, 2)
+        values.Value07 = FormatNumber(_dataSource.Poly, 2)
+        values.Value08 = FormatNumber(_dataSource.Odd, 2)
+        values.Allergens = allergens
+    End Sub
+
+    ''' <summary>A food's energy, fat, sugars, saturates, mono- and polyunsaturates and salt per 100 g.</summary>
+    Private Shared Function ReadNutrients(ByVal connection As System.Data.OleDb.OleDbConnection, ByVal id As Long) As Decimal()
+        Dim result(6) As Decimal
+        Dim command As New System.Data.OleDb.OleDbCommand("SELECT KCALSValue, FATValue, TOTSUGValue, SATFODValue, MONOFODValue, POLYFODValue FROM Proximates WHERE " & Quoted("yPP[v[") & " = ?", connection)
+        command.Parameters.AddWithValue("?", id)
+        Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
+        If reader.Read() Then
+            Dim names() As String = {"KCALSValue", "FATValue", "TOTSUGValue", "SATFODValue", "MONOFODValue", "POLYFODValue"}
+            For i As Integer = 0 To 5
+                result(i) = CDec(Val(CStr(reader(names(i)) & "")))
+            Next
+        End If
+        reader.Close()
+        command = New System.Data.OleDb.OleDbCommand("SELECT NAValue FROM Inorganics WHERE " & Quoted("yPP[v[") & " = ?", connection)
+        command.Parameters.AddWithValue("?", id)
+        reader = command.ExecuteReader(CommandBehavior.Default)
+        If reader.Read() Then
+            result(6) = CDec(Val(CStr(reader("NAValue") & ""))) * 2.5D / 1000D
+        End If
+        reader.Close()
+        Return result
+    End Function
+
+    ''' <summary>A food's original water (per 100 g) and cost per kilo.</summary>
+    Private Shared Function ReadFood(ByVal id As Long) As Object()
+        Dim result() As Object = {0, 0}
+        Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
+        connection.Open()
+        Try
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT WATERValue FROM Proximates WHERE " & Quoted("yPP[v[") & " = ?", connection)
+            command.Parameters.AddWithValue("?", id)
+            Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
+            If reader.Read() Then result(0) = Val(CStr(reader("WATERValue") & ""))
+            reader.Close()
+            command = New System.Data.OleDb.OleDbCommand("SELECT " & Quoted("|PLKoZMtVSP") & " FROM Food WHERE " & Quoted("v{") & " = ?", connection)
+            command.Parameters.AddWithValue("?", id)
+            reader = command.ExecuteReader(CommandBehavior.Default)
+            If reader.Read() Then result(1) = Val(CStr(reader(Placeholder.DecodeText("|PLKoZMtVSP")) & ""))
+            reader.Close()
+        Finally
+            connection.Close()
+        End Try
+        Return result
+    End Function
+
+    ''' <summary>A column named by its hidden literal, quoted for SQL.</summary>
+    Friend Shared Function Quoted(ByVal literal As String) As String
+        Return """" & Placeholder.DecodeText(literal) & """"
+    End Function
+
+#End Region
+
+End Class
+End Namespace
