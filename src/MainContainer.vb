@@ -13,6 +13,8 @@ Public Class MainContainer
             Text = Text & " (unlicensed)"
         End If
         tsslHelp.Text = "Ready"
+        'the reports folder whose CustomReport files the recipe window shows as buttons
+        AppConstants._licenseKey = Application.StartupPath
         NewRecipe()
     End Sub
 

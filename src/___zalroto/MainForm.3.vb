@@ -97,7 +97,7 @@ Partial Public NotInheritable Class MainForm
         'reads the record and checks its values
         Dim reader As OleDbDataReader = Nothing
         Dim result As Boolean = False
-        reader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lzsz|k" & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "v{" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "vqqzm" & ChrW(31) & "upvq" & ChrW(31) & "yPP[`xMPJOL" & ChrW(31) & "pq" & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(31) & ChrW(2) & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "xMPJO|P[Z" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(2)), os.nit(e, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
+        reader = Connections.ExecuteReader(CallInfoFactory.mlt(Placeholder.DecodeText("lzsz|k" & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "v{" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "vqqzm" & ChrW(31) & "upvq" & ChrW(31) & "yPP[`xMPJOL" & ChrW(31) & "pq" & ChrW(31) & "yPP[" & ChrW(17) & "yPP[xMPJO" & ChrW(31) & ChrW(2) & ChrW(31) & "yPP[`xMPJOL" & ChrW(17) & "xMPJO|P[Z" & ChrW(31) & "hwzmz" & ChrW(31) & ChrW(23) & ChrW(23) & ChrW(23) & "yPP[" & ChrW(17) & "v{" & ChrW(22) & ChrW(2)), os.nit(e, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
         CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miw)
         If CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miv) Then
             If BoolConverter.mox(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(ObjectConverter.mpu(Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 58, False, Sentinel94.Token94Third), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 67, False, Sentinel94.Token94Fourth), ObjectConverter.mpq), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 51, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 153, False, Sentinel94.Token94), ObjectConverter.mps), Sentinel94.nuw(FieldAccessor.mfa(reader, Placeholder.DecodeText("v{"), FieldAccessor.mev), 155, False, Sentinel94.Token94), ObjectConverter.mps), BoolConverter.mov) Then
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class MainForm
         'checks the record table for the given id
         Dim reader As OleDbDataReader = Nothing
         Dim result As Boolean = True
-        reader = Connections.jwf(TextComposer.mma(Placeholder.DecodeText(""), os.nit(e, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
+        reader = Connections.ExecuteReader(TextComposer.mma(Placeholder.DecodeText(""), os.nit(e, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
         CaseSensitivityDefaults.mjm(reader, CaseSensitivityDefaults.miw)
         If ButtonChecker.moq(FieldAccessor.mfa(reader, Placeholder.DecodeText(""), FieldAccessor.mev), True, False, ButtonChecker.mom) Then
             result = False
@@ -126,9 +126,9 @@ Partial Public NotInheritable Class MainForm
         Dim warningImage As Image = My.Resources.blank
         Dim infoImage As Image = My.Resources.blank
         Dim statusImage As Image = My.Resources.blank
-        Dim infoReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
-        Dim warningReader As OleDbDataReader = Connections.jwf(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
-        Dim toxicReader As OleDbDataReader = Connections.jwf(TextComposer.mma(Placeholder.DecodeText(""), os.nit(o, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
+        Dim infoReader As OleDbDataReader = Connections.ExecuteReader(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
+        Dim warningReader As OleDbDataReader = Connections.ExecuteReader(CallInfoFactory.mlt(Placeholder.DecodeText("lZSZ\K" & ChrW(31) & "jLZMzQKZMZ[" & ChrW(19) & ChrW(31) & "iZMVYVZ[" & ChrW(31) & "ympr" & ChrW(31) & "yPP[" & ChrW(31) & "hwzmz" & ChrW(31) & "v[" & ChrW(31) & ChrW(2) & ChrW(31)), os.nit(o, os.nis), Placeholder.DecodeText(""), CallInfoFactory.mls), My.Settings.COFIDSConnectionString)
+        Dim toxicReader As OleDbDataReader = Connections.ExecuteReader(TextComposer.mma(Placeholder.DecodeText(""), os.nit(o, os.nis), TextComposer.mlz), My.Settings.COFIDSConnectionString)
         Dim grid As DataGridView = dgvItems
 
         If CaseSensitivityDefaults.mjm(infoReader, CaseSensitivityDefaults.miv) Then

@@ -7,6 +7,12 @@ Partial Public NotInheritable Class MainForm
 
     Private _inValueChanged As Boolean
 
+    ''' <summary>A new, empty recipe window, with a button for each custom report of the reports folder.</summary>
+    Public Sub New()
+        InitializeComponent()
+        RefreshFileButtons()
+    End Sub
+
 #Region " Handlers "
 
     ''' <summary>

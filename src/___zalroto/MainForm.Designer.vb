@@ -425,9 +425,10 @@ Partial Public NotInheritable Class MainForm
         '
         'rdoMetric
         '
-        Me.rdoMetric.AutoSize = True
+        Me.rdoMetric.AutoSize = False
         Me.rdoMetric.Checked = True
-        Me.rdoMetric.Location = New System.Drawing.Point(560, 36)
+        Me.rdoMetric.Location = New System.Drawing.Point(560, 35)
+        Me.rdoMetric.Size = New System.Drawing.Size(72, 17)
         Me.rdoMetric.Name = "rdoMetric"
         Me.rdoMetric.TabIndex = 8
         Me.rdoMetric.TabStop = True
@@ -436,15 +437,15 @@ Partial Public NotInheritable Class MainForm
         'UnitLabel
         '
         Me.UnitLabel.AutoSize = True
-        Me.UnitLabel.Location = New System.Drawing.Point(624, 37)
+        Me.UnitLabel.Location = New System.Drawing.Point(640, 37)
         Me.UnitLabel.Name = "UnitLabel"
         Me.UnitLabel.Text = "Unit"
         '
         'cboUnit
         '
-        Me.cboUnit.Location = New System.Drawing.Point(656, 34)
+        Me.cboUnit.Location = New System.Drawing.Point(672, 34)
         Me.cboUnit.Name = "cboUnit"
-        Me.cboUnit.Size = New System.Drawing.Size(80, 21)
+        Me.cboUnit.Size = New System.Drawing.Size(64, 21)
         Me.cboUnit.TabIndex = 9
         '
         'DescriptionLabel
