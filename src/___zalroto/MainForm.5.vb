@@ -192,7 +192,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>A food's energy, fat, sugars, saturates, mono- and polyunsaturates and salt per 100 g.</summary>
     Private Shared Function ReadNutrients(ByVal connection As System.Data.OleDb.OleDbConnection, ByVal id As Long) As Decimal()
         Dim result(6) As Decimal
-        Dim command As New System.Data.OleDb.OleDbCommand("SELECT KCALSValue, FATValue, TOTSUGValue, SATFODValue, MONOFODValue, POLYFODValue FROM Proximates WHERE " & Quoted("yPP[v[") & " = ?", connection)
+        Dim command As New System.Data.OleDb.OleDbCommand("SELECT KCALSValue, FATValue, TOTSUGValue, SATFODValue, MONOFODValue, POLYFODValue FROM Proximates WHERE FoodId = ?", connection)
         command.Parameters.AddWithValue("?", id)
         Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
         If reader.Read() Then
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class MainForm
             Next
         End If
         reader.Close()
-        command = New System.Data.OleDb.OleDbCommand("SELECT NAValue FROM Inorganics WHERE " & Quoted("yPP[v[") & " = ?", connection)
+        command = New System.Data.OleDb.OleDbCommand("SELECT NAValue FROM Inorganics WHERE FoodId = ?", connection)
         command.Parameters.AddWithValue("?", id)
         reader = command.ExecuteReader(CommandBehavior.Default)
         If reader.Read() Then
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class MainForm
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
         connection.Open()
         Try
-            Dim command As New System.Data.OleDb.OleDbCommand("SELECT WATERValue FROM Proximates WHERE " & Quoted("yPP[v[") & " = ?", connection)
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT WATERValue FROM Proximates WHERE FoodId = ?", connection)
             command.Parameters.AddWithValue("?", id)
             Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
             If reader.Read() Then result(0) = Val(CStr(reader("WATERValue") & ""))
