@@ -258,7 +258,7 @@ Public Class RecipeWindowTests
             Assert.That(answers.Shown.Count, [Is].EqualTo(1), "no ingredients")
         End Using
         Pick(_recipe.AddToolStripButton, "Milk, whole")
-        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & TestDatabase.File("COFIDS"))
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & TestDatabase.File("COFIDS") & ";Journal Mode=Default")
             connection.Open()
             Dim command As New Mono.Data.Sqlite.SqliteCommand("UPDATE Food SET RecipeId = " & pastry & " WHERE " & MainForm.Quoted("v{") & " = 13", connection)
             command.ExecuteNonQuery()
