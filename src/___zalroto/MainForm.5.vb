@@ -59,6 +59,7 @@ Partial Public NotInheritable Class MainForm
             rowIndex = dgvItems.Rows.Add()
             dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), rowIndex).Value = 0
             dgvItems.Item(Placeholder.DecodeText("njv{"), rowIndex).Value = False
+            dgvItems.Item(Placeholder.DecodeText("v\PQL"), rowIndex).Value = My.Resources.blank
         End If
         dgvItems.Item(Placeholder.DecodeText("v["), rowIndex).Value = e.ID
         dgvItems.Item(Placeholder.DecodeText("yPP[q^RZ"), rowIndex).Value = e.FoodName
