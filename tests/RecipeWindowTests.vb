@@ -132,20 +132,23 @@ Public Class RecipeWindowTests
     End Sub
 
     <Test, SetCulture("en-GB")>
-    Public Sub NutrientsAreSummedByQuantityPer100gOfTheAdjustedTotal()
+    Public Sub NutrientsAreSummedByQuantityAndScaledByTheAdjustedTotal()
         Pick(_recipe.AddToolStripButton, "Flour", "Milk, whole")
         Assert.That(CDbl(Cell(_recipe, "pMVXVQ^Sh^KZM", 0)), [Is].EqualTo(14.0))
         _recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 0).Value = 300
         _recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 1).Value = 100
         _recipe.txtAdjustedTotal.Text = "360"
-        CallPrivate(_recipe, "LoadRecord")
+        Dim args() As Object = {False, False, New Connections.NutritionValues()}
+        CallPrivate(_recipe, "ApplyNutritionValues", args)
         Dim amounts As Connections.NutrientAmounts = CType(_recipe.GetType().GetField("_dataSource", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(_recipe), Connections.NutrientAmounts)
-        Assert.That(amounts.Weight, [Is].EqualTo(360D))
-        Assert.That(amounts.Energy, [Is].EqualTo((341D * 3 + 64D) / 3.6D).Within(0.0001D))
-        Assert.That(amounts.PL, [Is].EqualTo((1.3D * 3 + 3.6D) / 3.6D).Within(0.0001D))
-        Assert.That(amounts.TC, [Is].EqualTo((1.5D * 3 + 4.6D) / 3.6D).Within(0.0001D))
-        Assert.That(amounts.Sat, [Is].EqualTo((0.2D * 3 + 2.3D) / 3.6D).Within(0.0001D))
-        Assert.That(amounts.Odd, [Is].EqualTo((3D * 3 + 43D) * 2.5D / 1000D / 3.6D).Within(0.0001D))
+        Assert.That(amounts.Weight, [Is].EqualTo(400D))
+        Assert.That(amounts.Energy, [Is].EqualTo(341D * 3 + 64D))
+        Assert.That(amounts.PL, [Is].EqualTo(1.3D * 3 + 3.6D))
+        Assert.That(amounts.TC, [Is].EqualTo(1.5D * 3 + 4.6D))
+        Assert.That(amounts.Sat, [Is].EqualTo(0.2D * 3 + 2.3D))
+        Assert.That(amounts.Odd, [Is].EqualTo((3D * 3 + 43D) * 2.5D / 1000D))
+        Dim values As Connections.NutritionValues = CType(args(2), Connections.NutritionValues)
+        Assert.That(values.Value02, [Is].EqualTo(FormatNumber((341D * 3 + 64D) / 3.6D, 2)))
     End Sub
 
     <Test>

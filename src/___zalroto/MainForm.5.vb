@@ -136,24 +136,27 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Sums the recipe's nutrients from its ingredients' COFIDS values per 100 g by their quantities
-    ''' and scales them to 100 g of the recipe as finished (the adjusted total), into _dataSource:
-    ''' Weight the adjusted total (g), Energy kcal, PL fat, TC total sugars, Sat saturates, Mono
-    ''' monounsaturates, Poly polyunsaturates (g) and Odd salt (g, sodium x 2.5). values gets the
-    ''' title, the same eight amounts as text (Value01 to Value08) and the ingredients' allergens.
-    ''' The only call passes False for both flags; what they switched is not known and they switch
-    ''' nothing here.
+    ''' Sums the recipe's nutrients from its ingredients' COFIDS values per 100 g by their quantities.
+    ''' _dataSource gets the recipe's totals, which ReservedModuleB.kaz scales by the adjusted total it
+    ''' is passed: Weight the ingredients' weight (g), Energy kcal, PL fat, TC total sugars, Sat
+    ''' saturates, Mono monounsaturates, Poly polyunsaturates (g) and Odd salt (g, sodium x 2.5).
+    ''' values gets the title, per 100 g of the recipe as finished (scaled by the adjusted total) the
+    ''' adjusted total and the seven amounts as text (Value01 to Value08), and the ingredients'
+    ''' allergens. The only call passes False for both flags; what they switched is not known and
+    ''' they switch nothing here.
     ''' </summary>
     Private Sub ApplyNutritionValues(ByVal firstFlag As Boolean, ByVal secondFlag As Boolean, ByRef values As Connections.NutritionValues)
         Dim sums(6) As Decimal
+        Dim grams As Decimal
         Dim allergens As String = String.Empty
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
+        _dataSource = New Connections.NutrientAmounts
         connection.Open()
         Try
             For Each row As DataGridViewRow In dgvItems.Rows
-                Dim id As Long = CLng(row.Cells(Placeholder.DecodeText("v[")).Value)
-                Dim grams As Decimal = CDec(Val(CStr(row.Cells(Placeholder.DecodeText("nJ^QKVKF")).Value & "")))
-                Dim per100g As Decimal() = ReadNutrients(connection, id)
+                grams = CDec(Val(CStr(row.Cells(Placeholder.DecodeText("nJ^QKVKF")).Value & "")))
+                _dataSource.Weight += grams
+                Dim per100g As Decimal() = ReadNutrients(connection, CLng(row.Cells(Placeholder.DecodeText("v[")).Value))
                 For i As Integer = 0 To 6
                     sums(i) += per100g(i) * grams / 100D
                 Next
@@ -164,29 +167,26 @@ Partial Public NotInheritable Class MainForm
         For Each row As DataGridViewRow In dgvItems.Rows
             allergens = Connections.jzi(CLng(row.Cells(Placeholder.DecodeText("v[")).Value), allergens)
         Next
+        _dataSource.Energy = sums(0)
+        _dataSource.PL = sums(1)
+        _dataSource.TC = sums(2)
+        _dataSource.Sat = sums(3)
+        _dataSource.Mono = sums(4)
+        _dataSource.Poly = sums(5)
+        _dataSource.Odd = sums(6)
 
         Dim weight As Decimal = CDec(Val(txtAdjustedTotal.Text))
         Dim scale As Decimal = 0D
         If weight > 0 Then scale = 100D / weight
-        _dataSource = New Connections.NutrientAmounts
-        _dataSource.Weight = weight
-        _dataSource.Energy = sums(0) * scale
-        _dataSource.PL = sums(1) * scale
-        _dataSource.TC = sums(2) * scale
-        _dataSource.Sat = sums(3) * scale
-        _dataSource.Mono = sums(4) * scale
-        _dataSource.Poly = sums(5) * scale
-        _dataSource.Odd = sums(6) * scale
-
         values.Title = txtTitle.Text
-        values.Value01 = FormatNumber(_dataSource.Weight, 2)
-        values.Value02 = FormatNumber(_dataSource.Energy, 2)
-        values.Value03 = FormatNumber(_dataSource.PL, 2)
-        values.Value04 = FormatNumber(_dataSource.TC, 2)
-        values.Value05 = FormatNumber(_dataSource.Sat, 2)
-        values.Value06 = FormatNumber(_dataSource.Mono, 2)
-        values.Value07 = FormatNumber(_dataSource.Poly, 2)
-        values.Value08 = FormatNumber(_dataSource.Odd, 2)
+        values.Value01 = FormatNumber(weight, 2)
+        values.Value02 = FormatNumber(sums(0) * scale, 2)
+        values.Value03 = FormatNumber(sums(1) * scale, 2)
+        values.Value04 = FormatNumber(sums(2) * scale, 2)
+        values.Value05 = FormatNumber(sums(3) * scale, 2)
+        values.Value06 = FormatNumber(sums(4) * scale, 2)
+        values.Value07 = FormatNumber(sums(5) * scale, 2)
+        values.Value08 = FormatNumber(sums(6) * scale, 2)
         values.Allergens = allergens
     End Sub
 
