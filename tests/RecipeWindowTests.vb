@@ -33,8 +33,9 @@ Public Class RecipeWindowTests
         Return target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, args)
     End Function
 
-    ''' <summary>Raises the field's Validating event; True when the entry was refused.</summary>
+    ''' <summary>Enters the field, types the text and raises its Validating event; True when the entry was refused.</summary>
     Private Shared Function Refused(ByVal field As Control, ByVal text As String) As Boolean
+        CallPrivate(field, "OnEnter", EventArgs.Empty)
         field.Text = text
         Dim e As New System.ComponentModel.CancelEventArgs()
         CallPrivate(field, "OnValidating", e)
@@ -200,6 +201,19 @@ Public Class RecipeWindowTests
             Assert.That(answers.Shown.Count, [Is].EqualTo(1))
         End Using
         Assert.That(_shell.MdiChildren, [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub UntouchedWindowClosesUnasked()
+        ' Closing validates every field under Mono; an untouched window still closes unasked.
+        Using answers As New DialogAnswerer()
+            _recipe.Close()
+            Assert.That(answers.Shown, [Is].Empty)
+        End Using
+        Assert.That(_shell.MdiChildren, [Is].Empty)
+        ' OnFormClosed stores the recipe under a lost (empty) setting name: the exception it raises
+        ' leaves the shell's MDI state broken, and the next window can't be opened.
+        Assert.Throws(Of ArgumentException)(Sub() _shell.NewRecipeToolStripButton.PerformClick())
     End Sub
 
     <Test>

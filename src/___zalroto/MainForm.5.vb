@@ -6,6 +6,7 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents dgu As OptionsDialog
 
     Private _inValueChanged As Boolean
+    Private ReadOnly _enteredFields As New List(Of Control)
 
     ''' <summary>A new, empty recipe window, with a button for each custom report of the reports folder.</summary>
     Public Sub New()
@@ -28,6 +29,26 @@ Partial Public NotInheritable Class MainForm
         Finally
             _inValueChanged = False
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Mono validates every field of the window as it closes (Form.WmClose calls ValidateChildren),
+    ''' where .NET validates only the field whose focus is leaving: the two Validating handlers, which
+    ''' mark the recipe changed, are handed a field only when it was entered since it was last
+    ''' validated, so that closing asks to save only as it does under .NET.
+    ''' </summary>
+    Private Sub OnFieldEnter(ByVal sender As Object, ByVal e As EventArgs)
+        If Not _enteredFields.Contains(DirectCast(sender, Control)) Then _enteredFields.Add(DirectCast(sender, Control))
+    End Sub
+
+    Private Sub OnFieldValidating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+        If Not _enteredFields.Remove(DirectCast(sender, Control)) Then Return
+        If sender Is txtTaxAmount Then
+            HandleFormClosing(sender, e)
+        Else
+            ValidateAndClose(sender, e)
+        End If
+        If e.Cancel Then _enteredFields.Add(DirectCast(sender, Control))
     End Sub
 
     Private Sub OnReplaceClick(ByVal sender As Object, ByVal e As EventArgs)

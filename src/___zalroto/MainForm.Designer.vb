@@ -655,9 +655,11 @@ Partial Public NotInheritable Class MainForm
         AddHandler Me.txtReference.TextChanged, AddressOf Me.OnThirdFieldChanged
         AddHandler Me.txtDescription.TextChanged, AddressOf Me.OnFourthFieldChanged
         AddHandler Me.txtTaxAmount.Enter, AddressOf Me.ConfigureStatusItem
-        AddHandler Me.txtTaxAmount.Validating, AddressOf Me.HandleFormClosing
+        AddHandler Me.txtTaxAmount.Enter, AddressOf Me.OnFieldEnter
+        AddHandler Me.txtTaxAmount.Validating, AddressOf Me.OnFieldValidating
         AddHandler Me.txtAdjustedTotal.Enter, AddressOf Me.InitStatusBar
-        AddHandler Me.txtAdjustedTotal.Validating, AddressOf Me.ValidateAndClose
+        AddHandler Me.txtAdjustedTotal.Enter, AddressOf Me.OnFieldEnter
+        AddHandler Me.txtAdjustedTotal.Validating, AddressOf Me.OnFieldValidating
     End Sub
 
     Friend WithEvents Ig As System.Windows.Forms.ToolStrip
