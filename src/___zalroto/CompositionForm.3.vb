@@ -6,7 +6,7 @@ Partial Public NotInheritable Class CompositionForm
         Dim sql As String
         Dim reader As OleDb.OleDbDataReader
 
-        With cpY
+        With dgvInformation
             .SuspendLayout()
             .Rows.Clear()
             .Rows.Add(11)
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class CompositionForm
 
         If reader.HasRows Then
             While reader.Read()
-                With Me.cpY
+                With Me.dgvInformation
                     .Item(1, 0).Value = reader(Placeholder.DecodeText("")).ToString()
                     .Item(1, 1).Value = reader(Placeholder.DecodeText("yPP[q^RZ")).ToString()
                     .Item(1, 2).Value = reader(Placeholder.DecodeText("{ZL\MVOKVPQ")).ToString()
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class CompositionForm
         End If
 
         reader.Close()
-        cpY.ResumeLayout()
+        dgvInformation.ResumeLayout()
 
         _isLoading = False
         _isLoaded = True
