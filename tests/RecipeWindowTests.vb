@@ -211,9 +211,12 @@ Public Class RecipeWindowTests
             Assert.That(answers.Shown, [Is].Empty)
         End Using
         Assert.That(_shell.MdiChildren, [Is].Empty)
-        ' OnFormClosed stores the recipe under a lost (empty) setting name: the exception it raises
-        ' leaves the shell's MDI state broken, and the next window can't be opened.
-        Assert.Throws(Of ArgumentException)(Sub() _shell.NewRecipeToolStripButton.PerformClick())
+        _shell.NewRecipeToolStripButton.PerformClick()
+        Assert.That(_shell.MdiChildren.Length, [Is].EqualTo(1), "the shell still opens windows")
+        ' OnFormClosed stores the recipe under a lost (empty) setting name, and fails there.
+        Dim closed As Reflection.MethodInfo = GetType(MainForm).GetMethod("OnFormClosed", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(Object), GetType(FormClosedEventArgs)}, Nothing)
+        Dim failure As Exception = Assert.Catch(Sub() closed.Invoke(_shell.ActiveMdiChild, {Nothing, Nothing})).InnerException
+        Assert.That(failure, [Is].InstanceOf(Of System.Configuration.SettingsPropertyNotFoundException))
     End Sub
 
     <Test>

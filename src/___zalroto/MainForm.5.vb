@@ -51,6 +51,19 @@ Partial Public NotInheritable Class MainForm
         If e.Cancel Then _enteredFields.Add(DirectCast(sender, Control))
     End Sub
 
+    ''' <summary>
+    ''' Hands FormClosed on to OnFormClosed, which stores the recipe under a setting whose name is
+    ''' lost (an empty literal) and so raises SettingsPropertyNotFoundException. Under Mono that
+    ''' exception, escaping the window's close half-way, leaves the shell's MDI client and every later
+    ''' dialog of the program broken; it is caught here, so that only the store is lost.
+    ''' </summary>
+    Private Sub OnWindowClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Try
+            OnFormClosed(sender, e)
+        Catch ex As System.Configuration.SettingsPropertyNotFoundException
+        End Try
+    End Sub
+
     Private Sub OnReplaceClick(ByVal sender As Object, ByVal e As EventArgs)
         If dgvItems.CurrentRow Is Nothing Then
             MessageBox.Show(Placeholder.DecodeText("oSZ^LZ" & ChrW(31) & "LZSZ\K" & ChrW(31) & "^" & ChrW(31) & "I^SV[" & ChrW(31) & "vQXMZ[VZQK" & ChrW(17)), Placeholder.DecodeText("qP" & ChrW(31) & "vQXMZ[VZQK" & ChrW(31) & "lZSZ\KZ["), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -627,7 +627,7 @@ Partial Public NotInheritable Class MainForm
         AddHandler Me.Activated, AddressOf Me.OnToolStripLoad
         AddHandler Me.Deactivate, AddressOf Me.OnToolStripItemLoad
         AddHandler Me.FormClosing, AddressOf Me.OnFormClosing
-        AddHandler Me.FormClosed, AddressOf Me.OnFormClosed
+        AddHandler Me.FormClosed, AddressOf Me.OnWindowClosed
         AddHandler Me.AddToolStripButton.Click, AddressOf Me.OnFilterToggled
         AddHandler Me.ReplaceToolStripButton.Click, AddressOf Me.OnReplaceClick
         AddHandler Me.RemoveToolStripButton.Click, AddressOf Me.HandleLoad
