@@ -19,7 +19,9 @@ Public Class CompositionTests
 
     <TearDown>
     Public Sub CloseProgram()
-        _shell.Close()
+        Using New DialogAnswerer(DialogResult.No, DialogResult.No)
+            _shell.Close()
+        End Using
     End Sub
 
     ''' <summary>Food List menu, then a double click on the food's row header; answers the tabs' load messages.</summary>
@@ -107,19 +109,38 @@ Public Class CompositionTests
     End Sub
 
     ''' <summary>
-    ''' The recipe view as SaveRecipe opens it (the recipe window itself is not in the build yet):
-    ''' flour 300 g and whole milk 100 g, 360 g after the loss, 90 g portions.
+    ''' The recipe window at the program's start: flour 300 g and whole milk 100 g, a 10 % loss
+    ''' (360 g), 90 g portions. Its save stores the recipe, then stops at the items' lost column names;
+    ''' the Composition button then opens the saved recipe's composition.
     ''' </summary>
     <Test>
     Public Sub RecipeCompositionSumsTheIngredientsAndScalesByWeightAndPortion()
-        Dim items As New DataGridView With {.ColumnCount = 4}
-        items.Rows.Add("1", Nothing, "Flour", "300")
-        items.Rows.Add("3", Nothing, "Milk", "100")
-        Dim frm As New CompositionForm With {.cuf = "1,3", .TotalAmount = 400, .cue = 90, .ctV = 360, .ctU = items, .ctX = CompositionForm.ViewState.Recipe, .MdiParent = _shell}
-        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]vQYPMR^KVPQ"))
-        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]y^\KPML"))
-        frm.tabControlInfo.TabPages.RemoveByKey(Placeholder.DecodeText("K^]qPKZL"))
-        frm.Show()
+        Dim recipe As MainForm = _shell.MdiChildren.OfType(Of MainForm)().Single()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each picker As DialogForm In Application.OpenForms.OfType(Of DialogForm)().Where(Function(f) f.Visible).ToList()
+                                       timer.Stop()
+                                       For Each name As String In {"Flour", "Milk, whole"}
+                                           picker.FindTextBox.Text = name
+                                           picker.cJU.PerformClick()
+                                       Next
+                                       picker.Close()
+                                   Next
+                               End Sub
+        timer.Start()
+        recipe.AddToolStripButton.PerformClick()
+        timer.Dispose()
+        recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 0).Value = 300
+        recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 1).Value = 100
+        recipe.txtTaxAmount.Text = "10"
+        recipe.txtServingSize.Text = "90"
+        recipe.txtTitle.Text = "Scones"
+        recipe.txtReference.Text = "SC-1"
+        Assert.Throws(Of ArgumentOutOfRangeException)(Sub() recipe.SaveToolStripButton.PerformClick())
+        recipe.CompositionToolStripButton.PerformClick()
+
+        Dim frm As CompositionForm = _shell.MdiChildren.OfType(Of CompositionForm)().Single()
+        Assert.That(frm.tabControlInfo.TabPages.Count, [Is].EqualTo(14))
         Dim protein As DataGridViewRow = Nutrient(frm.dgvProximates, "PROT")
         Assert.That(CDec(protein.Cells(2).Value), [Is].EqualTo(9.4D * 3 + 3.3D))
         Assert.That(CDec(protein.Cells(1).Value), [Is].EqualTo(8.75D))

@@ -26,7 +26,7 @@ Partial Public NotInheritable Class CompositionForm
     Private _idList As String
     Private _selectedKey As String = String.Empty
 
-    ''' <summary>The food ids shown, joined by commas.</summary>
+    ''' <summary>The food ids shown, joined by the separator SaveRecipe joins them with.</summary>
     Friend Property cuf() As String
         Get
             Return _idList
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class CompositionForm
             If table.Columns.Contains(column.ColumnName & "Value") Then fields.Add(column.ColumnName)
         Next
         Dim totals(fields.Count - 1) As Decimal
-        Dim ids() As String = Split(_idList, ",")
+        Dim ids() As String = Split(_idList, Placeholder.DecodeText(ChrW(19)))
         For i As Integer = 0 To ids.Length - 1
             Dim quantity As Decimal = If(ctU Is Nothing, TotalAmount, CDec(ctU.Item(3, i).Value))
             Dim values() As Object = Connections.ReadCompositionValues(table.TableName, FoodIdColumn(table.TableName), CLng(ids(i)), fields)
