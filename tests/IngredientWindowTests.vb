@@ -1,5 +1,6 @@
 ''' <summary>
-''' The ingredient window (DataGridForm), opened as MainForm.OpenRecipeEditor opens it.
+''' The ingredient window (DataGridForm), opened from the program's start: a double-click on an
+''' ingredient of the recipe window (MainForm.OpenRecipeEditor).
 ''' </summary>
 <TestFixture>
 Public Class IngredientWindowTests
@@ -7,37 +8,54 @@ Public Class IngredientWindowTests
     Private _shell As MainContainer
 
     <SetUp>
-    Public Sub SetUp()
+    Public Sub OpenTheProgram()
         TestDatabase.Reset()
         My.Settings.UseAOACFibre = False
-        _shell = New MainContainer()
+        Dim app As New My.MyApplication()
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        _shell = DirectCast(GetType(My.MyApplication).GetProperty("MainForm", flags).GetValue(app), MainContainer)
         _shell.Show()
+        Application.DoEvents()
     End Sub
 
     <TearDown>
-    Public Sub TearDown()
-        _shell.Close()
+    Public Sub CloseTheProgram()
         My.Settings.UseAOACFibre = False
+        Using New DialogAnswerer(DialogResult.No, DialogResult.No, DialogResult.No, DialogResult.No)
+            _shell.Close()
+        End Using
     End Sub
 
-    ''' <summary>The window for one food, as a double-click on its row of a recipe opens it.</summary>
-    Private Function OpenIngredient(ByVal foodId As Integer) As DataGridForm
-        Dim frm As New DataGridForm
-        frm.cuf = CStr(foodId)
-        frm.cgK = 100
-        frm.cue = 100
-        frm.ctV = 100
-        frm.cgN = 1
-        frm.MdiParent = _shell
-        frm.htd(False, False)
-        frm.hsn()
-        frm.Show()
-        Return frm
+    ''' <summary>
+    ''' Picks the food into the recipe window the program opens at its start and double-clicks its
+    ''' row: the ingredient window that opens.
+    ''' </summary>
+    Private Function OpenIngredient(ByVal foodName As String) As DataGridForm
+        Dim recipe As MainForm = _shell.MdiChildren.OfType(Of MainForm)().First()
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each picker As DialogForm In Application.OpenForms.OfType(Of DialogForm)().ToList()
+                                       If picker.Visible Then
+                                           timer.Stop()
+                                           picker.FindTextBox.Text = foodName
+                                           picker.cJU.PerformClick()
+                                           picker.Close()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        recipe.AddToolStripButton.PerformClick()
+        timer.Dispose()
+        Dim grid As DataGridView = recipe.dgvItems
+        grid.CurrentCell = grid.Item(2, grid.Rows.Count - 1)
+        grid.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(grid, {New DataGridViewCellEventArgs(2, grid.CurrentRow.Index)})
+        Return _shell.MdiChildren.OfType(Of DataGridForm)().Last()
     End Function
 
     <Test>
     Public Sub IngredientShowsItsNutrients()
-        Dim frm As DataGridForm = OpenIngredient(4)
+        Dim frm As DataGridForm = OpenIngredient("Cheddar")
         With frm.NutrientGrid
             Assert.That(.Rows.Count, [Is].EqualTo(43))
             Assert.That(.Item(2, 1).Value, [Is].EqualTo(1725D))
@@ -51,26 +69,26 @@ Public Class IngredientWindowTests
 
     <Test>
     Public Sub FibreRowFollowsTheAOACSetting()
-        Assert.That(OpenIngredient(1).NutrientGrid.Item(2, 11).Value, [Is].EqualTo(3.1D))
+        Assert.That(OpenIngredient("Flour, wheat").NutrientGrid.Item(2, 11).Value, [Is].EqualTo(3.1D))
         My.Settings.UseAOACFibre = True
-        Assert.That(OpenIngredient(1).NutrientGrid.Item(2, 11).Value, [Is].EqualTo(3.6D))
+        Assert.That(OpenIngredient("Flour, wheat").NutrientGrid.Item(2, 11).Value, [Is].EqualTo(3.6D))
     End Sub
 
     <Test>
     Public Sub ReferenceIntakesStopAtALostColumnName()
-        Dim frm As DataGridForm = OpenIngredient(4)
+        Dim frm As DataGridForm = OpenIngredient("Cheddar")
         Assert.That(Sub() frm.ReferenceIntakesButton.PerformClick(), Throws.InstanceOf(Of ArgumentException))
     End Sub
 
     <Test>
     Public Sub NutrientProfileStopsAtALostColumnName()
-        Dim frm As DataGridForm = OpenIngredient(4)
+        Dim frm As DataGridForm = OpenIngredient("Cheddar")
         Assert.That(Sub() frm.ProfileButton.PerformClick(), Throws.InstanceOf(Of ArgumentException))
     End Sub
 
     <Test>
     Public Sub ReportAndUnlicensedNotice()
-        Dim frm As DataGridForm = OpenIngredient(4)
+        Dim frm As DataGridForm = OpenIngredient("Cheddar")
         frm.ReportButton.PerformClick()
         Assert.That(_shell.MdiChildren.OfType(Of ChildForm)().Count(), [Is].EqualTo(1))
         Using answerer As New DialogAnswerer(DialogResult.OK)
