@@ -90,7 +90,7 @@ Public Class IngredientWindowTests
     Public Sub ReportAndUnlicensedNotice()
         Dim frm As DataGridForm = OpenIngredient("Cheddar")
         frm.ReportButton.PerformClick()
-        Assert.That(_shell.MdiChildren.OfType(Of ChildForm)().Count(), [Is].EqualTo(1))
+        Assert.That(_shell.MdiChildren.OfType(Of ChildReportForm)().Count(), [Is].EqualTo(1))
         Using answerer As New DialogAnswerer(DialogResult.OK)
             frm.LicenceButton.PerformClick()
             Assert.That(answerer.Shown, Has.Some.StartsWith(Placeholder.DecodeText("{zrp" & ChrW(31) & "rp{z") & "|"))

@@ -79,19 +79,19 @@ Public Class ReportTests
         _recipe.GetType().GetField("_hasUnsavedChanges", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(_recipe, False)
     End Sub
 
-    Private Function ReportWindow(ByVal name As String) As ChildForm
+    Private Function ReportWindow(ByVal name As String) As ChildReportForm
         Return ReportWindows().Single(Function(r) r.ReportNameLabel.Text = name)
     End Function
 
-    Private Function ReportWindows() As List(Of ChildForm)
-        Return _shell.MdiChildren.OfType(Of ChildForm)().ToList()
+    Private Function ReportWindows() As List(Of ChildReportForm)
+        Return _shell.MdiChildren.OfType(Of ChildReportForm)().ToList()
     End Function
 
-    Private Shared Function Column(ByVal report As ChildForm, ByVal index As Integer) As String()
+    Private Shared Function Column(ByVal report As ChildReportForm, ByVal index As Integer) As String()
         Return report.ResultsGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToArray()
     End Function
 
-    Private Shared Function Colours(ByVal report As ChildForm, ByVal index As Integer) As Color()
+    Private Shared Function Colours(ByVal report As ChildReportForm, ByVal index As Integer) As Color()
         Return report.ResultsGrid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) r.Cells(index).Style.BackColor).ToArray()
     End Function
 
@@ -121,7 +121,7 @@ Public Class ReportTests
     Public Sub LimitsReportShowsTheSavedRecipesResults()
         MakeSavedRecipe()
         _recipe.LimitsToolStripButton.PerformClick()
-        Dim report As ChildForm = ReportWindow(Placeholder.DecodeText("sVRVKL"))
+        Dim report As ChildReportForm = ReportWindow(Placeholder.DecodeText("sVRVKL"))
         Assert.That(report.Text, [Is].EqualTo(Placeholder.DecodeText("mZOPMK" & ChrW(31) & "sVRVKL" & ChrW(31)) & "Cheese potatoes"))
         Assert.That(Column(report, 1), [Is].EqualTo({"11.1 g", "6.8 g", "0.6 g", "0.6 g", "200 kcal"}))
         Assert.That(Column(report, 3), [Is].EqualTo({"22.2 g", "13.6 g", "1.2 g", "1.2 g", "401 kcal"}))

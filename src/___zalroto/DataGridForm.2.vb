@@ -20,7 +20,7 @@ Partial Public NotInheritable Class DataGridForm
     End Sub
 
     Private Sub OnOpenChildClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim _New = New ChildForm
+        Dim _New = New ChildReportForm
 
         _New.MdiParent = MdiParent
         _New.Show()

@@ -66,7 +66,7 @@ Namespace ___zalroto
                 LoadRecord()
                 ReservedModuleB.kaz(_dataSource, AppConstants._productInfo, StringConverter.mpm(AppConstants._cachedValue, StringConverter.Instance), Placeholder.DecodeText(""), Text, LocaleHelper.mgp(txtServingSize, LocaleHelper.mfg), LocaleHelper.mgp(txtAdjustedTotal, LocaleHelper.mfg), overrideLights)
 
-                Dim childWindow As New ChildForm
+                Dim childWindow As New ChildReportForm
                 childWindow.Text = TextComposer.mma(Placeholder.DecodeText("mZOPMK" & ChrW(31) & "sVRVKL" & ChrW(31)), LocaleHelper.mgp(txtTitle, LocaleHelper.mfg), TextComposer.mlz)
                 childWindow.iey(formKey, Placeholder.DecodeText(""))
                 childWindow.MdiParent = MdiParent

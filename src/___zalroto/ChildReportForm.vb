@@ -4,7 +4,7 @@ Namespace ___zalroto
 ''' recipe's results: there is no report renderer here, so the window shows the results itself
 ''' (AppConstants._productInfo) and opens the traffic-light label from them.
 ''' </summary>
-Partial Public NotInheritable Class ChildForm
+Partial Public NotInheritable Class ChildReportForm
     Inherits Form
 
     ''' <summary>

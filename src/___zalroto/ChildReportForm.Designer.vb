@@ -1,6 +1,6 @@
 Namespace ___zalroto
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class ChildForm
+Partial Class ChildReportForm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -100,7 +100,7 @@ Partial Class ChildForm
         Me.IntakePerPortionColumn.HeaderText = "% RI per portion"
         Me.IntakePerPortionColumn.Name = "IntakePerPortionColumn"
         '
-        'ChildForm
+        'ChildReportForm
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -108,7 +108,7 @@ Partial Class ChildForm
         Me.Controls.Add(Me.ResultsGrid)
         Me.Controls.Add(Me.ReportNameLabel)
         Me.Controls.Add(Me.ReportToolStrip)
-        Me.Name = "ChildForm"
+        Me.Name = "ChildReportForm"
         Me.ReportToolStrip.ResumeLayout(False)
         Me.ReportToolStrip.PerformLayout()
         CType(Me.ResultsGrid, System.ComponentModel.ISupportInitialize).EndInit()
