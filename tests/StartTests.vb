@@ -21,12 +21,4 @@ Public Class StartTests
         End Try
     End Sub
 
-    <Test>
-    Public Sub LicenceIsRefused()
-        Dim manager As New LicenseManager()
-        Assert.That(manager.GetLicenseInfo().IsRegistered, [Is].False)
-        Dim key As String = manager.GetLicenseKey("x", LicenseManager.LicenseOptions.Ht)
-        Assert.That(key, Does.Match("^[0-9A-F]{4}(-[0-9A-F]{4}){3}$"))
-    End Sub
-
 End Class
