@@ -148,8 +148,6 @@ Public Class RecipeWindowTests
         Assert.That(amounts.TC, [Is].EqualTo(1.5D * 3 + 4.6D))
         Assert.That(amounts.Sat, [Is].EqualTo(0.2D * 3 + 2.3D))
         Assert.That(amounts.Odd, [Is].EqualTo((3D * 3 + 43D) * 2.5D / 1000D))
-        Dim values As Connections.NutritionValues = CType(args(2), Connections.NutritionValues)
-        Assert.That(values.Value02, [Is].EqualTo(FormatNumber((341D * 3 + 64D) / 3.6D, 2)))
     End Sub
 
     <Test>
@@ -280,7 +278,7 @@ Public Class RecipeWindowTests
         Pick(_recipe.AddToolStripButton, "Milk, whole")
         Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & TestDatabase.File("COFIDS") & ";Journal Mode=Default")
             connection.Open()
-            Dim command As New Mono.Data.Sqlite.SqliteCommand("UPDATE Food SET RecipeId = " & pastry & " WHERE " & MainForm.Quoted("v{") & " = 13", connection)
+            Dim command As New Mono.Data.Sqlite.SqliteCommand("UPDATE Food SET RecipeId = " & pastry & " WHERE " & Connections.Column("v{") & " = 13", connection)
             command.ExecuteNonQuery()
         End Using
         _recipe.txtAdjustedTotal.Text = "400"

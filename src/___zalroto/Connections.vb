@@ -178,7 +178,7 @@ Friend Module Connections
   ''' <summary>
   ''' A column named by its hidden literal, quoted for SQL.
   ''' </summary>
-  Private Function Column(ByVal literal As String) As String
+  Friend Function Column(ByVal literal As String) As String
     Return """" & Placeholder.DecodeText(literal) & """"
   End Function
 

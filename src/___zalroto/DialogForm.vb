@@ -17,8 +17,8 @@ Partial Public NotInheritable Class DialogForm
         dgvFoods.Rows.Clear()
         connection.Open()
         Try
-            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & MainForm.Quoted("v{") & ", " & MainForm.Quoted("yPP[|P[Z") & ", " & MainForm.Quoted("yPP[q^RZ") & ", " &
-                                                              MainForm.Quoted("yPP[xMPJO") & ", MeatContent FROM Food WHERE " & MainForm.Quoted("yPP[q^RZ") & " LIKE ? ORDER BY " & MainForm.Quoted("yPP[q^RZ"), connection)
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & Connections.Column("v{") & ", " & Connections.Column("yPP[|P[Z") & ", " & Connections.Column("yPP[q^RZ") & ", " &
+                                                              Connections.Column("yPP[xMPJO") & ", MeatContent FROM Food WHERE " & Connections.Column("yPP[q^RZ") & " LIKE ? ORDER BY " & Connections.Column("yPP[q^RZ"), connection)
             command.Parameters.AddWithValue("?", "%" & text & "%")
             Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
             While reader.Read()

@@ -174,15 +174,12 @@ Partial Public NotInheritable Class MainForm
     ''' _dataSource gets the recipe's totals, which ReservedModuleB.kaz scales by the adjusted total it
     ''' is passed: Weight the ingredients' weight (g), Energy kcal, PL fat, TC total sugars, Sat
     ''' saturates, Mono monounsaturates, Poly polyunsaturates (g) and Odd salt (g, sodium x 2.5).
-    ''' values gets the title, per 100 g of the recipe as finished (scaled by the adjusted total) the
-    ''' adjusted total and the seven amounts as text (Value01 to Value08), and the ingredients'
-    ''' allergens. The only call passes False for both flags; what they switched is not known and
-    ''' they switch nothing here.
+    ''' The only call passes False for both flags and discards values; what the flags switched is not
+    ''' known and they switch nothing here, and values is left as it is.
     ''' </summary>
     Private Sub ApplyNutritionValues(ByVal firstFlag As Boolean, ByVal secondFlag As Boolean, ByRef values As Connections.NutritionValues)
         Dim sums(6) As Decimal
         Dim grams As Decimal
-        Dim allergens As String = String.Empty
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
         _dataSource = New Connections.NutrientAmounts
         connection.Open()
@@ -198,9 +195,6 @@ Partial Public NotInheritable Class MainForm
         Finally
             connection.Close()
         End Try
-        For Each row As DataGridViewRow In dgvItems.Rows
-            allergens = Connections.jzi(CLng(row.Cells(Placeholder.DecodeText("v[")).Value), allergens)
-        Next
         _dataSource.Energy = sums(0)
         _dataSource.PL = sums(1)
         _dataSource.TC = sums(2)
@@ -208,20 +202,6 @@ Partial Public NotInheritable Class MainForm
         _dataSource.Mono = sums(4)
         _dataSource.Poly = sums(5)
         _dataSource.Odd = sums(6)
-
-        Dim weight As Decimal = CDec(Val(txtAdjustedTotal.Text))
-        Dim scale As Decimal = 0D
-        If weight > 0 Then scale = 100D / weight
-        values.Title = txtTitle.Text
-        values.Value01 = FormatNumber(weight, 2)
-        values.Value02 = FormatNumber(sums(0) * scale, 2)
-        values.Value03 = FormatNumber(sums(1) * scale, 2)
-        values.Value04 = FormatNumber(sums(2) * scale, 2)
-        values.Value05 = FormatNumber(sums(3) * scale, 2)
-        values.Value06 = FormatNumber(sums(4) * scale, 2)
-        values.Value07 = FormatNumber(sums(5) * scale, 2)
-        values.Value08 = FormatNumber(sums(6) * scale, 2)
-        values.Allergens = allergens
     End Sub
 
     ''' <summary>A food's energy, fat, sugars, saturates, mono- and polyunsaturates and salt per 100 g.</summary>
@@ -258,7 +238,7 @@ Partial Public NotInheritable Class MainForm
             Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
             If reader.Read() Then result(0) = Val(CStr(reader("WATERValue") & ""))
             reader.Close()
-            command = New System.Data.OleDb.OleDbCommand("SELECT " & Quoted("|PLKoZMtVSP") & " FROM Food WHERE " & Quoted("v{") & " = ?", connection)
+            command = New System.Data.OleDb.OleDbCommand("SELECT " & Connections.Column("|PLKoZMtVSP") & " FROM Food WHERE " & Connections.Column("v{") & " = ?", connection)
             command.Parameters.AddWithValue("?", id)
             reader = command.ExecuteReader(CommandBehavior.Default)
             If reader.Read() Then result(1) = Val(CStr(reader(Placeholder.DecodeText("|PLKoZMtVSP")) & ""))
@@ -267,11 +247,6 @@ Partial Public NotInheritable Class MainForm
             connection.Close()
         End Try
         Return result
-    End Function
-
-    ''' <summary>A column named by its hidden literal, quoted for SQL.</summary>
-    Friend Shared Function Quoted(ByVal literal As String) As String
-        Return """" & Placeholder.DecodeText(literal) & """"
     End Function
 
 #End Region

@@ -34,7 +34,7 @@ Partial Public NotInheritable Class OptionsDialog
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.RecipeConnectionString)
         connection.Open()
         Try
-            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & MainForm.Quoted("v[") & ", " & MainForm.Quoted("nJ^QKVKF") & " FROM RecipeComponents WHERE RecipeId = ?", connection)
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & Connections.Column("v[") & ", " & Connections.Column("nJ^QKVKF") & " FROM RecipeComponents WHERE RecipeId = ?", connection)
             command.Parameters.AddWithValue("?", recipeId)
             Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
             While reader.Read()
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class OptionsDialog
         Dim connection As New System.Data.OleDb.OleDbConnection(My.Settings.COFIDSConnectionString)
         connection.Open()
         Try
-            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & MainForm.Quoted("yPP[q^RZ") & ", " & MainForm.Quoted("vQXMZ[VZQK{Z\S^M^KVPQq^RZ") & ", RecipeId FROM Food WHERE " & MainForm.Quoted("v{") & " = ?", connection)
+            Dim command As New System.Data.OleDb.OleDbCommand("SELECT " & Connections.Column("yPP[q^RZ") & ", " & Connections.Column("vQXMZ[VZQK{Z\S^M^KVPQq^RZ") & ", RecipeId FROM Food WHERE " & Connections.Column("v{") & " = ?", connection)
             command.Parameters.AddWithValue("?", id)
             Dim reader As System.Data.OleDb.OleDbDataReader = command.ExecuteReader(CommandBehavior.Default)
             If reader.Read() Then
