@@ -150,6 +150,29 @@ Public Class RecipeWindowTests
         Assert.That(amounts.Odd, [Is].EqualTo((3D * 3 + 43D) * 2.5D / 1000D))
     End Sub
 
+    ''' <summary>Types a value into a cell as a user does (begin edit, the editing control's text, end edit); False when refused.</summary>
+    Private Shared Function Typed(ByVal cell As DataGridViewCell, ByVal text As String) As Boolean
+        cell.DataGridView.CurrentCell = cell
+        cell.DataGridView.BeginEdit(True)
+        cell.DataGridView.EditingControl.Text = text
+        Dim taken As Boolean = cell.DataGridView.EndEdit()
+        If Not taken Then cell.DataGridView.CancelEdit()
+        Return taken
+    End Function
+
+    <Test, SetCulture("en-GB")>
+    Public Sub QuantitiesAreTypedWithDecimals()
+        Pick(_recipe.AddToolStripButton, "Flour", "Milk, whole")
+        Dim quantity As Integer = _recipe.dgvItems.Columns(Placeholder.DecodeText("nJ^QKVKF")).Index
+        Assert.That(Typed(_recipe.dgvItems.Item(quantity, 0), "12.5"), [Is].True)
+        Assert.That(Typed(_recipe.dgvItems.Item(quantity, 1), "37.5"), [Is].True)
+        Assert.That(Cell(_recipe, "oZM\ZQK", 0), [Is].EqualTo("25.00"))
+        Assert.That(Cell(_recipe, "oZM\ZQK", 1), [Is].EqualTo("75.00"))
+        Assert.That(_recipe.txtTotal.Text, [Is].EqualTo("50"))
+        Assert.That(Typed(_recipe.dgvItems.Item(quantity, 0), "abc"), [Is].False)
+        Assert.That(CDec(Cell(_recipe, "nJ^QKVKF", 0)), [Is].EqualTo(12.5D))
+    End Sub
+
     <Test>
     Public Sub SavingInsertsThenUpdatesAndRefusesWhatItMust()
         Using answers As New DialogAnswerer(DialogResult.OK, DialogResult.OK, DialogResult.OK)

@@ -32,6 +32,19 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
+    ''' Mono parses an entered value to the type of the cell's current value, and a quantity starts
+    ''' as the Integer 0 (OnFoodChosen, ValidateGridRows), which refuses 12.5: as its edit begins, a
+    ''' quantity is held as a Double. Only its type changes, so the change is not handed on.
+    ''' </summary>
+    Private Sub OnItemBeginEdit(ByVal sender As Object, ByVal e As DataGridViewCellCancelEventArgs)
+        Dim cell As DataGridViewCell = dgvItems.Item(e.ColumnIndex, e.RowIndex)
+        If cell.OwningColumn.Name <> Placeholder.DecodeText("nJ^QKVKF") OrElse TypeOf cell.Value Is Double Then Return
+        _inValueChanged = True
+        cell.Value = Val(CStr(cell.Value & ""))
+        _inValueChanged = False
+    End Sub
+
+    ''' <summary>
     ''' Mono validates every field of the window as it closes (Form.WmClose calls ValidateChildren),
     ''' where .NET validates only the field whose focus is leaving: the two Validating handlers, which
     ''' mark the recipe changed, are handed a field only when it was entered since it was last

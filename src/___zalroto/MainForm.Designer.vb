@@ -644,6 +644,7 @@ Partial Public NotInheritable Class MainForm
         AddHandler Me.SaveToolStripMenuItem.Click, AddressOf Me.OnResetClicked
         AddHandler Me.LimitsToolStripMenuItem.Click, AddressOf Me.OnHelpClicked
         AddHandler Me.dgvItems.CellValueChanged, AddressOf Me.OnItemValueChanged
+        AddHandler Me.dgvItems.CellBeginEdit, AddressOf Me.OnItemBeginEdit
         AddHandler Me.dgvItems.CellDoubleClick, AddressOf Me.OnCellActivated
         AddHandler Me.txtTitle.Enter, AddressOf Me.OnFirstToolItemClick
         AddHandler Me.txtTitle.KeyDown, AddressOf Me.OnFirstFieldKeyDown
