@@ -34,8 +34,9 @@ Public Class CompositionTests
         Dim list As GridEditorForm = _shell.MdiChildren.OfType(Of GridEditorForm)().Single()
         Dim row As DataGridViewRow = list.dka.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CLng(r.Cells(Placeholder.DecodeText("v{")).Value) = id)
         Using answers As New DialogAnswerer(Enumerable.Repeat(DialogResult.OK, loadMessages).ToArray())
-            GetType(DataGridView).GetMethod("OnRowHeaderMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list.dka,
-                {New DataGridViewCellMouseEventArgs(-1, row.Index, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))})
+            Dim header As Rectangle = list.dka.GetCellDisplayRectangle(-1, row.Index, False)
+            GetType(Control).GetMethod("OnMouseDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(list.dka,
+                {New MouseEventArgs(MouseButtons.Left, 2, header.X + header.Width \ 2, header.Y + header.Height \ 2, 0)})
             Application.DoEvents()
             Assert.That(answers.Shown, Has.Count.EqualTo(loadMessages))
         End Using
@@ -91,12 +92,14 @@ Public Class CompositionTests
 
     ''' <summary>
     ''' The information and factors tabs get their rows and labels, then stop at their hidden SQL
-    ''' text (Connections.ExecuteReader); the notes tab's query runs and stops at the first hidden
-    ''' column name it reads.
+    ''' text (Connections.ExecuteReader); the notes tab lists the food's footnotes with its group,
+    ''' code, name and description.
     ''' </summary>
     <Test>
-    Public Sub FoodTabsStopWhereTheirSqlOrColumnNamesAreHidden()
-        Dim frm As CompositionForm = OpenFood(2, 3)
+    Public Sub FoodTabsStopWhereTheirSqlIsHiddenAndNotesListTheFootnotes()
+        Dim frm As CompositionForm = OpenFood(2, 2)
+        Assert.That(frm.dgvNotes.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell)().Take(4).Select(Function(c) c.Value))),
+                    [Is].EqualTo({"Breads|AD-001|Bread, white, sliced|Per 100 g"}))
         Assert.That(frm.dgvInformation.RowCount, [Is].EqualTo(11))
         Assert.That(frm.dgvFactors.RowCount, [Is].EqualTo(7))
         Assert.That(frm.dgvFactors.Item(2, 1).Value, [Is].EqualTo(Placeholder.DecodeText("z{opm")))
@@ -104,7 +107,6 @@ Public Class CompositionTests
         Assert.That(hiddenSql.Message, Does.Contain("syntax error"))
         Assert.That(hiddenSql.StackTrace, Does.Contain("Connections.ExecuteReader"))
         Assert.That(Assert.Catch(Sub() frm.LoadDataGridViews()).Message, Does.Contain("syntax error"))
-        Assert.That(Assert.Catch(Of IndexOutOfRangeException)(Sub() frm.LoadConfigList()).StackTrace, Does.Contain("LoadConfigList"))
         frm.Close()
     End Sub
 

@@ -77,7 +77,7 @@ Partial Public NotInheritable Class CompositionForm
             .Rows.Clear()
         End With
 
-        Dim cmd As String = "SELECT * FROM [Nutrient_Footnotes] WHERE [FoodId] IN (" & _idList & ")"
+        Dim cmd As String = "SELECT * FROM ([Nutrient_Footnotes] LEFT JOIN [Food] ON [Food]." & Connections.Column("v{") & " = [Nutrient_Footnotes].[FoodId]) LEFT JOIN [Food_Groups] ON [Food_Groups]." & Connections.Column("xMPJO|P[Z") & " = [Food]." & Connections.Column("yPP[xMPJO") & " WHERE [FoodId] IN (" & _idList & ")"
 
         rd = Connections.ExecuteReader(cmd, CStr(My.Settings(Placeholder.DecodeText("|pyv{l|PQQZ\KVPQlKMVQX"))))
 

@@ -19,5 +19,14 @@ Partial Public NotInheritable Class GridEditorForm
         frm.Show()
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid raises no RowHeaderMouseDoubleClick: a double-click that hits a row header is
+    ''' handed on to ShowFoodComposition as that event would be.
+    ''' </summary>
+    Private Sub OnGridMouseDoubleClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dka.MouseDoubleClick
+        Dim hit As DataGridView.HitTestInfo = dka.HitTest(e.X, e.Y)
+        If hit.Type = DataGridViewHitTestType.RowHeader Then ShowFoodComposition(sender, New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+    End Sub
+
 End Class
 End Namespace
