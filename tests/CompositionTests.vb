@@ -115,8 +115,8 @@ Public Class CompositionTests
     ''' (360 g), 90 g portions. Its save stores the recipe, then stops at the items' lost column names;
     ''' the Composition button then opens the saved recipe's composition.
     ''' </summary>
-    <Test>
-    Public Sub RecipeCompositionSumsTheIngredientsAndScalesByWeightAndPortion()
+    ''' <summary>The recipe window the program opens at its start, with flour 300 g and whole milk 100 g picked by its Add button.</summary>
+    Private Function RecipeOfFlourAndMilk() As MainForm
         Dim recipe As MainForm = _shell.MdiChildren.OfType(Of MainForm)().Single()
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
@@ -134,6 +134,12 @@ Public Class CompositionTests
         timer.Dispose()
         recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 0).Value = 300
         recipe.dgvItems.Item(Placeholder.DecodeText("nJ^QKVKF"), 1).Value = 100
+        Return recipe
+    End Function
+
+    <Test>
+    Public Sub RecipeCompositionSumsTheIngredientsAndScalesByWeightAndPortion()
+        Dim recipe As MainForm = RecipeOfFlourAndMilk()
         recipe.txtTaxAmount.Text = "10"
         recipe.txtServingSize.Text = "90"
         recipe.txtTitle.Text = "Scones"
@@ -151,6 +157,35 @@ Public Class CompositionTests
         Assert.That(frm.chartInorganics2.Series(0).Points.Single(Function(p) p.AxisLabel = "NA").YValues(0), [Is].EqualTo((3 * 3 + 43) * 90 / 360.0))
         Assert.That(Edit(protein.Cells(1), "1"), [Is].False)
         frm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A 100 % cooking loss leaves no finished weight: saved while it had no ingredients, the
+    ''' recipe's composition shows its per recipe values, and 0 per 100 g and per portion.
+    ''' </summary>
+    <Test>
+    Public Sub RecipeCompositionWithNoFinishedWeightShowsPerRecipeValuesOnly()
+        Dim recipe As MainForm = _shell.MdiChildren.OfType(Of MainForm)().Single()
+        recipe.txtTitle.Text = "Scones"
+        recipe.txtReference.Text = "SC-1"
+        Using New DialogAnswerer(DialogResult.OK)
+            recipe.SaveToolStripButton.PerformClick()
+        End Using
+        RecipeOfFlourAndMilk()
+        recipe.txtServingSize.Text = "90"
+        ' The Percentage field entered, typed into and left.
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Control).GetMethod("OnEnter", flags).Invoke(recipe.txtTaxAmount, {EventArgs.Empty})
+        recipe.txtTaxAmount.Text = "100"
+        GetType(Control).GetMethod("OnValidating", flags).Invoke(recipe.txtTaxAmount, {New System.ComponentModel.CancelEventArgs()})
+        Assert.That(recipe.txtAdjustedTotal.Text, [Is].EqualTo("0"))
+        Using answers As New DialogAnswerer()
+            recipe.CompositionToolStripButton.PerformClick()
+            Assert.That(answers.Shown, [Is].Empty, "a failure in the window's Load is shown, not raised")
+        End Using
+
+        Dim protein As DataGridViewRow = Nutrient(_shell.MdiChildren.OfType(Of CompositionForm)().Single().dgvProximates, "PROT")
+        Assert.That({CDec(protein.Cells(1).Value), CDec(protein.Cells(2).Value), CDec(protein.Cells(3).Value)}, [Is].EqualTo({0D, 9.4D * 3 + 3.3D, 0D}))
     End Sub
 
 End Class

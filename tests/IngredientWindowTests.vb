@@ -90,7 +90,14 @@ Public Class IngredientWindowTests
     Public Sub ReportAndUnlicensedNotice()
         Dim frm As DataGridForm = OpenIngredient("Cheddar")
         frm.ReportButton.PerformClick()
-        Assert.That(_shell.MdiChildren.OfType(Of ChildReportForm)().Count(), [Is].EqualTo(1))
+        Dim report As ChildReportForm = _shell.MdiChildren.OfType(Of ChildReportForm)().Single()
+        ' No results are shown there, so a click on its traffic-light button opens no label.
+        Dim button As ToolStripItem = report.TrafficLightButton
+        Dim centre As New MouseEventArgs(MouseButtons.Left, 1, button.Bounds.X + button.Bounds.Width \ 2, button.Bounds.Y + button.Bounds.Height \ 2, 0)
+        For Each handler As String In {"OnMouseMove", "OnMouseDown", "OnMouseUp"}
+            GetType(ToolStrip).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(button.Owner, {centre})
+        Next
+        Assert.That(_shell.MdiChildren.OfType(Of NutritionForm)(), [Is].Empty)
         Using answerer As New DialogAnswerer(DialogResult.OK)
             frm.LicenceButton.PerformClick()
             Assert.That(answerer.Shown, Has.Some.StartsWith(Placeholder.DecodeText("{zrp" & ChrW(31) & "rp{z") & "|"))

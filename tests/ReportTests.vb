@@ -131,6 +131,21 @@ Public Class ReportTests
     End Sub
 
     <Test>
+    Public Sub LimitsReportOfARecipeWithNoFinishedWeightIsZero()
+        MakeSavedRecipe()
+        ' A 100 % loss: the Percentage field entered, typed into and left.
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        GetType(Control).GetMethod("OnEnter", flags).Invoke(_recipe.txtTaxAmount, {EventArgs.Empty})
+        _recipe.txtTaxAmount.Text = "100"
+        GetType(Control).GetMethod("OnValidating", flags).Invoke(_recipe.txtTaxAmount, {New System.ComponentModel.CancelEventArgs()})
+        _recipe.GetType().GetField("_hasUnsavedChanges", flags).SetValue(_recipe, False)
+        _recipe.LimitsToolStripButton.PerformClick()
+        Dim report As ChildReportForm = ReportWindow(Placeholder.DecodeText("sVRVKL"))
+        Assert.That(Column(report, 1), [Is].EqualTo({"0.0 g", "0.0 g", "0.0 g", "0.0 g", "0 kcal"}))
+        Assert.That(Column(report, 3), [Is].EqualTo(Column(report, 1)))
+    End Sub
+
+    <Test>
     Public Sub LimitsReportReturnsEarly()
         Dim shown As New List(Of String)
         Using answers As New DialogAnswerer(DialogResult.OK, DialogResult.OK)

@@ -47,6 +47,7 @@ Partial Class ChildReportForm
         'TrafficLightButton
         '
         Me.TrafficLightButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TrafficLightButton.Enabled = False
         Me.TrafficLightButton.Name = "TrafficLightButton"
         Me.TrafficLightButton.Text = "Traffic Light Label"
         '

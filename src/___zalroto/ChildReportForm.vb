@@ -22,9 +22,10 @@ Partial Public NotInheritable Class ChildReportForm
             ResultsGrid.Rows(row).Cells(3).Style.BackColor = ColorTranslator.FromOle(CInt(ColoursPerPortion(values)(index)))
             ResultsGrid.Rows(row).Cells(3).Style.SelectionBackColor = ResultsGrid.Rows(row).Cells(3).Style.BackColor
         Next
+        TrafficLightButton.Enabled = True
     End Sub
 
-    ''' <summary>Opens the traffic-light label filled with the per-portion values and colours.</summary>
+    ''' <summary>Opens the traffic-light label filled with the per-portion values and colours (enabled once iey has shown them).</summary>
     Private Sub TrafficLightButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TrafficLightButton.Click
         Dim values As NutrientValues = AppConstants._productInfo
         Dim label As New NutritionForm

@@ -75,7 +75,7 @@ Partial Public NotInheritable Class CompositionForm
     ''' <summary>
     ''' One row per nutrient of the grid's table (each text column with a numeric twin named
     ''' ...Value): per recipe sums each ingredient's value per 100 g times its quantity over 100;
-    ''' per 100 g and per portion scale that by 100 and by cue over the weight ctV.
+    ''' per 100 g and per portion scale that by 100 and by cue over the weight ctV (0 when ctV is 0).
     ''' </summary>
     Private Sub FillNutrientGrid(ByVal grid As DataGridView, ByVal table As DataTable)
         Dim fields As New List(Of String)
@@ -93,8 +93,13 @@ Partial Public NotInheritable Class CompositionForm
         Next
         grid.Rows.Clear()
         For f As Integer = 0 To fields.Count - 1
-            Dim per100g As Decimal = Math.Round(totals(f) * 100 / ctV, 3)
-            grid.Rows.Add(fields(f), per100g, Math.Round(totals(f), 3), Math.Round(totals(f) * cue / ctV, 3), fields(f), table.TableName, per100g)
+            Dim per100g As Decimal = 0D
+            Dim perPortion As Decimal = 0D
+            If ctV > 0 Then
+                per100g = Math.Round(totals(f) * 100 / ctV, 3)
+                perPortion = Math.Round(totals(f) * cue / ctV, 3)
+            End If
+            grid.Rows.Add(fields(f), per100g, Math.Round(totals(f), 3), perPortion, fields(f), table.TableName, per100g)
         Next
         ShowCharts(grid)
     End Sub

@@ -17,10 +17,11 @@ Friend Module ReservedModuleB
   ''' Value21-25 the percentages of the reference intakes per 100 g, Value26-30 per portion.
   ''' amounts holds the recipe's totals (MainForm.ApplyNutritionValues: PL fat, Sat saturates,
   ''' TC sugars, Odd salt, Energy kcal); finishedWeight is the recipe's weight once made (the
-  ''' adjusted total) and portionSize the weight of a portion (g). The reference intakes are the
-  ''' Limits database's (RDA_Vitamins_Minerals). The only call also passes the temporary folder, a
-  ''' file name that is lost (an empty string) and the recipe window's title; what was done with
-  ''' them is not known (no report renderer here reads a file) and nothing here uses them.
+  ''' adjusted total; per 100 g and per portion stay 0 when it is 0) and portionSize the weight of a
+  ''' portion (g). The reference intakes are the Limits database's (RDA_Vitamins_Minerals). The only
+  ''' call also passes the temporary folder, a file name that is lost (an empty string) and the
+  ''' recipe window's title; what was done with them is not known (no report renderer here reads a
+  ''' file) and nothing here uses them.
   ''' </summary>
   Public Sub kaz(ByVal amounts As Connections.NutrientAmounts, ByRef values As NutrientValues, ByVal folder As String,
                  ByVal fileName As String, ByVal title As String, ByVal portionSize As String, ByVal finishedWeight As String,
@@ -45,7 +46,7 @@ Friend Module ReservedModuleB
     Dim reader As System.Data.OleDb.OleDbDataReader = Connections.ExecuteReader("SELECT * FROM Traffic_Light_Limits", My.Settings.LimitsConnectionString)
     reader.Read()
     For index As Integer = 0 To 4
-      per100g(index) = totals(index) * 100D / weight
+      If weight > 0 Then per100g(index) = totals(index) * 100D / weight
       perPortion(index) = per100g(index) * portion / 100D
       colours100g(index) = RGB(255, 255, 255)
       coloursPortion(index) = RGB(255, 255, 255)
