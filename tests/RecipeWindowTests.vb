@@ -217,6 +217,14 @@ Public Class RecipeWindowTests
             Assert.That(answers.Shown(0), Does.StartWith(Placeholder.DecodeText("l^IZ" & ChrW(31) & "mZ\VOZ")))
         End Using
         Assert.That(_recipe.IsDisposed, [Is].False, "refused save keeps the window")
+        ' A save that finds its recipe gone fails, and the window still asks before it closes.
+        _recipe.txtReference.Text = "SC-1"
+        Using New DialogAnswerer(DialogResult.OK, DialogResult.OK)
+            _recipe.SaveToolStripButton.PerformClick()
+            Connections.ExecuteReader("DELETE FROM Recipes", My.Settings.RecipeConnectionString).Close()
+            _recipe.txtTitle.Text = "Cheese scones"
+            _recipe.SaveToolStripButton.PerformClick()
+        End Using
         Using answers As New DialogAnswerer(DialogResult.No)
             _recipe.Close()
             Assert.That(answers.Shown.Count, [Is].EqualTo(1))

@@ -153,7 +153,7 @@ Namespace ___zalroto
                 End If
             End If
 
-            _hasUnsavedChanges = False
+            If result Then _hasUnsavedChanges = False
             Return result
         End Function
 
