@@ -198,7 +198,7 @@ Public Class ReportTests
         Dim label As NutritionForm = OpenLabel()
         Dim printed As String = InDocuments("TrafficLightLabel.png")
         Dim exported As String = InDocuments("Document1.txt")
-        Dim saved As String = InDocuments(label.Text & Placeholder.DecodeText(ChrW(&H11) & "MKY") & ".jpg")
+        Dim saved As String = InDocuments(label.Text & Placeholder.DecodeText(ChrW(&H11) & "MKY") & ".rtf")
         Try
             label.PrintButton.PerformClick()
             Using image As New Bitmap(printed)
@@ -215,8 +215,13 @@ Public Class ReportTests
                                    End Sub
             timer.Start()
             label.SaveToFileButton.PerformClick()
-            timer.Dispose()
             Assert.That(IO.File.ReadAllText(saved), Does.Contain("22.2 g"))
+            ' A second save writes the summary once more, not after the first.
+            IO.File.Delete(saved)
+            timer.Start()
+            label.SaveToFileButton.PerformClick()
+            timer.Dispose()
+            Assert.That(IO.File.ReadAllText(saved).Split({"22.2 g"}, StringSplitOptions.None).Length, [Is].EqualTo(2))
 
             label.ExportToWordButton.PerformClick()
             Dim typed As String = IO.File.ReadAllText(exported)

@@ -20,11 +20,12 @@ Public NotInheritable Class NutritionForm
         result = result & Placeholder.DecodeText("") & SugarsValueBox.Text & Placeholder.DecodeText("25")
         result = result & Placeholder.DecodeText("l~sk" & ChrW(&H1F) & "66") & SaltValueBox.Text & Placeholder.DecodeText("2525")
         result = result & Placeholder.DecodeText("") & CaloriesValueBox.Text & Placeholder.DecodeText("25")
+        SaveRichTextBox.Clear()
         SaveRichTextBox.AppendText(result)
 
         Dim dr As DialogResult
         With SaveDialog
-            .Filter = "JPG|*.jpg"
+            .Filter = "RTF|*.rtf"
             .DefaultExt = Placeholder.DecodeText("MKY")
             .FileName = Text & Placeholder.DecodeText(ChrW(&H11) & "MKY")
             .InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
