@@ -104,6 +104,7 @@ Partial Public NotInheritable Class MainForm
                 result = True
             End If
         End If
+        ControlStateHelper.lzg(reader, ControlStateHelper.lxr)
         Return result
     End Function
 
@@ -147,6 +148,7 @@ Partial Public NotInheritable Class MainForm
             statusImage = My.Resources.cookies_preferences
             deg.Visible = True
         End If
+        ControlStateHelper.lzg(toxicReader, ControlStateHelper.lxr)
 
         CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(infoImage, warningImage), CellImageSetter.mla)
         CellImageSetter.mlj(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), AppConstants.kaj(CellAccessor.mol(CellLocator.mkw(grid, Placeholder.DecodeText("v\PQL"), e, CellLocator.mkv), CellAccessor.moc), statusImage), CellImageSetter.mla)
